@@ -13,7 +13,7 @@ using System.Globalization;
 
 namespace GallaLia
 {
-    public sealed class ClientFunctions
+    public sealed partial class ClientFunctions
     {
         private static bool AcceptAllCertifications(object sender, System.Security.Cryptography.X509Certificates.X509Certificate certification, System.Security.Cryptography.X509Certificates.X509Chain chain, System.Net.Security.SslPolicyErrors sslPolicyErrors)
         {

@@ -3,10 +3,10 @@ Imports System.Drawing
 Imports System.Runtime.Serialization
 
 ''' <summary>
-''' Every shape is a type nested in this class. Code outside it names them as
+''' Every shape is a type in this namespace. Code outside it names them as
 ''' Structures.BasicVisitorDetails, Structures.DBSRecord and so on.
 ''' </summary>
-Public Class Structures
+Namespace Structures
     ''' <summary>
     ''' This is a Structure, so assignment and ByVal passing copy every field, and changing a copy
     ''' leaves the original untouched. Date and DateTime are one type in VB, so DateSignedIn,
@@ -2931,4 +2931,4 @@ Public Class Structures
         Public SQLExecutionTimeInMs As Long
         Public FunctionExecutionTimeInMs As Long
     End Structure
-End Class
+End Namespace

@@ -2,7 +2,7 @@ using System.Collections.Generic;
 using System.Net;
 using System.Threading.Tasks;
 
-namespace GallaLia.System
+namespace GallaLia.SystemServices
 {
     /// <summary>
     /// Asks the service to refresh this site's licences.

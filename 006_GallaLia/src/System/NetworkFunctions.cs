@@ -2,7 +2,7 @@ using System.Collections.Generic;
 using System.Net;
 using System.Threading.Tasks;
 
-namespace GallaLia.System
+namespace GallaLia.SystemServices
 {
     /// <summary>
     /// Looks up addresses the service reports, each in a blocking and an async form.
