@@ -168,8 +168,8 @@ namespace GallaLia
 
                 if (networkInfo.proxyInfo.userName != null)
                 {
-                    proxy.Credentials = new NetworkCredential(networkInfo.proxyInfo.userName, networkInfo.proxyInfo.userPassword);
                     proxy.UseDefaultCredentials = false;
+                    proxy.Credentials = new NetworkCredential(networkInfo.proxyInfo.userName, networkInfo.proxyInfo.userPassword);
                 }
                 return proxy;
             }

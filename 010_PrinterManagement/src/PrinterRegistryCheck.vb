@@ -60,14 +60,14 @@ Public Class PrinterRegistryCheck
 
     ''' <summary>
     ''' A Long is not an Integer, so the registry stores it as text. For example, 5 is written as
-    ''' "5", not as a number.
+    ''' "5", not as a number, unless ValueKind (DWord or QWord) is given.
     ''' </summary>
-    Public Shared Function SetValue(ByVal RegistryKey As RegistryKey, ByVal PrinterSettingName As String, ByVal PrinterSettingValue As Long) As SetValueResult
+    Public Shared Function SetValue(ByVal RegistryKey As RegistryKey, ByVal PrinterSettingName As String, ByVal PrinterSettingValue As Long, Optional ByVal ValueKind As RegistryValueKind = RegistryValueKind.Unknown) As SetValueResult
         Dim result As SetValueResult = New SetValueResult()
         result.RegistryKey = $"{RegistryKey.Name}\{PrinterSettingName}"
         Try
             'Sets the printer registry value.
-            RegistryKey.SetValue(PrinterSettingName, PrinterSettingValue)
+            If ValueKind = RegistryValueKind.Unknown Then RegistryKey.SetValue(PrinterSettingName, PrinterSettingValue) Else RegistryKey.SetValue(PrinterSettingName, PrinterSettingValue, ValueKind)
             result.Success = True
 
         Catch exception As Exception

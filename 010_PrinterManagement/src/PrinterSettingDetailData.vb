@@ -15,6 +15,12 @@ Public Class PrinterSettingDetailData
     Public Property PrinterSettingName As String
 
     ''' <summary>
+    ''' The registry key the value was captured from; it is restored only to that key.
+    ''' </summary>
+    <DataMember()>
+    Public Property PrinterSettingRegistryKey As String
+
+    ''' <summary>
     ''' If the value is a string this property will be set
     ''' </summary>
     <DataMember()>

@@ -128,7 +128,7 @@ Public Class PrinterSettingsProcessor
                                     If registryKeyToApplySettingsFrom IsNot Nothing Then
                                         registryKeyToApplySettingsFrom.SetAccessControl(setNewRegistryKeySecurity)
                                     End If
-                                Catch ex As UnauthorizedAccessException
+                                Catch ex As Exception
                                     'Nothing is returned. Just continue
                                 End Try
 
@@ -160,6 +160,8 @@ Public Class PrinterSettingsProcessor
                                             ' A value missing from the registry is skipped, so
                                             ' deleted values are not recreated.
                                             If currentRegistrySetting Is Nothing Then Continue For
+                                            ' A value of the same name captured from another location is not this key's.
+                                            If printersettinghere.PrinterSettingRegistryKey IsNot Nothing AndAlso printersettinghere.PrinterSettingRegistryKey <> registryKeyToApplySettingsFrom.Name Then Continue For
 
                                             Select Case registryKeyToApplySettingsFrom.GetValueKind(printersettinghere.PrinterSettingName)
                                                 Case RegistryValueKind.Binary
@@ -216,7 +218,7 @@ Public Class PrinterSettingsProcessor
                                                     ' capture below converts the same way, so stored and
                                                     ' read values still match.
                                                     If Convert.ToInt64(currentRegistrySetting) <> printersettinghere.PrinterSettingInt64Value Then
-                                                        Dim appliedRegistryKeySetting As PrinterRegistryCheck.SetValueResult = PrinterRegistryCheck.SetValue(registryKeyToApplySettingsFrom, printersettinghere.PrinterSettingName, printersettinghere.PrinterSettingInt64Value)
+                                                        Dim appliedRegistryKeySetting As PrinterRegistryCheck.SetValueResult = PrinterRegistryCheck.SetValue(registryKeyToApplySettingsFrom, printersettinghere.PrinterSettingName, printersettinghere.PrinterSettingInt64Value, printersettinghere.PrinterSettingValueKind)
 
                                                         returnValue.ChangesMade.Add(New PrinterRegistryKeyChangesMade With {
                                                                                 .Printer = _DefaultPrinter,
@@ -245,13 +247,13 @@ Public Class PrinterSettingsProcessor
                                             For Each registryValue As String In registrySettingValueNames
                                                 Select Case registryKeyToApplySettingsFrom.GetValueKind(registryValue)
                                                     Case RegistryValueKind.Binary
-                                                        _currentPrinterSettingsData.PrinterSettings.Add(New PrinterSettingDetailData With {.PrinterSettingName = registryValue, .PrinterSettingBinaryValue = CType(registryKeyToApplySettingsFrom.GetValue(registryValue), Byte()), .PrinterSettingValueKind = registryKeyToApplySettingsFrom.GetValueKind(registryValue)})
+                                                        _currentPrinterSettingsData.PrinterSettings.Add(New PrinterSettingDetailData With {.PrinterSettingName = registryValue, .PrinterSettingRegistryKey = registryKeyToApplySettingsFrom.Name, .PrinterSettingBinaryValue = CType(registryKeyToApplySettingsFrom.GetValue(registryValue), Byte()), .PrinterSettingValueKind = registryKeyToApplySettingsFrom.GetValueKind(registryValue)})
                                                     Case RegistryValueKind.MultiString
-                                                        _currentPrinterSettingsData.PrinterSettings.Add(New PrinterSettingDetailData With {.PrinterSettingName = registryValue, .PrinterSettingMultiStringValue = CType(registryKeyToApplySettingsFrom.GetValue(registryValue), String()), .PrinterSettingValueKind = registryKeyToApplySettingsFrom.GetValueKind(registryValue)})
+                                                        _currentPrinterSettingsData.PrinterSettings.Add(New PrinterSettingDetailData With {.PrinterSettingName = registryValue, .PrinterSettingRegistryKey = registryKeyToApplySettingsFrom.Name, .PrinterSettingMultiStringValue = CType(registryKeyToApplySettingsFrom.GetValue(registryValue), String()), .PrinterSettingValueKind = registryKeyToApplySettingsFrom.GetValueKind(registryValue)})
                                                     Case RegistryValueKind.String
-                                                        _currentPrinterSettingsData.PrinterSettings.Add(New PrinterSettingDetailData With {.PrinterSettingName = registryValue, .PrinterSettingStringValue = DirectCast(registryKeyToApplySettingsFrom.GetValue(registryValue), String), .PrinterSettingValueKind = registryKeyToApplySettingsFrom.GetValueKind(registryValue)})
+                                                        _currentPrinterSettingsData.PrinterSettings.Add(New PrinterSettingDetailData With {.PrinterSettingName = registryValue, .PrinterSettingRegistryKey = registryKeyToApplySettingsFrom.Name, .PrinterSettingStringValue = DirectCast(registryKeyToApplySettingsFrom.GetValue(registryValue), String), .PrinterSettingValueKind = registryKeyToApplySettingsFrom.GetValueKind(registryValue)})
                                                     Case RegistryValueKind.DWord, RegistryValueKind.QWord
-                                                        _currentPrinterSettingsData.PrinterSettings.Add(New PrinterSettingDetailData With {.PrinterSettingName = registryValue, .PrinterSettingInt64Value = Convert.ToInt64(registryKeyToApplySettingsFrom.GetValue(registryValue)), .PrinterSettingValueKind = registryKeyToApplySettingsFrom.GetValueKind(registryValue)})
+                                                        _currentPrinterSettingsData.PrinterSettings.Add(New PrinterSettingDetailData With {.PrinterSettingName = registryValue, .PrinterSettingRegistryKey = registryKeyToApplySettingsFrom.Name, .PrinterSettingInt64Value = Convert.ToInt64(registryKeyToApplySettingsFrom.GetValue(registryValue)), .PrinterSettingValueKind = registryKeyToApplySettingsFrom.GetValueKind(registryValue)})
                                                     Case RegistryValueKind.ExpandString
                                                     Case CType(5, RegistryValueKind)
                                                     Case CType(6, RegistryValueKind)

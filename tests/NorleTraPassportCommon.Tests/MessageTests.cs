@@ -35,4 +35,27 @@ public class MessageTests
         Assert.Null(Message.Decode(null));
         Assert.Null(new Message { Data = " " }.GetData<VisitorDetailsContent>());
     }
+
+    // The kiosk and the service agree on the wire form: enums as their numbers, nested content as JSON objects.
+    [Fact]
+    public void NestedContentAndEnumsTravelInTheAgreedWireForm()
+    {
+        var cancel = new CancellationContent
+        {
+            Type = CancellationType.NoPersonnelRecord,
+            CoreInfo = new CoreInfo { EntityId = 7, HardwareId = "HW-1", EntityName = "Front desk" },
+            VisitorDetails = new VisitorDetailsContent { ConnnectionId = "c-9", PersonType = PersonType.Personnel }
+        };
+
+        var message = Message.Create(MessageType.VisitorSignInCancelled, cancel);
+        string wire = Encoding.UTF8.GetString(Message.Encode(message));
+
+        Assert.StartsWith("{\"Type\":13,", wire);
+        Assert.StartsWith("{\"Type\":3,", message.Data);
+        Assert.Contains("\"ConnnectionId\":\"c-9\"", message.Data);
+        var back = Message.Decode(Encoding.UTF8.GetBytes(wire)).GetData<CancellationContent>();
+        Assert.Equal(CancellationType.NoPersonnelRecord, back.Type);
+        Assert.Equal("Front desk", back.CoreInfo.EntityName);
+        Assert.Equal("c-9", back.VisitorDetails.ConnnectionId);
+    }
 }

@@ -87,7 +87,7 @@ namespace NorleTra.Updater.Machine.OperatingSystem
             {
                 UseShellExecute = true,
                 WorkingDirectory = programFilePath,
-                FileName = programFileName,
+                FileName = System.IO.Path.Combine(programFilePath, programFileName),
             };
             Process.Start(startInfo);
         }
@@ -97,11 +97,13 @@ namespace NorleTra.Updater.Machine.OperatingSystem
 
             foreach (Process proc in Process.GetProcesses())
             {
-
+                // A process that has ended since the list was taken, or a system process, has no readable module: skip it.
+                string fileName;
+                try { fileName = proc.MainModule.FileName; } catch { continue; }
                 try
                 {
 
-                    if (proc.MainModule.FileName.StartsWith(ApplicationPath, true, System.Globalization.CultureInfo.InvariantCulture))
+                    if (fileName.StartsWith(ApplicationPath, true, System.Globalization.CultureInfo.InvariantCulture))
                     {
                         proc.Kill();
                     }
