@@ -71,7 +71,7 @@ Public Class BaseForm
 		''' <summary>
 		''' Returns the first open form whose Name matches exactly, or Nothing.
 		''' </summary>
-		Public Function GetExistingForm(ByVal FormName As String) As Form Implements IBaseForm.GetExistingForm
+		Public Function GetExistingForm(ByVal FormName As String) As Form
 			For Each Existing As Form In Application.OpenForms
 				If Existing.Name = FormName Then
 					Return Existing
@@ -177,7 +177,7 @@ Public Class BaseForm
 		Public Sub AcceptPreviouslyAnsweredQuestions(clsQuestions As IQuestionsClass) _
 			Implements IBaseForm.AcceptPreviouslyAnsweredQuestions
 
-			CurrentScreen = IBaseForm.ScreenMode.PreviousQuestions_Accepted
+			CurrentScreen = IBaseForm.ScreenMode.VISITOR_FACIAL_RECOGNITION_PREVIOUS_ANSWERED_QUESTION_ACCEPTED
 		End Sub
 
 		''' <summary>
@@ -187,7 +187,7 @@ Public Class BaseForm
 		Public Sub RejectPreviouslyAnsweredQuestions(clsQuestions As IQuestionsClass) _
 			Implements IBaseForm.RejectPreviouslyAnsweredQuestions
 
-			CurrentScreen = IBaseForm.ScreenMode.PreviousQuestions_Rejected
+			CurrentScreen = IBaseForm.ScreenMode.VISITOR_FACIAL_RECOGNITION_PREVIOUS_ANSWERED_QUESTION_REJECTED
 
 			clsQuestions.AskQuestions(False)
 		End Sub

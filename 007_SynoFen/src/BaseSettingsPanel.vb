@@ -6,7 +6,7 @@ Public Class BaseSettingsPanel
 		Implements IBaseSettingsPanel
 
 		Private _ParentForm As ICoreFormMethods
-		Public ReadOnly Property ParentForm() As ICoreFormMethods Implements IBaseSettingsPanel.ParentForm
+		Public ReadOnly Property ParentForm() As ICoreFormMethods
 			Get
 				Return _ParentForm
 			End Get

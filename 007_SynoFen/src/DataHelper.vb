@@ -431,7 +431,7 @@ Public Class DataHelper
         Return DataRowToStructure(DataRow, StructureType, True, Nothing)
     End Function
 
-    Public Shared Function ConvertExtendedStructureToDataTable(Of T)(NetworkDetails As NetworkInfo, list As IEnumerable(Of T), dtName As String, Optional overriddenColumnNames As Dictionary(Of String, String) = Nothing) As DataTable
+    Public Shared Function ConvertExtendedStructureToDataTable(Of T)(NetworkDetails As GallaLia.NetworkInfo, list As IEnumerable(Of T), dtName As String, Optional overriddenColumnNames As Dictionary(Of String, String) = Nothing) As DataTable
         'Batches a list of a Structure items into a data table
         Dim dt As New DataTable(dtName)
         Try
@@ -569,7 +569,7 @@ Public Class DataHelper
         Return replacedName
     End Function
 
-    Public Shared Function ConvertToDataTable(Of T)(NetworkDetails As NetworkInfo, list As IEnumerable(Of T), dtName As String, Optional ignoredFields As IEnumerable(Of String) = Nothing) As DataTable
+    Public Shared Function ConvertToDataTable(Of T)(NetworkDetails As GallaLia.NetworkInfo, list As IEnumerable(Of T), dtName As String, Optional ignoredFields As IEnumerable(Of String) = Nothing) As DataTable
         'Batches a list of a Structure items into a data table
         Dim dt As New DataTable(dtName)
         Try

@@ -1,7 +1,7 @@
 Public Class FacialRecognitionClass
     Implements BelroZo.IFacialRecognitionClass
 
-    Public Function DurationInMs() As Integer
+    Public Function DurationInMs() As Integer Implements BelroZo.IFacialRecognitionClass.DurationInMs
 
         ' TotalMilliseconds is a Double and is rounded into Integer, e.g. 1500.6 gives 1501. It is
         ' negative if the end is before the start, and it overflows past about 24.8 days.

@@ -108,7 +108,7 @@ Partial Public Class ThemeAssignments
         ' Only the Agreement screen is re-aligned. Other screens need nothing from this component
         ' when shown.
         Select Case Me.ParentForm.CurrentScreen
-            Case BelroZo.IBaseForm.ScreenMode.Agreement
+            Case BelroZo.IBaseForm.ScreenMode.VISITOR_AGREEMENT, BelroZo.IBaseForm.ScreenMode.EVENT_AGREEMENT, BelroZo.IBaseForm.ScreenMode.CONTACTOR_AGREEMENT, BelroZo.IBaseForm.ScreenMode.CONTACTOR_AGREEMENT_ADVANCED
                 Me.AgreementScreenAlignment(Me.ParentForm.GetControl("lblFacialRecognitionAgreement").Visible)
         End Select
     End Sub
@@ -121,15 +121,15 @@ Partial Public Class ThemeAssignments
         Select Case Me.CurrentTheme.CurrentColour
             Case BelroZo.ICoreNorleTraTheme.ColourScheme.Green
                 BaseColour = Color.FromArgb(18, 93, 0)
-            Case BelroZo.ICoreNorleTraTheme.ColourScheme.Dark
+            Case BelroZo.ICoreNorleTraTheme.ColourScheme.BLACK
                 BaseColour = Color.FromArgb(0, 0, 0)
             Case BelroZo.ICoreNorleTraTheme.ColourScheme.Blue
                 BaseColour = Color.FromArgb(18, 83, 138)
-            Case BelroZo.ICoreNorleTraTheme.ColourScheme.Lime
+            Case BelroZo.ICoreNorleTraTheme.ColourScheme.ALTERNATIVE_GREEN
                 BaseColour = Color.FromArgb(124, 185, 39)
-            Case BelroZo.ICoreNorleTraTheme.ColourScheme.Silver
+            Case BelroZo.ICoreNorleTraTheme.ColourScheme.GREY
                 BaseColour = Color.FromArgb(128, 128, 128)
-            Case BelroZo.ICoreNorleTraTheme.ColourScheme.White
+            Case BelroZo.ICoreNorleTraTheme.ColourScheme.HIGH_CONTRAST
                 BaseColour = Color.FromArgb(255, 255, 255)
             Case BelroZo.ICoreNorleTraTheme.ColourScheme.Orange
                 BaseColour = Color.FromArgb(235, 94, 11)
@@ -151,7 +151,7 @@ Partial Public Class ThemeAssignments
         Dim UnCheckedColour As New Color
         UnCheckedColour = Color.FromArgb(192, 0, 0)
         ' The White scheme uses white for the unchecked colour; every other scheme uses dark red.
-        If Me.CurrentTheme.CurrentColour = BelroZo.ICoreNorleTraTheme.ColourScheme.White Then
+        If Me.CurrentTheme.CurrentColour = BelroZo.ICoreNorleTraTheme.ColourScheme.HIGH_CONTRAST Then
             UnCheckedColour = Color.White
         End If
 
@@ -173,7 +173,7 @@ Partial Public Class ThemeAssignments
                 If e.NewValue = False Then
                     Dim CheckColour As New Color
                     CheckColour = Color.FromArgb(0, 192, 0)
-                    If Me.CurrentTheme.CurrentColour = BelroZo.ICoreNorleTraTheme.ColourScheme.White Then
+                    If Me.CurrentTheme.CurrentColour = BelroZo.ICoreNorleTraTheme.ColourScheme.HIGH_CONTRAST Then
                         CheckColour = Color.Black
                     End If
 
@@ -181,7 +181,7 @@ Partial Public Class ThemeAssignments
                 Else
                     Dim UnCheckColour As New Color
                     UnCheckColour = Color.FromArgb(192, 0, 0)
-                    If Me.CurrentTheme.CurrentColour = BelroZo.ICoreNorleTraTheme.ColourScheme.White Then
+                    If Me.CurrentTheme.CurrentColour = BelroZo.ICoreNorleTraTheme.ColourScheme.HIGH_CONTRAST Then
                         UnCheckColour = Color.White
                     End If
 
@@ -353,7 +353,7 @@ Partial Public Class ThemeAssignments
 
         ' On the White scheme the health label text is forced to white instead of the secondary
         ' colour.
-        If Me.CurrentTheme.CurrentColour = BelroZo.ICoreNorleTraTheme.ColourScheme.White Then
+        If Me.CurrentTheme.CurrentColour = BelroZo.ICoreNorleTraTheme.ColourScheme.HIGH_CONTRAST Then
             UserHealthCheckLabelControl.ForeColor = Color.White
         End If
 
@@ -399,7 +399,7 @@ Partial Public Class ThemeAssignments
 
         ' White-scheme overrides are applied after the shared colours above so they win. Only this
         ' scheme swaps the accept-agreement image, here to "pupil_tile_120x120pix_white.png".
-        If Me.CurrentTheme.CurrentColour = BelroZo.ICoreNorleTraTheme.ColourScheme.White Then
+        If Me.CurrentTheme.CurrentColour = BelroZo.ICoreNorleTraTheme.ColourScheme.HIGH_CONTRAST Then
             AgreementLabelControlColour = Color.White
             Me.ParentForm.GetControl("lblLanguageCaption").ForeColor = Color.Black
             Me.ParentForm.GetControl("lblcountdown").ForeColor = Color.White

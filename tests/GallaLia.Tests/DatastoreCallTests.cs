@@ -8,6 +8,9 @@ using System.Text;
 using System.Threading.Tasks;
 using Xunit;
 
+// The listeners of these tests and of ProxyTests take free loopback ports: run one at a time.
+[assembly: CollectionBehavior(DisableTestParallelization = true)]
+
 // Each test answers the library's one request from a listener on 127.0.0.1.
 public class DatastoreCallTests
 {

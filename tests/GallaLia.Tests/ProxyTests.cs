@@ -74,11 +74,11 @@ public class ProxyTests
         Assert.Null(Helpers.ConfigureProxy(Account(null)));
         Assert.Null(Helpers.ConfigureProxy(Account(new Proxy { portNumber = 8080, userName = "u" })));
 
-        var plain = Helpers.ConfigureProxy(Account(new Proxy { address = "10.0.0.5", portNumber = 8080 }));
-        Assert.Equal(new Uri("http://10.0.0.5:8080/"), plain.Address);
+        var plain = Helpers.ConfigureProxy(Account(new Proxy { address = "127.0.0.1", portNumber = 8080 }));
+        Assert.Equal(new Uri("http://127.0.0.1:8080/"), plain.Address);
         Assert.Null(plain.Credentials);
 
-        var withAccount = Helpers.ConfigureProxy(Account(new Proxy { address = "10.0.0.5", portNumber = 8080, userName = "u", userPassword = "p" }));
+        var withAccount = Helpers.ConfigureProxy(Account(new Proxy { address = "127.0.0.1", portNumber = 8080, userName = "u", userPassword = "p" }));
         var credential = withAccount.Credentials.GetCredential(withAccount.Address, "Basic");
         Assert.Equal("u", credential.UserName);
         Assert.Equal("p", credential.Password);

@@ -23,7 +23,10 @@ namespace NorleTra.Updater.Machine.Model
         MicrosoftSurfacePro,
         MicrosoftSurfacePro6,
         NorleTraGeneration6_1,
-        NorleTraGeneration6_2
+        NorleTraGeneration6_2,
+        FUTURE,
+        MF,
+        MTS
 
     };
 

@@ -1,0 +1,5 @@
+''' <summary>
+''' The kiosk's asset-management subsystem, reached through ICoreFormMethods.clsAssetManagement.
+''' </summary>
+Public Interface IAssetManagement
+End Interface

@@ -1,0 +1,5 @@
+''' <summary>
+''' The kiosk's spoken-help subsystem, reached through ICoreFormMethods.clsAudioHelper.
+''' </summary>
+Public Interface IAudioHelperClass
+End Interface
