@@ -4,6 +4,7 @@ Imports DevExpress.XtraEditors
 Public Class AuthForm
     Public Property SoftwareUpdaterConsoleService As New SoftwareUpdaterConsoleService.SoftwareUpdaterConsoleSoapClient
     Public Property ActiveDirectoryAuthenticated As New SoftwareUpdaterConsoleService.ObtainTokenStructureResult
+    Public Property NorletraCentralManagerPermission As Boolean
     Private Sub cmdCancel_Click(sender As Object, e As EventArgs) Handles cmdCancel.Click
         Me.DialogResult = DialogResult.Cancel
         Me.Close()
@@ -27,6 +28,7 @@ Public Class AuthForm
         ' VB compares a string with Nothing as with an empty string, so a null or empty token both
         ' count as failure and keep the dialog open.
         If ActiveDirectoryAuthenticated.TokenStructure.Token <> Nothing Then
+            NorletraCentralManagerPermission = True
             Me.DialogResult = DialogResult.OK
             Me.Close()
         Else

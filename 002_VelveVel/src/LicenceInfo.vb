@@ -10,7 +10,7 @@ Module LicenceInfo
     Public Function ClientLicenceExpiration(networkInfo As NetworkInfo) As DateTime
         Dim outputVal As DateTime = Nothing
         Try
-            Dim currentSettings As Dictionary(Of String, String) = ClientFunctions.GetSetting(networkInfo, "<LICS>")
+            Dim currentSettings As Dictionary(Of String, String) = GallaLia.ClientFunctions.GetSetting(networkInfo, "<LICS>")
             If Not currentSettings("response").Equals("OK") Then
                 Throw New Exception($"Failed to get settings from local datastore")
             End If

@@ -227,9 +227,9 @@ Public Class ctrlCentralSettings
 
     End Sub
 
-    Private Function CentralNetworkInfoFromUi() As NetworkInfo
+    Private Function CentralNetworkInfoFromUi() As GallaLia.NetworkInfo
         'Create and populate networkinfo object.
-        Dim networkInfo As New NetworkInfo
+        Dim networkInfo As New GallaLia.NetworkInfo
         ' These values are read straight from the form, so a connection test uses what is typed
         ' even if it has not been saved. The proxy details come from the local service.
         networkInfo.baseUrl = txtNorleTraCentralURL.Text

@@ -11,7 +11,7 @@ Class frmMain
     Friend Property GetConnectionToServiceResult As BranoLio.ServiceConnection.GetConnectionToServiceResult
     Friend Property CentralServiceMonitor As ServiceMonitor
     Private _managerPermission As Boolean = False
-    Private CachedNetworkDetails As NetworkInfo
+    Private CachedNetworkDetails As GallaLia.NetworkInfo
 
     Public Sub New()
 
@@ -52,9 +52,9 @@ Class frmMain
         Public SettingName As String
     End Structure
 
-    Public Delegate Sub UpdateControlDelegate(ByVal AssociatedControl As Windows.Forms.Control, ByVal ControlValue As Object)
+    Public Delegate Sub UpdateControlDelegate(ByVal AssociatedControl As System.Windows.Forms.Control, ByVal ControlValue As Object)
 
-    Public Sub UpdateControl(ByVal AssociatedControl As Windows.Forms.Control, ByVal ControlValue As Object)
+    Public Sub UpdateControl(ByVal AssociatedControl As System.Windows.Forms.Control, ByVal ControlValue As Object)
         ' Load tasks run on pool threads, so the update is marshalled to the UI thread. Invoke
         ' blocks the calling task until the control has been set.
         If AssociatedControl.InvokeRequired() = True Then
@@ -125,12 +125,6 @@ Class frmMain
         ' Tab headers are hidden, so pages are switched only through the navigation bar.
         objTabControl.ShowTabHeader = DevExpress.Utils.DefaultBoolean.False
         GetConnectionToServiceResult = ServiceConnection.GetConnectionToService
-        lblConnectionURL.Text = GetConnectionToServiceResult.NetworkDetails.baseUrl
-        lblConnectionUsername.Text = GetConnectionToServiceResult.NetworkDetails.userName
-        lblConnectionPassword.Tag = GetConnectionToServiceResult.NetworkDetails.userPassword
-        ' The label shows one asterisk per password character, e.g. "secret" shows "******"; the
-        ' real value stays in Tag.
-        lblConnectionPassword.Text = "".PadLeft(lblConnectionPassword.Tag.ToString.Length, "*")
 
         DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
 
@@ -140,8 +134,14 @@ Class frmMain
             ' Application.Exit does not end this method; execution carries on below it.
             Application.Exit()
         Else
+            lblConnectionURL.Text = GetConnectionToServiceResult.NetworkDetails.baseUrl
+            lblConnectionUsername.Text = GetConnectionToServiceResult.NetworkDetails.userName
+            lblConnectionPassword.Tag = GetConnectionToServiceResult.NetworkDetails.userPassword
+            ' The label shows one asterisk per password character, e.g. "secret" shows "******"; the
+            ' real value stays in Tag.
+            lblConnectionPassword.Text = "".PadLeft(lblConnectionPassword.Tag.ToString.Length, "*")
 
-            Using MyLoginForm As New fdlgLogin
+            Using MyLoginForm As New AuthForm
                 If MyLoginForm.ShowDialog() <> DialogResult.OK Then
                     Application.Exit()
                 End If

@@ -26,7 +26,7 @@ Namespace SoftwareUpdaterConsoleService
         ''' This asynchronous overload takes only a token. Unlike the synchronous overloads, it does
         ''' not unwrap the response, and callers read the result from Body after the task completes.
         ''' </summary>
-        Public Function GetReleaseScheduleDetailsAsync(ByVal Token As SelvoNia.TokenStructure) As System.Threading.Tasks.Task(Of VelveVel.SoftwareUpdaterConsoleService.GetReleaseScheduleDetailsResponse)
+        Public Function GetReleaseScheduleDetailsAsync(ByVal Token As VelveVel.SoftwareUpdaterConsoleService.TokenStructure) As System.Threading.Tasks.Task(Of VelveVel.SoftwareUpdaterConsoleService.GetReleaseScheduleDetailsResponse)
             Dim inValue As VelveVel.SoftwareUpdaterConsoleService.GetReleaseScheduleDetailsRequest = New VelveVel.SoftwareUpdaterConsoleService.GetReleaseScheduleDetailsRequest()
             ' The token and any other fields are set on this body object, so it must be assigned
             ' to the request before the lines that fill it.
@@ -51,7 +51,7 @@ Namespace SoftwareUpdaterConsoleService
         ''' AnywhereID is sent without a range check. Zero and negative values go to the service
         ''' unchanged.
         ''' </summary>
-        Public Function GetReleaseScheduleForAnywhereID(ByVal Token As SelvoNia.TokenStructure, ByVal AnywhereID As Integer) As VelveVel.SoftwareUpdaterConsoleService.GetReleaseScheduleForAnywhereIDResult
+        Public Function GetReleaseScheduleForAnywhereID(ByVal Token As VelveVel.SoftwareUpdaterConsoleService.TokenStructure, ByVal AnywhereID As Integer) As VelveVel.SoftwareUpdaterConsoleService.GetReleaseScheduleForAnywhereIDResult
             Dim inValue As VelveVel.SoftwareUpdaterConsoleService.GetReleaseScheduleForAnywhereIDRequest = New VelveVel.SoftwareUpdaterConsoleService.GetReleaseScheduleForAnywhereIDRequest()
             inValue.Body = New VelveVel.SoftwareUpdaterConsoleService.GetReleaseScheduleForAnywhereIDRequestBody()
             inValue.Body.Token = Token
@@ -72,7 +72,7 @@ Namespace SoftwareUpdaterConsoleService
         ''' The task yields the whole GetReleaseScheduleForAnywhereIDResponse. Awaiting code reads
         ''' Body.GetReleaseScheduleForAnywhereIDResult itself.
         ''' </summary>
-        Public Function GetReleaseScheduleForAnywhereIDAsync(ByVal Token As SelvoNia.TokenStructure, ByVal AnywhereID As Integer) As System.Threading.Tasks.Task(Of VelveVel.SoftwareUpdaterConsoleService.GetReleaseScheduleForAnywhereIDResponse)
+        Public Function GetReleaseScheduleForAnywhereIDAsync(ByVal Token As VelveVel.SoftwareUpdaterConsoleService.TokenStructure, ByVal AnywhereID As Integer) As System.Threading.Tasks.Task(Of VelveVel.SoftwareUpdaterConsoleService.GetReleaseScheduleForAnywhereIDResponse)
             Dim inValue As VelveVel.SoftwareUpdaterConsoleService.GetReleaseScheduleForAnywhereIDRequest = New VelveVel.SoftwareUpdaterConsoleService.GetReleaseScheduleForAnywhereIDRequest()
             inValue.Body = New VelveVel.SoftwareUpdaterConsoleService.GetReleaseScheduleForAnywhereIDRequestBody()
             inValue.Body.Token = Token
@@ -89,7 +89,7 @@ Namespace SoftwareUpdaterConsoleService
         ''' The update history is keyed by VersionID alone. The result type is returned exactly as
         ''' the body holds it.
         ''' </summary>
-        Public Function VersionUpdateHistory(ByVal Token As SelvoNia.TokenStructure, ByVal VersionID As Integer) As VelveVel.SoftwareUpdaterConsoleService.VersionUpdateHistoryResult
+        Public Function VersionUpdateHistory(ByVal Token As VelveVel.SoftwareUpdaterConsoleService.TokenStructure, ByVal VersionID As Integer) As VelveVel.SoftwareUpdaterConsoleService.VersionUpdateHistoryResult
             Dim inValue As VelveVel.SoftwareUpdaterConsoleService.VersionUpdateHistoryRequest = New VelveVel.SoftwareUpdaterConsoleService.VersionUpdateHistoryRequest()
             inValue.Body = New VelveVel.SoftwareUpdaterConsoleService.VersionUpdateHistoryRequestBody()
             inValue.Body.Token = Token
@@ -108,7 +108,7 @@ Namespace SoftwareUpdaterConsoleService
         ''' <summary>
         ''' The task yields VersionUpdateHistoryResponse. The history result sits in its Body.
         ''' </summary>
-        Public Function VersionUpdateHistoryAsync(ByVal Token As SelvoNia.TokenStructure, ByVal VersionID As Integer) As System.Threading.Tasks.Task(Of VelveVel.SoftwareUpdaterConsoleService.VersionUpdateHistoryResponse)
+        Public Function VersionUpdateHistoryAsync(ByVal Token As VelveVel.SoftwareUpdaterConsoleService.TokenStructure, ByVal VersionID As Integer) As System.Threading.Tasks.Task(Of VelveVel.SoftwareUpdaterConsoleService.VersionUpdateHistoryResponse)
             Dim inValue As VelveVel.SoftwareUpdaterConsoleService.VersionUpdateHistoryRequest = New VelveVel.SoftwareUpdaterConsoleService.VersionUpdateHistoryRequest()
             inValue.Body = New VelveVel.SoftwareUpdaterConsoleService.VersionUpdateHistoryRequestBody()
             inValue.Body.Token = Token
@@ -125,7 +125,7 @@ Namespace SoftwareUpdaterConsoleService
         ''' VersionString is sent exactly as passed, with no trimming or format check. An empty
         ''' string or Nothing reaches the service as it is.
         ''' </summary>
-        Public Function FileDownloadsForVersion(ByVal Token As SelvoNia.TokenStructure, ByVal VersionString As String) As VelveVel.SoftwareUpdaterConsoleService.FileDownloadForVersionStructure
+        Public Function FileDownloadsForVersion(ByVal Token As VelveVel.SoftwareUpdaterConsoleService.TokenStructure, ByVal VersionString As String) As VelveVel.SoftwareUpdaterConsoleService.FileDownloadForVersionStructure
             Dim inValue As VelveVel.SoftwareUpdaterConsoleService.FileDownloadsForVersionRequest = New VelveVel.SoftwareUpdaterConsoleService.FileDownloadsForVersionRequest()
             inValue.Body = New VelveVel.SoftwareUpdaterConsoleService.FileDownloadsForVersionRequestBody()
             inValue.Body.Token = Token
@@ -143,7 +143,7 @@ Namespace SoftwareUpdaterConsoleService
         ''' The task yields the response message, not FileDownloadForVersionStructure. VersionString
         ''' is sent unchanged, as in the synchronous overload.
         ''' </summary>
-        Public Function FileDownloadsForVersionAsync(ByVal Token As SelvoNia.TokenStructure, ByVal VersionString As String) As System.Threading.Tasks.Task(Of VelveVel.SoftwareUpdaterConsoleService.FileDownloadsForVersionResponse)
+        Public Function FileDownloadsForVersionAsync(ByVal Token As VelveVel.SoftwareUpdaterConsoleService.TokenStructure, ByVal VersionString As String) As System.Threading.Tasks.Task(Of VelveVel.SoftwareUpdaterConsoleService.FileDownloadsForVersionResponse)
             Dim inValue As VelveVel.SoftwareUpdaterConsoleService.FileDownloadsForVersionRequest = New VelveVel.SoftwareUpdaterConsoleService.FileDownloadsForVersionRequest()
             inValue.Body = New VelveVel.SoftwareUpdaterConsoleService.FileDownloadsForVersionRequestBody()
             inValue.Body.Token = Token
@@ -160,7 +160,7 @@ Namespace SoftwareUpdaterConsoleService
         ''' VersionInfo and VersionID are sent side by side. This client does not check that the
         ''' information belongs to that version.
         ''' </summary>
-        Public Function UpdateExtendedVersionInformation(ByVal Token As SelvoNia.TokenStructure, ByVal VersionInfo As SelvoNia.ExtendedVersionInformation, ByVal VersionID As Integer) As SelvoNia.UpdateExtendedVersionResult
+        Public Function UpdateExtendedVersionInformation(ByVal Token As VelveVel.SoftwareUpdaterConsoleService.TokenStructure, ByVal VersionInfo As VelveVel.SoftwareUpdaterConsoleService.ExtendedVersionInformation, ByVal VersionID As Integer) As VelveVel.SoftwareUpdaterConsoleService.UpdateExtendedVersionResult
             Dim inValue As VelveVel.SoftwareUpdaterConsoleService.UpdateExtendedVersionInformationRequest = New VelveVel.SoftwareUpdaterConsoleService.UpdateExtendedVersionInformationRequest()
             inValue.Body = New VelveVel.SoftwareUpdaterConsoleService.UpdateExtendedVersionInformationRequestBody()
             inValue.Body.Token = Token
@@ -180,7 +180,7 @@ Namespace SoftwareUpdaterConsoleService
         ''' UpdateExtendedVersionResult that the synchronous overload returns. Awaiting code must
         ''' read Body.UpdateExtendedVersionInformationResult.
         ''' </summary>
-        Public Function UpdateExtendedVersionInformationAsync(ByVal Token As SelvoNia.TokenStructure, ByVal VersionInfo As SelvoNia.ExtendedVersionInformation, ByVal VersionID As Integer) As System.Threading.Tasks.Task(Of VelveVel.SoftwareUpdaterConsoleService.UpdateExtendedVersionInformationResponse)
+        Public Function UpdateExtendedVersionInformationAsync(ByVal Token As VelveVel.SoftwareUpdaterConsoleService.TokenStructure, ByVal VersionInfo As VelveVel.SoftwareUpdaterConsoleService.ExtendedVersionInformation, ByVal VersionID As Integer) As System.Threading.Tasks.Task(Of VelveVel.SoftwareUpdaterConsoleService.UpdateExtendedVersionInformationResponse)
             Dim inValue As VelveVel.SoftwareUpdaterConsoleService.UpdateExtendedVersionInformationRequest = New VelveVel.SoftwareUpdaterConsoleService.UpdateExtendedVersionInformationRequest()
             inValue.Body = New VelveVel.SoftwareUpdaterConsoleService.UpdateExtendedVersionInformationRequestBody()
             inValue.Body.Token = Token
@@ -198,7 +198,7 @@ Namespace SoftwareUpdaterConsoleService
         ''' This returns ExtendedVersionResult, the same type GetExtendedVersionInformation returns
         ''' for a VersionID. Code that shows version details can use one path for both lookups.
         ''' </summary>
-        Public Function GetExtendedVersionInformationByVersionString(ByVal Token As SelvoNia.TokenStructure, ByVal VersionString As String) As VelveVel.SoftwareUpdaterConsoleService.ExtendedVersionResult
+        Public Function GetExtendedVersionInformationByVersionString(ByVal Token As VelveVel.SoftwareUpdaterConsoleService.TokenStructure, ByVal VersionString As String) As VelveVel.SoftwareUpdaterConsoleService.ExtendedVersionResult
             Dim inValue As VelveVel.SoftwareUpdaterConsoleService.GetExtendedVersionInformationByVersionStringRequest = New VelveVel.SoftwareUpdaterConsoleService.GetExtendedVersionInformationByVersionStringRequest()
             inValue.Body = New VelveVel.SoftwareUpdaterConsoleService.GetExtendedVersionInformationByVersionStringRequestBody()
             inValue.Body.Token = Token
@@ -216,7 +216,7 @@ Namespace SoftwareUpdaterConsoleService
         ''' The task yields the response message. Its Body holds the same ExtendedVersionResult that
         ''' the VersionID lookup returns.
         ''' </summary>
-        Public Function GetExtendedVersionInformationByVersionStringAsync(ByVal Token As SelvoNia.TokenStructure, ByVal VersionString As String) As System.Threading.Tasks.Task(Of VelveVel.SoftwareUpdaterConsoleService.GetExtendedVersionInformationByVersionStringResponse)
+        Public Function GetExtendedVersionInformationByVersionStringAsync(ByVal Token As VelveVel.SoftwareUpdaterConsoleService.TokenStructure, ByVal VersionString As String) As System.Threading.Tasks.Task(Of VelveVel.SoftwareUpdaterConsoleService.GetExtendedVersionInformationByVersionStringResponse)
             Dim inValue As VelveVel.SoftwareUpdaterConsoleService.GetExtendedVersionInformationByVersionStringRequest = New VelveVel.SoftwareUpdaterConsoleService.GetExtendedVersionInformationByVersionStringRequest()
             inValue.Body = New VelveVel.SoftwareUpdaterConsoleService.GetExtendedVersionInformationByVersionStringRequestBody()
             inValue.Body.Token = Token
@@ -233,7 +233,7 @@ Namespace SoftwareUpdaterConsoleService
         ''' This looks up extended information by numeric VersionID. The string lookup is a separate
         ''' operation with its own request type.
         ''' </summary>
-        Public Function GetExtendedVersionInformation(ByVal Token As SelvoNia.TokenStructure, ByVal VersionID As Integer) As VelveVel.SoftwareUpdaterConsoleService.ExtendedVersionResult
+        Public Function GetExtendedVersionInformation(ByVal Token As VelveVel.SoftwareUpdaterConsoleService.TokenStructure, ByVal VersionID As Integer) As VelveVel.SoftwareUpdaterConsoleService.ExtendedVersionResult
             Dim inValue As VelveVel.SoftwareUpdaterConsoleService.GetExtendedVersionInformationRequest = New VelveVel.SoftwareUpdaterConsoleService.GetExtendedVersionInformationRequest()
             inValue.Body = New VelveVel.SoftwareUpdaterConsoleService.GetExtendedVersionInformationRequestBody()
             inValue.Body.Token = Token
@@ -251,7 +251,7 @@ Namespace SoftwareUpdaterConsoleService
         ''' The task yields GetExtendedVersionInformationResponse, so the result is read from its
         ''' Body after awaiting.
         ''' </summary>
-        Public Function GetExtendedVersionInformationAsync(ByVal Token As SelvoNia.TokenStructure, ByVal VersionID As Integer) As System.Threading.Tasks.Task(Of VelveVel.SoftwareUpdaterConsoleService.GetExtendedVersionInformationResponse)
+        Public Function GetExtendedVersionInformationAsync(ByVal Token As VelveVel.SoftwareUpdaterConsoleService.TokenStructure, ByVal VersionID As Integer) As System.Threading.Tasks.Task(Of VelveVel.SoftwareUpdaterConsoleService.GetExtendedVersionInformationResponse)
             Dim inValue As VelveVel.SoftwareUpdaterConsoleService.GetExtendedVersionInformationRequest = New VelveVel.SoftwareUpdaterConsoleService.GetExtendedVersionInformationRequest()
             inValue.Body = New VelveVel.SoftwareUpdaterConsoleService.GetExtendedVersionInformationRequestBody()
             inValue.Body.Token = Token
@@ -269,7 +269,7 @@ Namespace SoftwareUpdaterConsoleService
         ''' for being empty or for duplicate notes, and the whole array travels in one request under
         ''' the single VersionID.
         ''' </summary>
-        Public Function AddNewNotes(ByVal Token As SelvoNia.TokenStructure, ByVal VersionID As Integer, ByVal Notes() As SelvoNia.VersionNote) As SelvoNia.UpdateVersionNoteResult
+        Public Function AddNewNotes(ByVal Token As VelveVel.SoftwareUpdaterConsoleService.TokenStructure, ByVal VersionID As Integer, ByVal Notes() As VelveVel.SoftwareUpdaterConsoleService.VersionNote) As VelveVel.SoftwareUpdaterConsoleService.UpdateVersionNoteResult
             Dim inValue As VelveVel.SoftwareUpdaterConsoleService.AddNewNotesRequest = New VelveVel.SoftwareUpdaterConsoleService.AddNewNotesRequest()
             inValue.Body = New VelveVel.SoftwareUpdaterConsoleService.AddNewNotesRequestBody()
             inValue.Body.Token = Token
@@ -290,7 +290,7 @@ Namespace SoftwareUpdaterConsoleService
         ''' Notes is passed by reference into the body, as in the synchronous overload. The task
         ''' yields AddNewNotesResponse, not UpdateVersionNoteResult.
         ''' </summary>
-        Public Function AddNewNotesAsync(ByVal Token As SelvoNia.TokenStructure, ByVal VersionID As Integer, ByVal Notes() As SelvoNia.VersionNote) As System.Threading.Tasks.Task(Of VelveVel.SoftwareUpdaterConsoleService.AddNewNotesResponse)
+        Public Function AddNewNotesAsync(ByVal Token As VelveVel.SoftwareUpdaterConsoleService.TokenStructure, ByVal VersionID As Integer, ByVal Notes() As VelveVel.SoftwareUpdaterConsoleService.VersionNote) As System.Threading.Tasks.Task(Of VelveVel.SoftwareUpdaterConsoleService.AddNewNotesResponse)
             Dim inValue As VelveVel.SoftwareUpdaterConsoleService.AddNewNotesRequest = New VelveVel.SoftwareUpdaterConsoleService.AddNewNotesRequest()
             inValue.Body = New VelveVel.SoftwareUpdaterConsoleService.AddNewNotesRequestBody()
             inValue.Body.Token = Token
@@ -308,7 +308,7 @@ Namespace SoftwareUpdaterConsoleService
         ''' Basic version information is fetched by VersionID. ExtendedVersionResult is a separate
         ''' type with its own operations.
         ''' </summary>
-        Public Function GetVersionInfo(ByVal Token As SelvoNia.TokenStructure, ByVal VersionID As Integer) As VelveVel.SoftwareUpdaterConsoleService.VersionInfoResult
+        Public Function GetVersionInfo(ByVal Token As VelveVel.SoftwareUpdaterConsoleService.TokenStructure, ByVal VersionID As Integer) As VelveVel.SoftwareUpdaterConsoleService.VersionInfoResult
             Dim inValue As VelveVel.SoftwareUpdaterConsoleService.GetVersionInfoRequest = New VelveVel.SoftwareUpdaterConsoleService.GetVersionInfoRequest()
             inValue.Body = New VelveVel.SoftwareUpdaterConsoleService.GetVersionInfoRequestBody()
             inValue.Body.Token = Token
@@ -325,7 +325,7 @@ Namespace SoftwareUpdaterConsoleService
         ''' <summary>
         ''' The task yields GetVersionInfoResponse. VersionInfoResult sits in its Body.
         ''' </summary>
-        Public Function GetVersionInfoAsync(ByVal Token As SelvoNia.TokenStructure, ByVal VersionID As Integer) As System.Threading.Tasks.Task(Of VelveVel.SoftwareUpdaterConsoleService.GetVersionInfoResponse)
+        Public Function GetVersionInfoAsync(ByVal Token As VelveVel.SoftwareUpdaterConsoleService.TokenStructure, ByVal VersionID As Integer) As System.Threading.Tasks.Task(Of VelveVel.SoftwareUpdaterConsoleService.GetVersionInfoResponse)
             Dim inValue As VelveVel.SoftwareUpdaterConsoleService.GetVersionInfoRequest = New VelveVel.SoftwareUpdaterConsoleService.GetVersionInfoRequest()
             inValue.Body = New VelveVel.SoftwareUpdaterConsoleService.GetVersionInfoRequestBody()
             inValue.Body.Token = Token
@@ -351,7 +351,7 @@ Namespace SoftwareUpdaterConsoleService
         ''' to SoftwareUpdaterConsoleSoap routes the call to the prefixed implementation above. A
         ''' plain call on Me with a request argument has no public member of this name to bind to.
         ''' </summary>
-        Public Function GetActiveVersionsCalendarEntries(ByVal Token As SelvoNia.TokenStructure) As VelveVel.SoftwareUpdaterConsoleService.ActiveVersionDiaryEntryResult
+        Public Function GetActiveVersionsCalendarEntries(ByVal Token As VelveVel.SoftwareUpdaterConsoleService.TokenStructure) As VelveVel.SoftwareUpdaterConsoleService.ActiveVersionDiaryEntryResult
             Dim inValue As VelveVel.SoftwareUpdaterConsoleService.GetActiveVersionsCalendarEntriesRequest = New VelveVel.SoftwareUpdaterConsoleService.GetActiveVersionsCalendarEntriesRequest()
             inValue.Body = New VelveVel.SoftwareUpdaterConsoleService.GetActiveVersionsCalendarEntriesRequestBody()
             inValue.Body.Token = Token
@@ -373,7 +373,7 @@ Namespace SoftwareUpdaterConsoleService
         ''' This asynchronous overload takes only a token. Its cast reaches the prefixed
         ''' asynchronous implementation above.
         ''' </summary>
-        Public Function GetActiveVersionsCalendarEntriesAsync(ByVal Token As SelvoNia.TokenStructure) As System.Threading.Tasks.Task(Of VelveVel.SoftwareUpdaterConsoleService.GetActiveVersionsCalendarEntriesResponse)
+        Public Function GetActiveVersionsCalendarEntriesAsync(ByVal Token As VelveVel.SoftwareUpdaterConsoleService.TokenStructure) As System.Threading.Tasks.Task(Of VelveVel.SoftwareUpdaterConsoleService.GetActiveVersionsCalendarEntriesResponse)
             Dim inValue As VelveVel.SoftwareUpdaterConsoleService.GetActiveVersionsCalendarEntriesRequest = New VelveVel.SoftwareUpdaterConsoleService.GetActiveVersionsCalendarEntriesRequest()
             inValue.Body = New VelveVel.SoftwareUpdaterConsoleService.GetActiveVersionsCalendarEntriesRequestBody()
             inValue.Body.Token = Token
@@ -393,7 +393,7 @@ Namespace SoftwareUpdaterConsoleService
         ''' The ActiveVersion array comes straight from the response body, and no empty array is put
         ''' in its place. Whatever the body holds, including Nothing, reaches the caller.
         ''' </summary>
-        Public Function GetActiveVersions(ByVal Token As SelvoNia.TokenStructure) As VelveVel.SoftwareUpdaterConsoleService.ActiveVersion()
+        Public Function GetActiveVersions(ByVal Token As VelveVel.SoftwareUpdaterConsoleService.TokenStructure) As VelveVel.SoftwareUpdaterConsoleService.ActiveVersion()
             Dim inValue As VelveVel.SoftwareUpdaterConsoleService.GetActiveVersionsRequest = New VelveVel.SoftwareUpdaterConsoleService.GetActiveVersionsRequest()
             inValue.Body = New VelveVel.SoftwareUpdaterConsoleService.GetActiveVersionsRequestBody()
             inValue.Body.Token = Token
@@ -414,7 +414,7 @@ Namespace SoftwareUpdaterConsoleService
         ''' This asynchronous overload takes only a token. Its task yields
         ''' GetActiveVersionsResponse, whose Body holds the ActiveVersion array.
         ''' </summary>
-        Public Function GetActiveVersionsAsync(ByVal Token As SelvoNia.TokenStructure) As System.Threading.Tasks.Task(Of VelveVel.SoftwareUpdaterConsoleService.GetActiveVersionsResponse)
+        Public Function GetActiveVersionsAsync(ByVal Token As VelveVel.SoftwareUpdaterConsoleService.TokenStructure) As System.Threading.Tasks.Task(Of VelveVel.SoftwareUpdaterConsoleService.GetActiveVersionsResponse)
             Dim inValue As VelveVel.SoftwareUpdaterConsoleService.GetActiveVersionsRequest = New VelveVel.SoftwareUpdaterConsoleService.GetActiveVersionsRequest()
             inValue.Body = New VelveVel.SoftwareUpdaterConsoleService.GetActiveVersionsRequestBody()
             inValue.Body.Token = Token
@@ -430,7 +430,7 @@ Namespace SoftwareUpdaterConsoleService
         ''' Priority travels as whichever UpdatePriority member the caller passes. ApplicationID is
         ''' sent without a range check, so zero or negative values reach the service unchanged.
         ''' </summary>
-        Public Function CreateNewVersion(ByVal Token As SelvoNia.TokenStructure, ByVal Priority As VelveVel.SoftwareUpdaterConsoleService.UpdatePriority, ByVal ApplicationID As Integer) As VelveVel.SoftwareUpdaterConsoleService.VersionResult
+        Public Function CreateNewVersion(ByVal Token As VelveVel.SoftwareUpdaterConsoleService.TokenStructure, ByVal Priority As VelveVel.SoftwareUpdaterConsoleService.UpdatePriority, ByVal ApplicationID As Integer) As VelveVel.SoftwareUpdaterConsoleService.VersionResult
             Dim inValue As VelveVel.SoftwareUpdaterConsoleService.CreateNewVersionRequest = New VelveVel.SoftwareUpdaterConsoleService.CreateNewVersionRequest()
             inValue.Body = New VelveVel.SoftwareUpdaterConsoleService.CreateNewVersionRequestBody()
             inValue.Body.Token = Token
@@ -449,7 +449,7 @@ Namespace SoftwareUpdaterConsoleService
         ''' The arguments are the same as in the synchronous overload. The task yields
         ''' CreateNewVersionResponse, not VersionResult.
         ''' </summary>
-        Public Function CreateNewVersionAsync(ByVal Token As SelvoNia.TokenStructure, ByVal Priority As VelveVel.SoftwareUpdaterConsoleService.UpdatePriority, ByVal ApplicationID As Integer) As System.Threading.Tasks.Task(Of VelveVel.SoftwareUpdaterConsoleService.CreateNewVersionResponse)
+        Public Function CreateNewVersionAsync(ByVal Token As VelveVel.SoftwareUpdaterConsoleService.TokenStructure, ByVal Priority As VelveVel.SoftwareUpdaterConsoleService.UpdatePriority, ByVal ApplicationID As Integer) As System.Threading.Tasks.Task(Of VelveVel.SoftwareUpdaterConsoleService.CreateNewVersionResponse)
             Dim inValue As VelveVel.SoftwareUpdaterConsoleService.CreateNewVersionRequest = New VelveVel.SoftwareUpdaterConsoleService.CreateNewVersionRequest()
             inValue.Body = New VelveVel.SoftwareUpdaterConsoleService.CreateNewVersionRequestBody()
             inValue.Body.Token = Token
@@ -467,7 +467,7 @@ Namespace SoftwareUpdaterConsoleService
         ''' Deletion is keyed only by VersionID. Nothing on this side confirms the ID or asks the
         ''' user first, so any confirmation has to happen in the calling code.
         ''' </summary>
-        Public Function DeleteActiveUpdate(ByVal Token As SelvoNia.TokenStructure, ByVal VersionID As Integer) As VelveVel.SoftwareUpdaterConsoleService.DeleteActiveUpdateResult
+        Public Function DeleteActiveUpdate(ByVal Token As VelveVel.SoftwareUpdaterConsoleService.TokenStructure, ByVal VersionID As Integer) As VelveVel.SoftwareUpdaterConsoleService.DeleteActiveUpdateResult
             Dim inValue As VelveVel.SoftwareUpdaterConsoleService.DeleteActiveUpdateRequest = New VelveVel.SoftwareUpdaterConsoleService.DeleteActiveUpdateRequest()
             inValue.Body = New VelveVel.SoftwareUpdaterConsoleService.DeleteActiveUpdateRequestBody()
             inValue.Body.Token = Token
@@ -485,7 +485,7 @@ Namespace SoftwareUpdaterConsoleService
         ''' Deletion is keyed by VersionID alone, as in the synchronous overload. The task yields
         ''' DeleteActiveUpdateResponse.
         ''' </summary>
-        Public Function DeleteActiveUpdateAsync(ByVal Token As SelvoNia.TokenStructure, ByVal VersionID As Integer) As System.Threading.Tasks.Task(Of VelveVel.SoftwareUpdaterConsoleService.DeleteActiveUpdateResponse)
+        Public Function DeleteActiveUpdateAsync(ByVal Token As VelveVel.SoftwareUpdaterConsoleService.TokenStructure, ByVal VersionID As Integer) As System.Threading.Tasks.Task(Of VelveVel.SoftwareUpdaterConsoleService.DeleteActiveUpdateResponse)
             Dim inValue As VelveVel.SoftwareUpdaterConsoleService.DeleteActiveUpdateRequest = New VelveVel.SoftwareUpdaterConsoleService.DeleteActiveUpdateRequest()
             inValue.Body = New VelveVel.SoftwareUpdaterConsoleService.DeleteActiveUpdateRequestBody()
             inValue.Body.Token = Token
@@ -502,7 +502,7 @@ Namespace SoftwareUpdaterConsoleService
         ''' Advanced schema choices are fetched for a single VersionID, while the basic choices take
         ''' only the token.
         ''' </summary>
-        Public Function GetAdvancedSchemaDetailsForDropDown(ByVal Token As SelvoNia.TokenStructure, ByVal VersionID As Integer) As VelveVel.SoftwareUpdaterConsoleService.GetAdvancedSchemaDetailsForDropDownResult
+        Public Function GetAdvancedSchemaDetailsForDropDown(ByVal Token As VelveVel.SoftwareUpdaterConsoleService.TokenStructure, ByVal VersionID As Integer) As VelveVel.SoftwareUpdaterConsoleService.GetAdvancedSchemaDetailsForDropDownResult
             Dim inValue As VelveVel.SoftwareUpdaterConsoleService.GetAdvancedSchemaDetailsForDropDownRequest = New VelveVel.SoftwareUpdaterConsoleService.GetAdvancedSchemaDetailsForDropDownRequest()
             inValue.Body = New VelveVel.SoftwareUpdaterConsoleService.GetAdvancedSchemaDetailsForDropDownRequestBody()
             inValue.Body.Token = Token
@@ -520,7 +520,7 @@ Namespace SoftwareUpdaterConsoleService
         ''' The task yields the response message. The schema result for the VersionID sits in its
         ''' Body.
         ''' </summary>
-        Public Function GetAdvancedSchemaDetailsForDropDownAsync(ByVal Token As SelvoNia.TokenStructure, ByVal VersionID As Integer) As System.Threading.Tasks.Task(Of VelveVel.SoftwareUpdaterConsoleService.GetAdvancedSchemaDetailsForDropDownResponse)
+        Public Function GetAdvancedSchemaDetailsForDropDownAsync(ByVal Token As VelveVel.SoftwareUpdaterConsoleService.TokenStructure, ByVal VersionID As Integer) As System.Threading.Tasks.Task(Of VelveVel.SoftwareUpdaterConsoleService.GetAdvancedSchemaDetailsForDropDownResponse)
             Dim inValue As VelveVel.SoftwareUpdaterConsoleService.GetAdvancedSchemaDetailsForDropDownRequest = New VelveVel.SoftwareUpdaterConsoleService.GetAdvancedSchemaDetailsForDropDownRequest()
             inValue.Body = New VelveVel.SoftwareUpdaterConsoleService.GetAdvancedSchemaDetailsForDropDownRequestBody()
             inValue.Body.Token = Token
@@ -541,7 +541,7 @@ Namespace SoftwareUpdaterConsoleService
         ''' This overload takes only a token. Its message form is exposed under the prefixed name
         ''' above.
         ''' </summary>
-        Public Function GetBasicSchemaDetailsForDropDown(ByVal Token As SelvoNia.TokenStructure) As VelveVel.SoftwareUpdaterConsoleService.GetBasicSchemaDetailsResult
+        Public Function GetBasicSchemaDetailsForDropDown(ByVal Token As VelveVel.SoftwareUpdaterConsoleService.TokenStructure) As VelveVel.SoftwareUpdaterConsoleService.GetBasicSchemaDetailsResult
             Dim inValue As VelveVel.SoftwareUpdaterConsoleService.GetBasicSchemaDetailsForDropDownRequest = New VelveVel.SoftwareUpdaterConsoleService.GetBasicSchemaDetailsForDropDownRequest()
             inValue.Body = New VelveVel.SoftwareUpdaterConsoleService.GetBasicSchemaDetailsForDropDownRequestBody()
             inValue.Body.Token = Token
@@ -562,7 +562,7 @@ Namespace SoftwareUpdaterConsoleService
         ''' This asynchronous overload takes only a token. The interface cast lands on the prefixed
         ''' implementation above.
         ''' </summary>
-        Public Function GetBasicSchemaDetailsForDropDownAsync(ByVal Token As SelvoNia.TokenStructure) As System.Threading.Tasks.Task(Of VelveVel.SoftwareUpdaterConsoleService.GetBasicSchemaDetailsForDropDownResponse)
+        Public Function GetBasicSchemaDetailsForDropDownAsync(ByVal Token As VelveVel.SoftwareUpdaterConsoleService.TokenStructure) As System.Threading.Tasks.Task(Of VelveVel.SoftwareUpdaterConsoleService.GetBasicSchemaDetailsForDropDownResponse)
             Dim inValue As VelveVel.SoftwareUpdaterConsoleService.GetBasicSchemaDetailsForDropDownRequest = New VelveVel.SoftwareUpdaterConsoleService.GetBasicSchemaDetailsForDropDownRequest()
             inValue.Body = New VelveVel.SoftwareUpdaterConsoleService.GetBasicSchemaDetailsForDropDownRequestBody()
             inValue.Body.Token = Token
@@ -578,7 +578,7 @@ Namespace SoftwareUpdaterConsoleService
         ''' The settings write returns a bare Boolean taken from UpdateSettingsResult. The return
         ''' type carries no detail beyond that flag, and this method passes it on unchanged.
         ''' </summary>
-        Public Function UpdateSettings(ByVal Token As SelvoNia.TokenStructure, ByVal Settings As VelveVel.SoftwareUpdaterConsoleService.SettingsStructure) As Boolean
+        Public Function UpdateSettings(ByVal Token As VelveVel.SoftwareUpdaterConsoleService.TokenStructure, ByVal Settings As VelveVel.SoftwareUpdaterConsoleService.SettingsStructure) As Boolean
             Dim inValue As VelveVel.SoftwareUpdaterConsoleService.UpdateSettingsRequest = New VelveVel.SoftwareUpdaterConsoleService.UpdateSettingsRequest()
             inValue.Body = New VelveVel.SoftwareUpdaterConsoleService.UpdateSettingsRequestBody()
             inValue.Body.Token = Token
@@ -596,7 +596,7 @@ Namespace SoftwareUpdaterConsoleService
         ''' The task yields UpdateSettingsResponse. The Boolean outcome is in
         ''' Body.UpdateSettingsResult.
         ''' </summary>
-        Public Function UpdateSettingsAsync(ByVal Token As SelvoNia.TokenStructure, ByVal Settings As VelveVel.SoftwareUpdaterConsoleService.SettingsStructure) As System.Threading.Tasks.Task(Of VelveVel.SoftwareUpdaterConsoleService.UpdateSettingsResponse)
+        Public Function UpdateSettingsAsync(ByVal Token As VelveVel.SoftwareUpdaterConsoleService.TokenStructure, ByVal Settings As VelveVel.SoftwareUpdaterConsoleService.SettingsStructure) As System.Threading.Tasks.Task(Of VelveVel.SoftwareUpdaterConsoleService.UpdateSettingsResponse)
             Dim inValue As VelveVel.SoftwareUpdaterConsoleService.UpdateSettingsRequest = New VelveVel.SoftwareUpdaterConsoleService.UpdateSettingsRequest()
             inValue.Body = New VelveVel.SoftwareUpdaterConsoleService.UpdateSettingsRequestBody()
             inValue.Body.Token = Token
@@ -617,7 +617,7 @@ Namespace SoftwareUpdaterConsoleService
         ''' This returns the same SettingsStructure type that UpdateSettings accepts. A structure
         ''' loaded here can therefore be edited and sent back in the same shape.
         ''' </summary>
-        Public Function GetAllSettings(ByVal Token As SelvoNia.TokenStructure) As VelveVel.SoftwareUpdaterConsoleService.SettingsStructure
+        Public Function GetAllSettings(ByVal Token As VelveVel.SoftwareUpdaterConsoleService.TokenStructure) As VelveVel.SoftwareUpdaterConsoleService.SettingsStructure
             Dim inValue As VelveVel.SoftwareUpdaterConsoleService.GetAllSettingsRequest = New VelveVel.SoftwareUpdaterConsoleService.GetAllSettingsRequest()
             inValue.Body = New VelveVel.SoftwareUpdaterConsoleService.GetAllSettingsRequestBody()
             inValue.Body.Token = Token
@@ -638,7 +638,7 @@ Namespace SoftwareUpdaterConsoleService
         ''' This asynchronous overload takes only a token. The SettingsStructure is in
         ''' Body.GetAllSettingsResult once the task completes.
         ''' </summary>
-        Public Function GetAllSettingsAsync(ByVal Token As SelvoNia.TokenStructure) As System.Threading.Tasks.Task(Of VelveVel.SoftwareUpdaterConsoleService.GetAllSettingsResponse)
+        Public Function GetAllSettingsAsync(ByVal Token As VelveVel.SoftwareUpdaterConsoleService.TokenStructure) As System.Threading.Tasks.Task(Of VelveVel.SoftwareUpdaterConsoleService.GetAllSettingsResponse)
             Dim inValue As VelveVel.SoftwareUpdaterConsoleService.GetAllSettingsRequest = New VelveVel.SoftwareUpdaterConsoleService.GetAllSettingsRequest()
             inValue.Body = New VelveVel.SoftwareUpdaterConsoleService.GetAllSettingsRequestBody()
             inValue.Body.Token = Token
