@@ -74,7 +74,7 @@ Public Class ServiceMonitor
     ''' Runs sc with the given arguments and gives its exit code and what it printed.
     ''' </summary>
     Friend Shared Function RunServiceTool(ParamArray arguments As String()) As (ExitCode As Integer, Output As String)
-        Dim startInfo As New ProcessStartInfo("sc", String.Join(" ", arguments.Select(Function(a) If(a.Contains(" "), $"""{a}""", a)))) With {
+        Dim startInfo As New ProcessStartInfo("sc", String.Join(" ", arguments.Select(Function(a) $"""{a}"""))) With {
             .UseShellExecute = False,
             .RedirectStandardOutput = True,
             .RedirectStandardError = True,

@@ -505,6 +505,8 @@ Public Class ctrlCentralSettings
         tasks.Add(Task.Run(Function() UpdateSetting("<NorleTraCentralSyncDBSChecks>", CType(IIf(swSyncDBSChecks.IsOn = True, "1", "0"), String))))
         'Save Non-Staff Toggle
         tasks.Add(Task.Run(Function() UpdateSetting("<NorleTraCentralSyncNonStaff>", CType(IIf(swSyncNonStaff.IsOn = True, "1", "0"), String))))
+        'Save Documents Toggle
+        tasks.Add(Task.Run(Function() UpdateSetting("<NorleTraCentralSyncPersonnelDocuments>", CType(IIf(swSyncDocuments.IsOn = True, "1", "0"), String))))
         'Save Custom Fields Toggle
         tasks.Add(Task.Run(Function() UpdateSetting("<NorleTraCentralSyncDBSCustomFields>", CType(IIf(swSyncCustomFields.IsOn = True, "1", "0"), String))))
         'Save Basic Details Toggle

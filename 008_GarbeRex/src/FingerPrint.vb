@@ -188,7 +188,7 @@ Public Class FingerPrint
         For i As Int32 = 0 To bmp.Height - 1
             ' Rows are copied one at a time because Stride can exceed width*3, since rows are
             ' padded to 4 bytes. A width of 357 gives 1071 data bytes in a 1072-byte stride.
-            Dim p As IntPtr = New IntPtr(data.Scan0.ToInt32() + data.Stride * i)
+            Dim p As IntPtr = IntPtr.Add(data.Scan0, data.Stride * i)
             System.Runtime.InteropServices.Marshal.Copy(rgbBytes, i * bmp.Width * 3, p, bmp.Width * 3)
         Next
         bmp.UnlockBits(data)

@@ -48,8 +48,6 @@ Public Class clsNetworkScanner
 
     Private Sub ProcessDataStore(ByVal Network As FoundNetwork, ByVal OctetToCheck As Integer)
 
-        TotalScans += 1
-
 #Region " Iterate Tracking Number Of Scans "
         For Each NetworkInfo As NetworkScanning In NetworkScanInfo
             If (NetworkInfo.Network.NetworkID = Network.NetworkID) Then
@@ -82,7 +80,7 @@ Public Class clsNetworkScanner
             ' Each network checks 253 hosts: 1 to 254 minus the local address. With two networks
             ' the completion event fires on check 506, and it carries whichever network's check
             ' came last.
-            If (TotalScans = (NetworkScanInfo.Count * 253)) Then
+            If (Threading.Interlocked.Increment(TotalScans) = (NetworkScanInfo.Count * 253)) Then
                 RaiseEvent NetworkScanCompleted(Network)
             End If
 
@@ -98,10 +96,11 @@ Public Class clsNetworkScanner
             Try
                 ' Skips this machine's own address.
                 If (OctetNumber <> Network.CurrentOctet) Then
+                    Dim Octet As Integer = OctetNumber
 
                     Dim NetworkScanningThread As New Threading.ParameterizedThreadStart(
                         Sub()
-                            ProcessDataStore(Network, OctetNumber)
+                            ProcessDataStore(Network, Octet)
                         End Sub)
 
                     Dim NetworkClientScanningThread As New Threading.Thread(NetworkScanningThread)

@@ -44,7 +44,7 @@ Public Class ctrConsoleFingerPrintEnrollment
     End Sub
 
     Private Sub lblllittle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblllittle.Click
-        GetPrint("left little")
+        GetPrint("left little finger")
     End Sub
     Private Sub GetPrint(ByVal FingerName As String)
         XTCRegister.SelectedTabPage = XTPRegisterFinger
@@ -174,6 +174,7 @@ Public Class ctrConsoleFingerPrintEnrollment
                 ' The page changes only when the count reaches exactly four.
                 If Results.Count = 4 Then
                     XTCRegister.SelectedTabPage = XTPComplete
+                    Collecting = False
                 End If
                 lblcount.Text = Results.Count.ToString
             End If

@@ -30,4 +30,45 @@ Public Class BaseFormTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub SettingTheScreenItAlreadyShowsAnnouncesNothing()
+        Using form As New BaseForm
+            Dim kiosk As IBaseForm = form
+            kiosk.CurrentScreen = IBaseForm.ScreenMode.VISITOR_AGREEMENT
+            Dim announced = 0
+            AddHandler kiosk.CurrentScreenChanged, Sub() announced += 1
+
+            kiosk.CurrentScreen = IBaseForm.ScreenMode.VISITOR_AGREEMENT
+
+            Assert.Equal(0, announced)
+            Assert.Equal(IBaseForm.ScreenMode.VISITOR_SIGN_IN, kiosk.PreviousScreen)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AConfigurationItemFallsBackToItsDefaultOnlyWhenNothingOrEmpty()
+        Assert.Equal("30", BaseForm.GetConfigurationItem(Nothing, "30"))
+        Assert.Equal("30", BaseForm.GetConfigurationItem("", "30"))
+        Assert.Equal(" ", BaseForm.GetConfigurationItem(" ", "30"))
+    End Sub
+
+    <Fact>
+    Public Sub LookUpsGiveNothingForAMissingOrAmbiguousControlAGrouplessTileControlOrAMissingTile()
+        Using form As New BaseForm
+            Dim tiles As New BaseCustomTileControl With {.Name = "TCSignInSignOut"}
+            form.Controls.Add(tiles)
+            form.Controls.Add(New Label With {.Name = "lblTwin"})
+            form.Controls.Add(New Panel With {.Name = "pnlTwin"})
+            form.Controls("pnlTwin").Controls.Add(New Label With {.Name = "lblTwin"})
+            Dim kiosk As IBaseForm = form
+
+            Assert.Null(kiosk.GetControl("lblTwin"))
+            Assert.Null(kiosk.GetTileControl("TCMissing"))
+            Assert.Null(kiosk.GetTileByName(Nothing, "TISignIn"))
+            Assert.Null(kiosk.GetTileByName(tiles, "TISignIn"))
+            tiles.ConfigureSingleGroup()
+            Assert.Null(kiosk.GetTileByName(tiles, "TISignIn"))
+        End Using
+    End Sub
+
 End Class
