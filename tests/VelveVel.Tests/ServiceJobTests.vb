@@ -15,6 +15,22 @@ Public Class ServiceJobTests
         program.OnUi(Sub() program.Form.BeginInvoke(Sub() target.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {EventArgs.Empty})))
     End Sub
 
+    ''' <summary>
+    ''' Clicks the stop/start button until the status shows the wanted one: the button answers again
+    ''' only a moment after the status has settled.
+    ''' </summary>
+    Private Sub ClickUntil(monitor As VelveVel.ctrlServiceMonitor, wanted As String)
+        Dim clicked = Date.MinValue
+        RunningProgram.WaitFor(Function()
+                                   Dim shown = program.OnUi(Function() monitor.serviceStatusLabel.Text)
+                                   If shown <> wanted AndAlso shown.StartsWith("Service Status: ") AndAlso Date.Now > clicked.AddSeconds(2) Then
+                                       Click(monitor.stopStartButton)
+                                       clicked = Date.Now
+                                   End If
+                                   Return shown = wanted
+                               End Function)
+    End Sub
+
     <Fact>
     Public Sub TheServiceIsInstalledWithTheGivenAccount()
         program.ServiceTool("delete", "NorleTraCentralClientService")
@@ -31,20 +47,25 @@ Public Class ServiceJobTests
     ' The Service Status page starts the service, shows it running and its new event first.
     <Fact>
     Public Sub StartingTheServiceShowsRunningAndItsNewEventFirst()
+        ' An earlier entry of the service, so that the new one has one to come before.
+        Using log As New EventLog("InV-Central Satellite Service", ".", "NorleTraCentralClientService")
+            log.WriteEntry("Sync finished", EventLogEntryType.Information)
+        End Using
         Dim monitor = program.OnUi(Function() program.Form.ctrlServiceMonitor)
         program.OnUi(Sub() program.Form.objTabControl.SelectedTabPage = program.Form.xtpService)
-        RunningProgram.WaitFor(Function() program.OnUi(Function() monitor.serviceStatusLabel.Text).StartsWith("Service Status: "))
-        If program.OnUi(Function() monitor.serviceStatusLabel.Text) = "Service Status: Running" Then
-            Click(monitor.stopStartButton)
-            RunningProgram.WaitFor(Function() program.OnUi(Function() monitor.serviceStatusLabel.Text) = "Service Status: Stopped")
-        End If
-        Click(monitor.stopStartButton)
-        RunningProgram.WaitFor(Function() program.OnUi(Function() monitor.serviceStatusLabel.Text) = "Service Status: Running")
+        RunningProgram.WaitFor(Function() {"Service Status: Running", "Service Status: Stopped"}.Contains(program.OnUi(Function() monitor.serviceStatusLabel.Text)))
+        If program.OnUi(Function() monitor.serviceStatusLabel.Text) = "Service Status: Running" Then ClickUntil(monitor, "Service Status: Stopped")
+        ClickUntil(monitor, "Service Status: Running")
 
         Click(monitor.refreshGridButton)
-        RunningProgram.WaitFor(Function() program.OnUi(Function() monitor.MemoEdit1.Text) = "Service started")
+        RunningProgram.WaitFor(Function() program.OnUi(Function() CType(monitor.eventGridView.GetRow(0), EventLogEntry)?.Message) = "Service started")
         Dim newest As EventLogEntry = program.OnUi(Function() monitor.eventGridView.GetRow(0))
-        Assert.Equal("Service started", newest.Message)
+        ' Focusing the newest entry, as a click on its row does, shows its message below.
+        program.OnUi(Sub()
+                         monitor.eventGridView.FocusedRowHandle = 1
+                         monitor.eventGridView.FocusedRowHandle = 0
+                     End Sub)
+        Assert.Equal("Service started", program.OnUi(Function() monitor.MemoEdit1.Text))
         Dim handle = 1
         Do While program.OnUi(Function() monitor.eventGridView.GetRow(handle)) IsNot Nothing
             Assert.True(newest.TimeWritten >= program.OnUi(Function() CType(monitor.eventGridView.GetRow(handle), EventLogEntry)).TimeWritten)

@@ -163,6 +163,8 @@ Public Class SettingsJobTests
         Assert.Equal("7", program.Setting("<NorleTraCentralPersonnelSyncInterval>"))
         Assert.Null(program.Setting("<NorleTraCentralLastPersonnelRecordUpdate>"))
         Assert.Equal("South Site", GallaLia.Central.ClientFunctions.CollectLocalSatelliteInfo(program.Account).Name)
+        ' The saved settings reach the service by its restart.
+        RunningProgram.WaitFor(Function() New VelveVel.ServiceMonitor("NorleTraCentralClientService").Status = ServiceProcess.ServiceControllerStatus.Running)
     End Sub
 
     <Fact>
