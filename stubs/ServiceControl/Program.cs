@@ -32,7 +32,6 @@ namespace ServiceControl
         {
             string command = args.Length > 0 ? args[0].ToLowerInvariant() : "";
             string name = args.Length > 1 ? args[1] : null;
-            if (command == "query" && name == null) return QueryAll();
             if (name == null || !new[] { "query", "qc", "create", "start", "stop", "delete" }.Contains(command))
             {
                 Console.WriteLine("DESCRIPTION:\n        SC is a command line program used for communicating with the\n        Service Control Manager and services.\n" +
@@ -62,12 +61,6 @@ namespace ServiceControl
                         return 0;
                 }
             }
-        }
-
-        static int QueryAll()
-        {
-            foreach (var service in store.Load()) PrintStatus(service);
-            return 0;
         }
 
         static int Create(List<ServiceRecord> services, ServiceRecord existing, string name, string[] args)
