@@ -113,8 +113,8 @@ Public Class DataHelper
         Dim wkFField As FieldInfo
         Dim wkStruct As Object
         Dim wkIList As Collections.IList
-        ' Field writes go to the object that iStruct refers to, so a boxed structure is changed
-        ' inside that box. The caller should still use the returned value.
+        ' Field writes go through SetFieldValue, so a boxed structure is changed in the box that
+        ' is returned. The caller should use the returned value.
         wkStruct = iStruct
         wkFField = wkStruct.GetType.GetField(iFldName)
 
@@ -138,10 +138,10 @@ Public Class DataHelper
                             wkIList.Add(wkListEntry)
                         Next
 
-                        wkFField.SetValue(wkStruct, wkIList)
+                        SetFieldValue(wkFField, wkStruct, wkIList)
                     End If
                 Else
-                    wkFField.SetValue(wkStruct, iValue)
+                    SetFieldValue(wkFField, wkStruct, iValue)
                 End If
 
                 Return wkStruct
@@ -169,6 +169,18 @@ Public Class DataHelper
             Return Nothing
         End Try
     End Function
+
+    Private Shared Sub SetFieldValue(iField As FieldInfo, ByRef iStruct As Object, iValue As Object)
+        ' Visual Basic copies a boxed structure each time an Object variable is assigned or passed,
+        ' so a structure is held as ValueType while its field is set, and handed back from there
+        Dim wkValueStruct As ValueType = TryCast(iStruct, ValueType)
+        If wkValueStruct Is Nothing Then
+            iField.SetValue(iStruct, iValue)
+        Else
+            iField.SetValue(wkValueStruct, iValue)
+            iStruct = wkValueStruct
+        End If
+    End Sub
 
     Public Shared Function CheckInt32DBNull(strToCheck As Object) As Integer
         'DESCRIPTION:   This procedure receives the primary string to check
@@ -384,7 +396,7 @@ Public Class DataHelper
                     'Ignore strings
                     If wkField.FieldType IsNot GetType(System.String) Then
                         'Set the variable to be an instance of its type
-                        wkField.SetValue(wkStruct, Activator.CreateInstance(wkField.FieldType))
+                        SetFieldValue(wkField, wkStruct, Activator.CreateInstance(wkField.FieldType))
                     End If
 
                 End If

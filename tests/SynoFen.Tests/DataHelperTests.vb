@@ -21,6 +21,11 @@ Public Class DataHelperTests
         Dim activity = Assert.Single(back.ActivityDetails)
         Assert.Equal((7, "Front desk", True), (activity.ActivityID, activity.Location, activity.Recognised))
         Assert.Empty(back.QuestionAnswers)
+
+        ' A Structure shape comes back with its values as a Class shape does.
+        Dim visitors = DataHelper.ConvertToDataTable(Nothing, {New CRVisitorDetails With {.VisitorID = "V12", .VisitorName = "Ann Lee", .DateSignedIn = #2024-05-01#}}, "Visitors")
+        Dim visitor = CType(DataHelper.DataRowToStructure(visitors.Rows(0), GetType(CRVisitorDetails)), CRVisitorDetails)
+        Assert.Equal(("V12", "Ann Lee", #2024-05-01#), (visitor.VisitorID, visitor.VisitorName, visitor.DateSignedIn))
     End Sub
 
     <Fact>
