@@ -82,7 +82,11 @@ Class frmMain
 
     Public Sub ReloadServiceMonitor()
         Me.CentralServiceMonitor = New ServiceMonitor("NorleTraCentralClientService")
-        Me.ctrlServiceMonitor = New ctrlServiceMonitor
+        ' The new control takes the old one's place on the Service Status page, docked as the designer docks it.
+        Me.xtpService.Controls.Remove(Me.ctrlServiceMonitor)
+        Me.ctrlServiceMonitor.Dispose()
+        Me.ctrlServiceMonitor = New ctrlServiceMonitor With {.Dock = DockStyle.Fill, .Name = "ctrlServiceMonitor"}
+        Me.xtpService.Controls.Add(Me.ctrlServiceMonitor)
     End Sub
 
     Private Sub objNavBar_ElementClick(sender As Object, e As DevExpress.XtraBars.Navigation.ElementClickEventArgs) Handles objNavBar.ElementClick

@@ -33,6 +33,7 @@ Public Class ServiceJobTests
 
     <Fact>
     Public Sub TheServiceIsInstalledWithTheGivenAccount()
+        Dim before = program.OnUi(Function() program.Form.ctrlServiceMonitor)
         program.ServiceTool("delete", "NorleTraCentralClientService")
         Assert.False(VelveVel.CentralServiceInstaller.CheckServiceInstalled())
         Click(program.Form.CtrlCentralSettings1.installButton)
@@ -42,6 +43,14 @@ Public Class ServiceJobTests
         Assert.Equal("Installation successful!", program.NextMessage("Installation Complete"))
         Assert.True(VelveVel.CentralServiceInstaller.CheckServiceInstalled())
         Assert.Contains("SERVICE_START_NAME : .\NorleTra", program.ServiceTool("qc", "NorleTraCentralClientService"))
+
+        ' The Service Status page now shows the installed service, and its start button starts it.
+        RunningProgram.WaitFor(Function() program.OnUi(Function() Not Application.OpenForms.OfType(Of VelveVel.ServiceInstallerForm).Any()))
+        Dim shown = program.OnUi(Function() program.Form.xtpService.Controls.OfType(Of VelveVel.ctrlServiceMonitor).Single())
+        Assert.NotSame(before, shown)
+        program.OnUi(Sub() program.Form.objTabControl.SelectedTabPage = program.Form.xtpService)
+        RunningProgram.WaitFor(Function() program.OnUi(Function() shown.serviceStatusLabel.Text) = "Service Status: Stopped")
+        ClickUntil(shown, "Service Status: Running")
     End Sub
 
     ' The Service Status page starts the service, shows it running and its new event first.
