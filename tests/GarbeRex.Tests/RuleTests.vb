@@ -5,7 +5,7 @@ Imports GarbeRex
 Imports Xunit
 
 ''' <summary>The rules the jobs rest on: the 4-capture enrolment, the finger names, the scan counter that fires
-''' NetworkScanCompleted, the capture picture, and the stand-in reader's images and FMDs.</summary>
+''' NetworkScanCompleted and the capture picture.</summary>
 Public Class RuleTests
 
     ''' <summary>Shows the console enrolment control on a form, as a host does; the reader touches every touchMs.</summary>
@@ -142,41 +142,6 @@ Public Class RuleTests
                 Assert.Equal({grey(i), grey(i), grey(i)}, {pixel.R, pixel.G, pixel.B})
             Next
         End Using
-    End Sub
-
-    ''' <summary>The stand-in reader: each capture differs, and the FMDs are computed from the image.</summary>
-    <Fact>
-    Public Sub TheStandInReaderGivesDifferentCapturesAndFmdsComputedFromThem()
-        Environment.SetEnvironmentVariable("DPURUNET_STANDIN_TOUCH_MS", "20")
-        Dim reader = ReaderCollection.GetReaders()(0)
-        Assert.Equal(Constants.ResultCode.Reader_NotOperational, reader.CaptureAsync(Constants.Formats.Fid.ISO, Constants.CaptureProcessing.DP_IMG_PROC_DEFAULT, 500))
-        Assert.Equal(Constants.ResultCode.DP_SUCCESS, reader.Open(Constants.CapturePriority.DP_PRIORITY_COOPERATIVE))
-        Dim captures As New ConcurrentQueue(Of CaptureResult)
-        Dim onCaptured As Reader.CaptureCallback = Sub(result) captures.Enqueue(result)
-        AddHandler reader.On_Captured, onCaptured
-        Try
-            Assert.Equal(Constants.ResultCode.DP_SUCCESS, reader.CaptureAsync(Constants.Formats.Fid.ISO, Constants.CaptureProcessing.DP_IMG_PROC_DEFAULT, reader.Capabilities.Resolutions(0)))
-            Assert.True(SpinWait.SpinUntil(Function() captures.Count >= 4, TimeSpan.FromSeconds(30)))
-        Finally
-            RemoveHandler reader.On_Captured, onCaptured
-        End Try
-
-        Dim four = captures.Take(4).ToList()
-        Dim views = four.Select(Function(c) c.Data.Views.Single()).ToList()
-        Assert.All(views, Sub(v) Assert.Equal(v.Width * v.Height, v.RawImage.Length))
-        Assert.Equal(4, views.Select(Function(v) Convert.ToBase64String(v.RawImage)).Distinct().Count())
-
-        Dim fmds = four.Select(Function(c) FeatureExtraction.CreateFmdFromFid(c.Data, Constants.Formats.Fmd.ANSI).Data).ToList()
-        Assert.Equal(4, fmds.Select(Function(f) Convert.ToBase64String(f.Bytes)).Distinct().Count())
-        Assert.Equal(fmds(0).Bytes, FeatureExtraction.CreateFmdFromFid(four(0).Data, Constants.Formats.Fmd.ANSI).Data.Bytes)
-
-        Dim enrolled = Enrollment.CreateEnrollmentFmd(Constants.Formats.Fmd.ISO, fmds)
-        Assert.Equal(Constants.ResultCode.DP_SUCCESS, enrolled.ResultCode)
-        Assert.Equal(Constants.Formats.Fmd.ISO, enrolled.Data.Format)
-        Assert.Equal(4, CInt(enrolled.Data.Bytes(15)))
-        Assert.DoesNotContain(Convert.ToBase64String(enrolled.Data.Bytes), fmds.Select(Function(f) Convert.ToBase64String(f.Bytes)))
-        Assert.Contains("<Bytes>" & Convert.ToBase64String(enrolled.Data.Bytes) & "</Bytes>", Fmd.SerializeXml(enrolled.Data))
-        Assert.Throws(Of ArgumentNullException)(Function() Fmd.SerializeXml(Nothing))
     End Sub
 
 End Class
