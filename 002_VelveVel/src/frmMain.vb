@@ -85,7 +85,7 @@ Class frmMain
         ' The new control takes the old one's place on the Service Status page, docked as the designer docks it.
         Me.xtpService.Controls.Remove(Me.ctrlServiceMonitor)
         Me.ctrlServiceMonitor.Dispose()
-        Me.ctrlServiceMonitor = New ctrlServiceMonitor With {.Dock = DockStyle.Fill, .Name = "ctrlServiceMonitor"}
+        Me.ctrlServiceMonitor = New ctrlServiceMonitor With {.Dock = DockStyle.Fill}
         Me.xtpService.Controls.Add(Me.ctrlServiceMonitor)
     End Sub
 

@@ -172,7 +172,7 @@ Public Class DataHelper
 
     Private Shared Sub SetFieldValue(iField As FieldInfo, ByRef iStruct As Object, iValue As Object)
         ' Visual Basic copies a boxed structure each time an Object variable is assigned or passed,
-        ' so a structure is held as ValueType while its field is set, and handed back from there
+        ' so a structure is held as ValueType while its field is set, and handed back from there.
         Dim wkValueStruct As ValueType = TryCast(iStruct, ValueType)
         If wkValueStruct Is Nothing Then
             iField.SetValue(iStruct, iValue)
