@@ -44,8 +44,9 @@ namespace NorleTra.Updater.Machine.Networking
 
             Process proc2 = Process.Start(psi);
             string stdOutput2 = proc2.StandardOutput.ReadToEnd();
+            proc2.WaitForExit();
             
-            return new Tuple<bool, string>(true, stdOutput2);
+            return new Tuple<bool, string>(proc2.ExitCode == 0, stdOutput2);
         }
 
         private static string CleanConnectionName(string value)
