@@ -134,9 +134,17 @@ namespace NorleTra.Updater.Machine.Services
                 InParameters[6] = Username;
                 InParameters[7] = Password;
 
-                service.InvokeMethod("Change", InParameters);
+                uint returnCode = Convert.ToUInt32(service.InvokeMethod("Change", InParameters));
 
-                result = new Tuple<bool, string>(true, string.Empty);
+                if (returnCode == 0)
+                {
+                    result = new Tuple<bool, string>(true, string.Empty);
+                }
+                else
+                {
+                    result = new Tuple<bool, string>(false,
+                        "** ERROR ** Setting The Authentication With A Service Failed. Return Code: " + returnCode);
+                }
                 
             }
             catch (Exception ex)
