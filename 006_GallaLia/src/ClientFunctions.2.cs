@@ -219,12 +219,11 @@ namespace GallaLia
             // saving. Image.FromStream would throw on an empty stream instead.
             if (bits.Length == 0)
                 return null;
-            using (MemoryStream stream = new MemoryStream(bits, 0, bits.Length))
-            {
-                // The second argument asks GDI+ to use the colour management data embedded in the
-                // picture while decoding.
-                return Image.FromStream(stream, true);
-            }
+            // The stream is left open: GDI+ reads from it for as long as the returned image is in use.
+            MemoryStream stream = new MemoryStream(bits, 0, bits.Length);
+            // The second argument asks GDI+ to use the colour management data embedded in the
+            // picture while decoding.
+            return Image.FromStream(stream, true);
         }
 
         /// <summary>
