@@ -647,9 +647,10 @@ namespace GallaLia
             httpWebRequest.Proxy = Helpers.ConfigureProxy(networkInfo);
 
             // The request stream is opened but nothing is written, so the PUT goes out with an
-            // empty body. The response is read inside this block, before the writer is disposed.
+            // empty body. The writer is closed before the response is read inside this block.
             using (var streamWriter = new StreamWriter(httpWebRequest.GetRequestStream()))
             {
+                streamWriter.Close();
                 HttpWebResponse httpResponse = (HttpWebResponse)httpWebRequest.GetResponse();
                 using (var streamReader = new StreamReader(httpResponse.GetResponseStream()))
                 {
