@@ -211,6 +211,8 @@ namespace GallaLia
 
             using (var streamWriter = new StreamWriter(httpWebRequest.GetRequestStream()))
             {
+                streamWriter.Close();
+
                 HttpWebResponse httpResponse = (HttpWebResponse)httpWebRequest.GetResponse();
                 using (var streamReader = new StreamReader(httpResponse.GetResponseStream()))
                 {
