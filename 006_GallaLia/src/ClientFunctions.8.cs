@@ -635,6 +635,7 @@ namespace GallaLia
             // The request stream is opened but nothing is written to it before GetResponse.
             using (StreamWriter sw = new StreamWriter(webRequest.GetRequestStream()))
             {
+                sw.Close();
                 // Get the response.
 
                 System.Net.HttpWebResponse httpResponse = (System.Net.HttpWebResponse)webRequest.GetResponse();
@@ -725,6 +726,7 @@ namespace GallaLia
             // in the path.
             using (StreamWriter sw = new StreamWriter(webRequest.GetRequestStream()))
             {
+                sw.Close();
                 // Get the response.
 
                 System.Net.HttpWebResponse httpResponse = (System.Net.HttpWebResponse)webRequest.GetResponse();
