@@ -58,7 +58,7 @@ namespace GallaLia
 
         public static Dictionary<String, String> UpdateReleaseNotes(NetworkInfo networkInfo, String DBSID, String Url)
         {
-            HttpWebRequest webRequest = Helpers.CreateWebRequest(networkInfo, "POST", "UpdateReleaseNotes/"+DBSID+"/"+Url, true);
+            HttpWebRequest webRequest = Helpers.CreateWebRequest(networkInfo, "POST", "UpdateReleaseNotes/"+DBSID+"/"+Uri.EscapeDataString(Url), true);
             return Helpers.RunWebRequest<Dictionary<String, String>>(webRequest);
         }
 
@@ -359,7 +359,7 @@ namespace GallaLia
         }
         public static Dictionary<String,String> UpdateComments(NetworkInfo networkInfo, String Guid, String Comments)
         {
-            HttpWebRequest webRequest = Helpers.CreateWebRequest(networkInfo, "POST", "UpdateComments/"+Guid+"/"+Comments, true);
+            HttpWebRequest webRequest = Helpers.CreateWebRequest(networkInfo, "POST", "UpdateComments/"+Guid+"/"+Uri.EscapeDataString(Comments), true);
             return Helpers.RunWebRequest<Dictionary<String, String>>(webRequest);
         }
         public static Dictionary<String, String> ChangeScanCode(NetworkInfo networkInfo, String UserID, String ScanCode)
