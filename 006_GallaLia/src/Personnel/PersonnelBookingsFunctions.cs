@@ -1,6 +1,7 @@
 using SelvoNia;
 using System;
 using System.Collections.Generic;
+using System.Globalization;
 using System.Net;
 
 namespace GallaLia.Personnel
@@ -12,10 +13,10 @@ namespace GallaLia.Personnel
     {
         public static List<PersonnelBookings> GetPersonnelPrebooks(NetworkInfo networkInfo, string linkId, DateTime dateFrom, DateTime dateTo)
         {
-            // No culture is passed, so ':' in the format takes the current culture's time
-            // separator. Each date is 19 characters with a space, and HtmlEncode leaves it
+            // The invariant culture is passed, so ':' in the format stays a colon.
+            // Each date is 19 characters with a space, and HtmlEncode leaves it
             // unchanged.
-            HttpWebRequest request = Helpers.CreateWebRequest(networkInfo, "GET", "Personnel/Prebook/" + linkId + "/" + WebUtility.HtmlEncode(dateFrom.ToString("yyyy-MM-dd HH:mm:ss")) + "/"+ WebUtility.HtmlEncode(dateTo.ToString("yyyy-MM-dd HH:mm:ss")), true);
+            HttpWebRequest request = Helpers.CreateWebRequest(networkInfo, "GET", "Personnel/Prebook/" + linkId + "/" + WebUtility.HtmlEncode(dateFrom.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture)) + "/"+ WebUtility.HtmlEncode(dateTo.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture)), true);
             return Helpers.GetResult<List<PersonnelBookings>>(request);
         }
 
