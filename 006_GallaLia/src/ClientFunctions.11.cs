@@ -116,8 +116,8 @@ namespace GallaLia
         #region New Dodgy DBS Functions
         public static List<DBSRecord> GetDBSChanged(NetworkInfo networkInfo, DateTime FromDate, DateTime ToDate)
         {
-            string strFromDate = WebUtility.HtmlEncode(FromDate.ToString("yyyy-MM-dd HH:mm:ss.fff"));
-            string strToDate = WebUtility.HtmlEncode(ToDate.ToString("yyyy-MM-dd HH:mm:ss.fff"));
+            string strFromDate = WebUtility.HtmlEncode(FromDate.ToString("yyyy-MM-dd HH:mm:ss.fff", CultureInfo.InvariantCulture));
+            string strToDate = WebUtility.HtmlEncode(ToDate.ToString("yyyy-MM-dd HH:mm:ss.fff", CultureInfo.InvariantCulture));
 
             HttpWebRequest request = Helpers.CreateWebRequest(networkInfo, "GET", string.Format("ObtainDBSRecordsByLastUpdated/{0}/{1}", strFromDate, strToDate), true);
 
@@ -126,8 +126,8 @@ namespace GallaLia
 
         public static List<BasicPreBookedDetails> GetPreBookedChanged(NetworkInfo networkInfo, DateTime FromDate, DateTime ToDate)
         {
-            string strFromDate = WebUtility.HtmlEncode(FromDate.ToString("yyyy-MM-dd HH:mm:ss.fff"));
-            string strToDate = WebUtility.HtmlEncode(ToDate.ToString("yyyy-MM-dd HH:mm:ss.fff"));
+            string strFromDate = WebUtility.HtmlEncode(FromDate.ToString("yyyy-MM-dd HH:mm:ss.fff", CultureInfo.InvariantCulture));
+            string strToDate = WebUtility.HtmlEncode(ToDate.ToString("yyyy-MM-dd HH:mm:ss.fff", CultureInfo.InvariantCulture));
 
             HttpWebRequest request = Helpers.CreateWebRequest(networkInfo, "GET", string.Format("GetPreBookedEntitiesChangedByDate/{0}/{1}", strFromDate, strToDate), true);
 
@@ -136,8 +136,8 @@ namespace GallaLia
 
         public static List<VisitorActivity> GetPreBookedActivityByDate(NetworkInfo networkInfo, DateTime FromDate, DateTime ToDate)
         {
-            string strFromDate = WebUtility.HtmlEncode(FromDate.ToString("yyyy-MM-dd HH:mm:ss.fff"));
-            string strToDate = WebUtility.HtmlEncode(ToDate.ToString("yyyy-MM-dd HH:mm:ss.fff"));
+            string strFromDate = WebUtility.HtmlEncode(FromDate.ToString("yyyy-MM-dd HH:mm:ss.fff", CultureInfo.InvariantCulture));
+            string strToDate = WebUtility.HtmlEncode(ToDate.ToString("yyyy-MM-dd HH:mm:ss.fff", CultureInfo.InvariantCulture));
 
             HttpWebRequest request = Helpers.CreateWebRequest(networkInfo, "GET", string.Format("GetPrebookActivityByDate/{0}/{1}", strFromDate, strToDate), true);
 
@@ -146,8 +146,8 @@ namespace GallaLia
 
         public static List<ExtendedVisitorDetails> GetVisitorsChanged(NetworkInfo networkInfo, DateTime FromDate, DateTime ToDate)
         {
-            string strFromDate = WebUtility.HtmlEncode(FromDate.ToString("yyyy-MM-dd HH:mm:ss.fff"));
-            string strToDate = WebUtility.HtmlEncode(ToDate.ToString("yyyy-MM-dd HH:mm:ss.fff"));
+            string strFromDate = WebUtility.HtmlEncode(FromDate.ToString("yyyy-MM-dd HH:mm:ss.fff", CultureInfo.InvariantCulture));
+            string strToDate = WebUtility.HtmlEncode(ToDate.ToString("yyyy-MM-dd HH:mm:ss.fff", CultureInfo.InvariantCulture));
 
             HttpWebRequest request = Helpers.CreateWebRequest(networkInfo, "GET", string.Format("GetVisitorEntitiesByLastUpdated/{0}/{1}", strFromDate, strToDate), true);
 
@@ -156,8 +156,8 @@ namespace GallaLia
 
         public static List<ExtendedVisitorDetails> GetVisitorActivityChanged(NetworkInfo networkInfo, DateTime FromDate, DateTime ToDate)
         {
-            string strFromDate = WebUtility.HtmlEncode(FromDate.ToString("yyyy-MM-dd HH:mm:ss.fff"));
-            string strToDate = WebUtility.HtmlEncode(ToDate.ToString("yyyy-MM-dd HH:mm:ss.fff"));
+            string strFromDate = WebUtility.HtmlEncode(FromDate.ToString("yyyy-MM-dd HH:mm:ss.fff", CultureInfo.InvariantCulture));
+            string strToDate = WebUtility.HtmlEncode(ToDate.ToString("yyyy-MM-dd HH:mm:ss.fff", CultureInfo.InvariantCulture));
 
             HttpWebRequest request = Helpers.CreateWebRequest(networkInfo, "GET", string.Format("GetVisitorEntitiesByActivityDate/{0}/{1}", strFromDate, strToDate), true);
 
@@ -487,8 +487,8 @@ namespace GallaLia
          bool includeImage,
          bool central)
         {
-            string strStartDate = WebUtility.HtmlEncode(startDate.ToString("yyyy-MM-dd HH:mm:ss.fff"));
-            string strEndDate = WebUtility.HtmlEncode(endDate.ToString("yyyy-MM-dd HH:mm:ss.fff"));
+            string strStartDate = WebUtility.HtmlEncode(startDate.ToString("yyyy-MM-dd HH:mm:ss.fff", CultureInfo.InvariantCulture));
+            string strEndDate = WebUtility.HtmlEncode(endDate.ToString("yyyy-MM-dd HH:mm:ss.fff", CultureInfo.InvariantCulture));
             string serviceName = $@"GetAllDbsEvents/{strStartDate}/{strEndDate}/{includeStaff}/{includeNonStaff}/{includeImage}/{central}";
 
             HttpWebRequest request = Helpers.CreateWebRequest(networkInfo, "GET", serviceName, true);
@@ -516,8 +516,8 @@ namespace GallaLia
          bool includeImage,
          bool central)
         {
-            string formattedStartDate = WebUtility.HtmlEncode(startDate.ToString("yyyy-MM-dd HH:mm:ss.fff"));
-            string formattedEndDate = WebUtility.HtmlEncode(endDate.ToString("yyyy-MM-dd HH:mm:ss.fff"));
+            string formattedStartDate = WebUtility.HtmlEncode(startDate.ToString("yyyy-MM-dd HH:mm:ss.fff", CultureInfo.InvariantCulture));
+            string formattedEndDate = WebUtility.HtmlEncode(endDate.ToString("yyyy-MM-dd HH:mm:ss.fff", CultureInfo.InvariantCulture));
             string url = $@"GetAllDbsEvents/{formattedStartDate}/{formattedEndDate}/{includeStaff}/{includeNonStaff}/{includeImage}/{central}";
 
             var httpWebRequest = Helpers.CreateWebRequest(networkInfo, "GET", url, true);

@@ -2,6 +2,7 @@ using SelvoNia.Structures;
 using Newtonsoft.Json;
 using System;
 using System.IO;
+using System.Globalization;
 using System.Net;
 using System.Threading.Tasks;
 using System.Collections.Generic;
@@ -440,8 +441,8 @@ namespace GallaLia
         public static List<DBSEvent> GetDBSEvents(NetworkInfo networkInfo, string dbsId, DateTime StartDate, DateTime EndDate, bool includeImages = false)
         {
             //**** Ensure the StartDate String has no special/unwanted characters ****//
-            string CleanStartDate = System.Net.WebUtility.HtmlEncode(StartDate.ToString("yyyy-MM-dd HH:mm:ss"));
-            string CleanEndDate = System.Net.WebUtility.HtmlEncode(EndDate.ToString("yyyy-MM-dd HH:mm:ss"));
+            string CleanStartDate = System.Net.WebUtility.HtmlEncode(StartDate.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture));
+            string CleanEndDate = System.Net.WebUtility.HtmlEncode(EndDate.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture));
 
             HttpWebRequest request = Helpers.CreateWebRequest(networkInfo, "GET", @"GetDBSEvents/" + dbsId + "/" + CleanStartDate + "/" + CleanEndDate + "/" + includeImages, true);
             return Helpers.RunWebRequest<List<DBSEvent>>(request);
@@ -449,8 +450,8 @@ namespace GallaLia
 
         public static async Task<List<DBSEvent>> GetDBSEventsAsync(NetworkInfo networkInfo, string dbsId, DateTime startDate, DateTime endDate)
         {
-            string cleanStartDate = System.Net.WebUtility.HtmlEncode(startDate.ToString("yyyy-MM-dd HH:mm:ss"));
-            string cleanEndDate = System.Net.WebUtility.HtmlEncode(endDate.ToString("yyyy-MM-dd HH:mm:ss"));
+            string cleanStartDate = System.Net.WebUtility.HtmlEncode(startDate.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture));
+            string cleanEndDate = System.Net.WebUtility.HtmlEncode(endDate.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture));
 
             string url = $"GetDBSEvents/{dbsId}/{cleanStartDate}/{cleanEndDate}";
             HttpWebRequest httpWebRequest = Helpers.CreateWebRequest(networkInfo, "GET", url, true);

@@ -1,5 +1,6 @@
 using System;
 using System.Collections.Generic;
+using System.Globalization;
 using System.Net;
 using System.Threading.Tasks;
 using SelvoNia.Structures;
@@ -47,7 +48,7 @@ namespace GallaLia.Central
         /// </summary>
         public static async Task<List<DBSExtendedRecord>> CollectLocalDBSRecordsAsync(NetworkInfo networkInfo, bool includeStaff, bool includeNonStaff, DateTime lastSyncDate)
         {
-            var cleanDate = WebUtility.HtmlEncode(lastSyncDate.ToString("yyyy-MM-dd HH:mm:ss"));
+            var cleanDate = WebUtility.HtmlEncode(lastSyncDate.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture));
             var url = $"NorleTraCentral/CollectLocalDBSRecords/{includeStaff}/{includeNonStaff}/{cleanDate}";
             var httpWebRequest = Helpers.CreateWebRequest(networkInfo, "GET", url);
             return await Helpers.GetResultAsync<List<DBSExtendedRecord>>(httpWebRequest);
@@ -103,7 +104,7 @@ namespace GallaLia.Central
             // Formatting happens only when a value is present. Calling .Value on a null date would
             // throw.
             if (scancodeCreatedFrom != null)
-                args.Add("scancodeCreatedFrom", WebUtility.HtmlEncode(scancodeCreatedFrom.Value.ToString("yyyy-MM-dd HH:mm:ss")));
+                args.Add("scancodeCreatedFrom", WebUtility.HtmlEncode(scancodeCreatedFrom.Value.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture)));
 
             var url = "NorleTraCentral/CollectLocalScaninfo" + Helpers.QueryBuilder(args);
             var httpWebRequest = Helpers.CreateWebRequest(networkInfo, "GET", url);

@@ -1,5 +1,6 @@
 using System;
 using System.Collections.Generic;
+using System.Globalization;
 using System.Net;
 using System.Threading.Tasks;
 using SelvoNia.Structures;
@@ -59,7 +60,7 @@ namespace GallaLia.Central
         /// </summary>
         public static List<DBSEvent> CollectDBSEvents(NetworkInfo networkInfo, DateTime lastSyncDate, Guid satelliteToExclude)
         {
-            var currentSyncDateClean = WebUtility.HtmlEncode(lastSyncDate.ToString("yyyy-MM-dd HH:mm:ss"));
+            var currentSyncDateClean = WebUtility.HtmlEncode(lastSyncDate.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture));
             var url = $"NorleTraCentral/CollectDBSEvents/{currentSyncDateClean}/{satelliteToExclude.ToString()}";
             var request = Helpers.CreateWebRequest(networkInfo, "GET", url, false);
             return Helpers.GetResult<List<DBSEvent>>(request);
@@ -70,7 +71,7 @@ namespace GallaLia.Central
         /// </summary>
         public static async Task<List<DBSEvent>> CollectDBSEventsAsync(NetworkInfo networkInfo, DateTime lastSyncDate, Guid satelliteToExclude)
         {
-            var currentSyncDateClean = WebUtility.HtmlEncode(lastSyncDate.ToString("yyyy-MM-dd HH:mm:ss"));
+            var currentSyncDateClean = WebUtility.HtmlEncode(lastSyncDate.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture));
             var url = $"NorleTraCentral/CollectDBSEvents/{currentSyncDateClean}/{satelliteToExclude.ToString()}";
             var httpWebRequest = Helpers.CreateWebRequest(networkInfo, "GET", url, false);
             var result = await Helpers.GetResultAsync<List<DBSEvent>>(httpWebRequest);
@@ -112,7 +113,7 @@ namespace GallaLia.Central
         /// </summary>
         public static async Task<List<DBSExtendedRecord>> CollectDBSRecordsAsync(NetworkInfo networkInfo, DateTime lastSyncDate, Guid satelliteToExclude)
         {
-            var currentSyncDateClean = WebUtility.HtmlEncode(lastSyncDate.ToString("yyyy-MM-dd HH:mm:ss"));
+            var currentSyncDateClean = WebUtility.HtmlEncode(lastSyncDate.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture));
             var url = $"NorleTraCentral/CollectDBSRecords/{currentSyncDateClean}/{satelliteToExclude.ToString()}";
             var httpWebRequest = Helpers.CreateWebRequest(networkInfo, "GET", url, false);
             return await Helpers.GetResultAsync<List<DBSExtendedRecord>>(httpWebRequest);
@@ -135,7 +136,7 @@ namespace GallaLia.Central
         /// </summary>
         public static async Task<List<DBSExtendedRecord>> CollectDbsRecordsForIdsAsync(NetworkInfo networkInfo, Guid satelliteIdToExclude, DateTime lastSyncDate, IEnumerable<Guid> recordIds)
         {
-            var url = $"NorleTraCentral/CollectDbsRecordsForIds/{satelliteIdToExclude}/{WebUtility.HtmlEncode(lastSyncDate.ToString("yyyy-MM-dd HH:mm:ss"))}";
+            var url = $"NorleTraCentral/CollectDbsRecordsForIds/{satelliteIdToExclude}/{WebUtility.HtmlEncode(lastSyncDate.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture))}";
             var httpWebRequest = Helpers.CreateWebRequest(networkInfo, "POST", url, false);
             httpWebRequest = await Helpers.WriteToWebRequestAsync(httpWebRequest, recordIds);
             return await Helpers.GetResultAsync<List<DBSExtendedRecord>>(httpWebRequest);
