@@ -1,10 +1,13 @@
 using GallaLia;
 using System;
 using System.Collections.Generic;
+using System.Globalization;
 using System.IO;
+using System.Linq;
 using System.Net;
 using System.Net.Sockets;
 using System.Text;
+using System.Threading;
 using System.Threading.Tasks;
 using Xunit;
 
@@ -93,6 +96,37 @@ public class DatastoreCallTests
 
         Assert.Equal("disk full", ex.Message);
         await served;
+    }
+
+    [Fact]
+    public async Task AReleaseNotesUrlTravelsAsOnePathSegment()
+    {
+        var (baseUrl, served) = Answer(200, "{}");
+
+        ClientFunctions.UpdateReleaseNotes(Account(baseUrl), "7", "https://notes.example/v2");
+
+        var segments = (await served).RawUrl.Split('/');
+        Assert.Equal(new[] { "", "UpdateReleaseNotes", "7" }, segments.Take(3));
+        Assert.Equal("https://notes.example/v2", Uri.UnescapeDataString(segments[3]));
+        Assert.Equal(4, segments.Length);
+    }
+
+    [Fact]
+    public async Task PrebookDatesKeepTheirColonsOnAMachineWhoseTimeSeparatorIsAFullStop()
+    {
+        var (baseUrl, served) = Answer(200, "[]");
+        var culture = Thread.CurrentThread.CurrentCulture;
+        Thread.CurrentThread.CurrentCulture = new CultureInfo("fi-FI");
+        try
+        {
+            GallaLia.Personnel.PersonnelBookingsFunctions.GetPersonnelPrebooks(Account(baseUrl), "L1", new DateTime(2024, 3, 5, 9, 7, 3), new DateTime(2024, 3, 6, 17, 0, 0));
+        }
+        finally
+        {
+            Thread.CurrentThread.CurrentCulture = culture;
+        }
+
+        Assert.EndsWith("/Personnel/Prebook/L1/2024-03-05 09:07:03/2024-03-06 17:00:00", Uri.UnescapeDataString((await served).RawUrl));
     }
 
     [Fact]
