@@ -39,6 +39,7 @@ public class DatastoreCallTests
                 seenBody?.Add(reader.ReadToEnd());
             var bytes = Encoding.UTF8.GetBytes(body);
             context.Response.StatusCode = status;
+            context.Response.KeepAlive = false;
             context.Response.ContentType = "application/json";
             context.Response.ContentLength64 = bytes.Length;
             context.Response.OutputStream.Write(bytes, 0, bytes.Length);
