@@ -18,7 +18,7 @@ namespace GallaLia
             DateTime enddate)
         {
             ServicePointManager.ServerCertificateValidationCallback =
-                new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+                new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             string strstartdate = WebUtility.HtmlEncode(startdate.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture));
             string strenddate = WebUtility.HtmlEncode(enddate.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture));
             // do the Get
@@ -42,7 +42,7 @@ namespace GallaLia
         public static List<ClassMarkSessionMark> GetClassMarkSessionMarks(NetworkInfo networkInfo, string FormId)
         {
             ServicePointManager.ServerCertificateValidationCallback =
-                new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+                new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
 
             // do the Get
             HttpWebRequest request = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + @"GetClassMarkSessionMarks/" + FormId);
@@ -64,7 +64,7 @@ namespace GallaLia
         public static bool WriteClassMarkSessionMarks(NetworkInfo networkInfo, List<ClassMarkSessionMark> sessionMarks)
         {
             ServicePointManager.ServerCertificateValidationCallback =
-                new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+                new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
 
             HttpWebRequest request = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + @"WriteClassMarkSessionMarks");
             request.ContentType = "application/json";
@@ -95,7 +95,7 @@ namespace GallaLia
         public static List<FormAttendance> GetEntireAttendance(NetworkInfo networkInfo)
         {
             ServicePointManager.ServerCertificateValidationCallback = 
-                new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+                new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             HttpWebRequest request = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + @"GetEntireAttendance");
             request.ContentType = "application/json";
             request.Method = "GET";
@@ -169,7 +169,7 @@ namespace GallaLia
         public static Dictionary<string, string> AddDepartment(NetworkInfo networkInfo, Department Dest)
         {
             ServicePointManager.ServerCertificateValidationCallback =
-                new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+                new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             HttpWebRequest request = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + @"AddDepartment");
             request.ContentType = "application/json";
             request.Method = "POST";
@@ -196,7 +196,7 @@ namespace GallaLia
         public static Dictionary<string, string> DeleteDepartment(NetworkInfo networkInfo, string DeptId)
         {
             ServicePointManager.ServerCertificateValidationCallback = 
-                new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+                new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             HttpWebRequest request = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + @"DeleteDepartment/"+ DeptId);
             request.ContentType = "application/json";
             request.Method = "DELETE";
@@ -216,7 +216,7 @@ namespace GallaLia
         public static List<Department> ListDepartments(NetworkInfo networkInfo)
         {
             ServicePointManager.ServerCertificateValidationCallback =
-                new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+                new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             HttpWebRequest request = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + @"ListDepartments");
             request.Method = "GET";
             request.Headers.Add("Username", networkInfo.userName);
@@ -237,7 +237,7 @@ namespace GallaLia
         public static Dictionary<string, string> AddWorkingHours(NetworkInfo networkInfo, List<WorkingHours> WH)
         {
             ServicePointManager.ServerCertificateValidationCallback =
-                new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+                new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             HttpWebRequest request = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + @"AddWorkingHours");
             request.ContentType = "application/json";
             request.Method = "POST";
@@ -264,7 +264,7 @@ namespace GallaLia
         public static Dictionary<string, string> DeleteWorkingHours(NetworkInfo networkInfo, string Id)
         {
             ServicePointManager.ServerCertificateValidationCallback =
-                new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+                new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             HttpWebRequest request = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + @"DeleteWorkingHours/" + Id);
             request.ContentType = "application/json";
             request.Method = "DELETE";
@@ -284,7 +284,7 @@ namespace GallaLia
         public static List<WorkingHours> ListWorkingHours(NetworkInfo networkInfo, string DBSID)
         {
             ServicePointManager.ServerCertificateValidationCallback =
-                new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+                new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             HttpWebRequest request = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + @"ListWorkingHours/" + DBSID);
             request.Method = "GET";
             request.Headers.Add("Username", networkInfo.userName);
@@ -305,7 +305,7 @@ namespace GallaLia
         public static Dictionary<string, string> AddAbsence(NetworkInfo networkInfo, Absence Abs)
         {
             ServicePointManager.ServerCertificateValidationCallback =
-                new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+                new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             HttpWebRequest request = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + @"AddAbsence");
             request.ContentType = "application/json";
             request.Method = "POST";
@@ -333,7 +333,7 @@ namespace GallaLia
         public static Dictionary<string, string> DeleteAbsence(NetworkInfo networkInfo, string Id)
         {
             ServicePointManager.ServerCertificateValidationCallback =
-                new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+                new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             HttpWebRequest request = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + @"DeleteAbsence/" + Id);
             request.ContentType = "application/json";
             request.Method = "DELETE";
@@ -353,7 +353,7 @@ namespace GallaLia
         public static List<Absence> ListAbsence(NetworkInfo networkInfo)
         {
             ServicePointManager.ServerCertificateValidationCallback =
-                new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+                new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             HttpWebRequest request = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + @"ListAbsence");
             request.Method = "GET";
             request.Headers.Add("Username", networkInfo.userName);
@@ -374,7 +374,7 @@ namespace GallaLia
             AbsenceType AT)
         {
             ServicePointManager.ServerCertificateValidationCallback =
-                new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+                new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             HttpWebRequest request = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + @"AddAbsenceType");
             request.ContentType = "application/json";
             request.Method = "POST";
@@ -401,7 +401,7 @@ namespace GallaLia
         public static Dictionary<string, string> DeleteAbsenceType(NetworkInfo networkInfo, string Id)
         {
             ServicePointManager.ServerCertificateValidationCallback =
-                new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+                new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             HttpWebRequest request = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + @"DeleteAbsenceType/" + Id);
             request.ContentType = "application/json";
             request.Method = "DELETE";
@@ -421,7 +421,7 @@ namespace GallaLia
         public static List<AbsenceType> ListAbsenceType(NetworkInfo networkInfo)
         {
             ServicePointManager.ServerCertificateValidationCallback =
-                new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+                new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             HttpWebRequest request = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + @"ListAbsenceType");
             request.Method = "GET";
             request.Headers.Add("Username", networkInfo.userName);

@@ -18,7 +18,7 @@ namespace GallaLia
         /// </summary> 
         public static Dictionary<string, string> DeleteClub(NetworkInfo networkInfo, string ClubId)
         {
-            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "DeleteClub/" + ClubId);
             httpWebRequest.ContentType = "application/json";
             httpWebRequest.Method = "DELETE";
@@ -44,7 +44,7 @@ namespace GallaLia
         /// </summary>      
         public static Dictionary<string, string> AddScheduledReport(NetworkInfo networkInfo, ScheduledReport Report)
         {
-            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "AddScheduledReport");
             httpWebRequest.ContentType = "application/json";
             httpWebRequest.Method = "POST";
@@ -75,7 +75,7 @@ namespace GallaLia
         /// </summary>      
         public static List<ScheduledReport> GetScheduledReports(NetworkInfo networkInfo)
         {
-            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "GetScheduledReports");
             httpWebRequest.Method = "GET";
             httpWebRequest.Headers.Add("Username", networkInfo.userName);
@@ -97,7 +97,7 @@ namespace GallaLia
         /// </summary> 
         public static Dictionary<string, string> DeleteScheduledReport(NetworkInfo networkInfo, int Id)
         {
-            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "DeleteScheduledReport/" + Id.ToString());
             httpWebRequest.ContentType = "application/json";
             httpWebRequest.Method = "DELETE";
@@ -122,7 +122,7 @@ namespace GallaLia
         /// </summary>      
         public static Dictionary<string, string> AddReportHistory(NetworkInfo networkInfo, ReportHistory RptHist)
         {
-            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "AddReportHistory");
             httpWebRequest.ContentType = "application/json";
             httpWebRequest.Method = "POST";
@@ -153,7 +153,7 @@ namespace GallaLia
         /// </summary>  
         public static List<ReportHistory> GetHistoryByReportId(NetworkInfo networkInfo, string ReportID)
         {
-            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "GetHistoryByReportId/" + ReportID);
             httpWebRequest.Method = "GET";
             httpWebRequest.Headers.Add("Username", networkInfo.userName);
@@ -175,7 +175,7 @@ namespace GallaLia
         /// </summary>  
         public static List<ReportHistory> GetHistoryByScheduledID(NetworkInfo networkInfo, int ScheduledID)
         {
-            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "GetHistoryByScheduledID/" + ScheduledID);
             httpWebRequest.Method = "GET";
             httpWebRequest.Headers.Add("Username", networkInfo.userName);
@@ -199,7 +199,7 @@ namespace GallaLia
         /// </summary>      
         public static Dictionary<string, string> AddFavouriteReport(NetworkInfo networkInfo, string ReportID, string UserID)
         {
-            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "AddFavouriteReport/" + ReportID + "/" + UserID);
             httpWebRequest.ContentType = "application/json";
             httpWebRequest.Method = "POST";
@@ -227,7 +227,7 @@ namespace GallaLia
         /// </summary> 
         public static Dictionary<string, string> DeleteFavouriteReport(NetworkInfo networkInfo, string UserID, string ReportID)
         {
-            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "DeleteFavouriteReport/" + UserID + "/" + ReportID);
             httpWebRequest.ContentType = "application/json";
             httpWebRequest.Method = "DELETE";
@@ -250,7 +250,7 @@ namespace GallaLia
         /// </summary>  
         public static List<string> ListFavouriteReports(NetworkInfo networkInfo, string UserID)
         {
-            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "ListFavouriteReports/" + UserID);
             httpWebRequest.Method = "GET";
             httpWebRequest.Headers.Add("Username", networkInfo.userName);
@@ -276,7 +276,7 @@ namespace GallaLia
         /// </summary>      
         public static Dictionary<string, string> AddNotification(NetworkInfo networkInfo, Notification Notification)
         {
-            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "AddNotification");
             httpWebRequest.ContentType = "application/json";
             httpWebRequest.Method = "POST";
@@ -307,7 +307,7 @@ namespace GallaLia
         /// </summary>      
         public static List<Notification> GetNotifications(NetworkInfo networkInfo)
         {
-            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "GetNotifications");
             httpWebRequest.Method = "GET";
             httpWebRequest.Headers.Add("Username", networkInfo.userName);
@@ -329,7 +329,7 @@ namespace GallaLia
         /// </summary> 
         public static Dictionary<string, string> DeleteNotification(NetworkInfo networkInfo, string NotificationId)
         {
-            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "DeleteNotification/" + NotificationId);
             httpWebRequest.ContentType = "application/json";
             httpWebRequest.Method = "DELETE";
@@ -355,7 +355,7 @@ namespace GallaLia
         /// </summary>      
         public static Dictionary<string, string> AddNotificationHistory(NetworkInfo networkInfo, NotificationHistory NotHist)
         {
-            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "AddNotificationHistory");
             httpWebRequest.ContentType = "application/json";
             httpWebRequest.Method = "POST";
@@ -386,7 +386,7 @@ namespace GallaLia
         /// </summary>  
         public static List<NotificationHistory> GetHistoryByNotificationId(NetworkInfo networkInfo, string NotificationID)
         {
-            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "GetHistoryByNotificationId/" + NotificationID);
             httpWebRequest.Method = "GET";
             httpWebRequest.Headers.Add("Username", networkInfo.userName);
@@ -413,7 +413,7 @@ namespace GallaLia
         /// </summary>      
         public static Dictionary<string, string> AddRecurringClub(NetworkInfo networkInfo, RecurringClub RecurringClub)
         {
-            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "AddRecurringClub");
             httpWebRequest.ContentType = "application/json";
             httpWebRequest.Method = "POST";
@@ -443,7 +443,7 @@ namespace GallaLia
         /// </summary>      
         public static List<RecurringClub> ListRecurringClubs(NetworkInfo networkInfo)
         {
-            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "ListRecurringClubs");
             httpWebRequest.Method = "GET";
             httpWebRequest.Headers.Add("Username", networkInfo.userName);
@@ -465,7 +465,7 @@ namespace GallaLia
         /// </summary> 
         public static Dictionary<string, string> DeleteRecurringClub(NetworkInfo networkInfo, string ClubId)
         {
-            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "DeleteRecurringClub/" + ClubId);
             httpWebRequest.ContentType = "application/json";
             httpWebRequest.Method = "DELETE";
@@ -491,7 +491,7 @@ namespace GallaLia
         /// </summary>      
         public static Dictionary<string, string> AddClubMember(NetworkInfo networkInfo, ClubMember ClubMember)
         {
-            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "AddClubMember");
             httpWebRequest.ContentType = "application/json";
             httpWebRequest.Method = "POST";
@@ -530,7 +530,7 @@ namespace GallaLia
         /// </summary>      
         public static List<ClubMember> ListClubMembersByClubs(NetworkInfo networkInfo, bool ReturnActions, bool ReturnPupilInfo, List<string> clubs)
         {
-            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "ListClubMembersByClubs/" + ReturnActions.ToString() + "/" + ReturnPupilInfo.ToString());
             httpWebRequest.ContentType = "application/json";
             httpWebRequest.Method = "POST";
@@ -561,7 +561,7 @@ namespace GallaLia
         /// </summary> 
         public static Dictionary<string, string> DeleteClubMember(NetworkInfo networkInfo, string ClubId, string PupilId)
         {
-            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "DeleteClubMember/" + ClubId + "/" + PupilId);
             httpWebRequest.ContentType = "application/json";
             httpWebRequest.Method = "DELETE";

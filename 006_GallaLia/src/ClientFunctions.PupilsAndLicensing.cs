@@ -56,7 +56,7 @@ namespace GallaLia
         public static Dictionary<string, string> ExpireScanCodes(NetworkInfo networkInfo)
         {
 
-            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             //Set the various webrequest objects
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "ExpireScanCodes");
             httpWebRequest.ContentType = "application/json";
@@ -83,7 +83,7 @@ namespace GallaLia
         public static List<Lic> GetLicences(NetworkInfo networkInfo)
         {
 
-            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             //Set the various webrequest objects
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "GetLicences");
             httpWebRequest.ContentType = "application/json";
@@ -108,7 +108,7 @@ namespace GallaLia
         public static string ImportLicences(NetworkInfo networkInfo, string LicString)
         {
 
-            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             //Set the various webrequest objects
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "ImportLicences");
             httpWebRequest.ContentType = "application/json";
@@ -145,7 +145,7 @@ namespace GallaLia
         public static Dictionary<string, string> AddPupilRecord(NetworkInfo networkInfo, SelvoNia.Structures.PupilRecord pupil)
             {
 
-            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             //Set the various webrequest objects
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "AddPupilRecord");
             httpWebRequest.ContentType = "application/json";
@@ -191,7 +191,7 @@ namespace GallaLia
         public static Dictionary<string, string> ChangePupil(NetworkInfo networkInfo, SelvoNia.Structures.PupilRecord pupil)
         {
 
-            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             //Set the various webrequest objects
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "ChangePupil");
             httpWebRequest.ContentType = "application/json";
@@ -222,7 +222,7 @@ namespace GallaLia
         public static Dictionary<string, string> UpdatePupilsByAdmissionsNumber(NetworkInfo networkInfo, List<SelvoNia.Structures.PupilRecord> pupils)
         {
 
-            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             //Set the various webrequest objects
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "UpdatePupilsByAdmissionsNumber");
             httpWebRequest.ContentType = "application/json";
@@ -253,7 +253,7 @@ namespace GallaLia
         public static Dictionary<string, string> UpdatePupilsByPersonID(NetworkInfo networkInfo, List<SelvoNia.Structures.PupilRecord> pupils)
         {
 
-            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             //Set the various webrequest objects
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "UpdatePupilsByPersonID");
             httpWebRequest.ContentType = "application/json";
@@ -292,7 +292,7 @@ namespace GallaLia
         public static Dictionary<string, string> DisablePupil(NetworkInfo networkInfo, string PupilID)
         {
 
-            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             //Set the various webrequest objects
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "DisablePupil/" + PupilID);
             httpWebRequest.ContentType = "application/json";
@@ -317,7 +317,7 @@ namespace GallaLia
         public static string GetPupilImage(NetworkInfo networkInfo, string Id)
         {
 
-            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             //Set the various webrequest objects
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "GetPupilImage/" + Id);
             httpWebRequest.Method = "GET";
@@ -338,7 +338,7 @@ namespace GallaLia
         public static string GetPupilCovert(NetworkInfo networkInfo, string EventId)
         {
 
-            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             //Set the various webrequest objects
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "GetPupilCovert/" + EventId);
             httpWebRequest.Method = "GET";
@@ -360,7 +360,7 @@ namespace GallaLia
         public static string GetDBSCovert(NetworkInfo networkInfo, string EventId)
         {
 
-            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             //Set the various webrequest objects
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "GetDBSCovert/" + EventId);
             httpWebRequest.Method = "GET";
@@ -382,7 +382,7 @@ namespace GallaLia
         public static List<string> GetUniqueChecks(NetworkInfo networkInfo)
         {
 
-            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             //Set the various webrequest objects
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "GetUniqueChecks");
             httpWebRequest.Method = "GET";
@@ -404,7 +404,7 @@ namespace GallaLia
         public static List<string> GetUniqueCustomFields(NetworkInfo networkInfo)
         {
 
-            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             //Set the various webrequest objects
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "GetUniqueCustomFields");
             httpWebRequest.Method = "GET";
@@ -434,7 +434,7 @@ namespace GallaLia
         public static Dictionary<string, string> ReplacePupilImage(NetworkInfo networkInfo, string PupilID, string PupilImage)
         {
 
-            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             //Set the various webrequest objects
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "ReplacePupilImage/" + PupilID);
             httpWebRequest.ContentType = "application/json";
@@ -480,7 +480,7 @@ namespace GallaLia
         public static Dictionary<string, string> UpdatePupilEvents(NetworkInfo networkInfo, List<SelvoNia.Structures.PupilEvent> PupilEvent)
         {
 
-            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             //Set the various webrequest objects
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "UpdatePupilEvents");
             httpWebRequest.ContentType = "application/json";
@@ -516,7 +516,7 @@ namespace GallaLia
         public static Dictionary<string, string> AddPupilLastActivityInformation(NetworkInfo networkInfo, List<SelvoNia.Structures.PupilRecord> PupilRecord)
         {
 
-            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             //Set the various webrequest objects
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "AddPupilLastActivityInformation");
             httpWebRequest.ContentType = "application/json";
@@ -552,7 +552,7 @@ namespace GallaLia
         public static Dictionary<string, string> DeletePupil(NetworkInfo networkInfo, string PupilId)
         {
 
-            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             //Set the various webrequest objects
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "DeletePupil/" + PupilId);
             httpWebRequest.ContentType = "application/json";
@@ -577,7 +577,7 @@ namespace GallaLia
         public static Dictionary<string, string> DeleteAllPupils(NetworkInfo networkInfo)
         {
 
-            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
             //Set the various webrequest objects
             HttpWebRequest httpWebRequest = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "DeleteAllPupils");
             httpWebRequest.ContentType = "application/json";

@@ -15,7 +15,7 @@ namespace GallaLia
         {
             //**** Ignores SSL Certificates on the client, but allows us to create using a self-signed certificate on the webserver ****//
             System.Net.ServicePointManager.ServerCertificateValidationCallback =
-                new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+                new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
 
             //**** Creates a wrapper for the HTTP Request over in the WebServer ****//
             HttpWebRequest request = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "AddCustomQuestion");
@@ -58,7 +58,7 @@ namespace GallaLia
         {
             //**** Ignores SSL Certificates on the client, but allows us to create using a self-signed certificate on the webserver ****//
             System.Net.ServicePointManager.ServerCertificateValidationCallback =
-                new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+                new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
 
             //**** Creates a wrapper for the HTTP Request over in the WebServer ****//
             HttpWebRequest request = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "DeleteCustomQuestion/" + QuestionId);
@@ -100,7 +100,7 @@ namespace GallaLia
         {
             //**** Ignores SSL Certificates on the client, but allows us to create using a self-signed certificate on the webserver ****//
             System.Net.ServicePointManager.ServerCertificateValidationCallback =
-                new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+                new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
 
             //**** Creates a wrapper for the HTTP Request over in the WebServer ****//
             HttpWebRequest request = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "IsCustomQuestionUsedInEvents/" + QuestionId);
@@ -131,7 +131,7 @@ namespace GallaLia
         {
             //**** Ignores SSL Certificates on the client, but allows us to create using a self-signed certificate on the webserver ****//
             System.Net.ServicePointManager.ServerCertificateValidationCallback =
-                new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+                new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
 
             //**** Creates a wrapper for the HTTP Request over in the WebServer ****//
             HttpWebRequest request = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "HasQuestionBeenUsed/" + QuestionId);
@@ -180,7 +180,7 @@ namespace GallaLia
         {
             //**** Ignores SSL Certificates on the client, but allows us to create using a self-signed certificate on the webserver ****//
             System.Net.ServicePointManager.ServerCertificateValidationCallback =
-                new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+                new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
 
             //**** Creates a wrapper for the HTTP Request over in the WebServer ****//
             HttpWebRequest request = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "LastDBSTableUpdate");
@@ -211,7 +211,7 @@ namespace GallaLia
         {
             //**** Ignores SSL Certificates on the client, but allows us to create using a self-signed certificate on the webserver ****//
             System.Net.ServicePointManager.ServerCertificateValidationCallback =
-                new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+                new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
 
             //**** Creates a wrapper for the HTTP Request over in the WebServer ****//
             HttpWebRequest request = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "AddReason");
@@ -254,7 +254,7 @@ namespace GallaLia
         {
             //**** Ignores SSL Certificates on the client, but allows us to create using a self-signed certificate on the webserver ****//
             System.Net.ServicePointManager.ServerCertificateValidationCallback =
-                new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+                new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
 
             //**** Ensure the StartDate String has no special/unwanted characters ****//
             string CleanStartDate = System.Net.WebUtility.HtmlEncode(StartDate.ToString("yyyy-MM-dd"));
@@ -315,7 +315,7 @@ namespace GallaLia
         {
             //**** Ignores SSL Certificates on the client, but allows us to create using a self-signed certificate on the webserver ****//
             System.Net.ServicePointManager.ServerCertificateValidationCallback =
-                new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+                new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
 
             //**** Creates a wrapper for the HTTP Request over in the WebServer ****//
             HttpWebRequest request = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "getColumns/" + Table);
@@ -346,7 +346,7 @@ namespace GallaLia
         {
             //**** Ignores SSL Certificates on the client, but allows us to create using a self-signed certificate on the webserver ****//
             System.Net.ServicePointManager.ServerCertificateValidationCallback =
-                new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+                new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
 
             //**** Creates a wrapper for the HTTP Request over in the WebServer ****//
             HttpWebRequest request = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "GetXMLData");
@@ -391,7 +391,7 @@ namespace GallaLia
         {
             //**** Ignores SSL Certificates on the client, but allows us to create using a self-signed certificate on the webserver ****//
             System.Net.ServicePointManager.ServerCertificateValidationCallback =
-                new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+                new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
 
             //**** Creates a wrapper for the HTTP Request over in the WebServer ****//
             HttpWebRequest request = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "GetXMLJoin");
@@ -462,7 +462,7 @@ namespace GallaLia
         {
             //**** Ignores SSL Certificates on the client, but allows us to create using a self-signed certificate on the webserver ****//
             System.Net.ServicePointManager.ServerCertificateValidationCallback =
-                new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+                new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
 
             //**** Ensure the StartDate String has no special/unwanted characters ****//
             string CleanStartDate = System.Net.WebUtility.HtmlEncode(StartDate.ToString("yyyy-MM-dd"));
@@ -497,7 +497,7 @@ namespace GallaLia
         {
             //**** Ignores SSL Certificates on the client, but allows us to create using a self-signed certificate on the webserver ****//
             System.Net.ServicePointManager.ServerCertificateValidationCallback =
-                new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+                new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
 
             //**** Creates a wrapper for the HTTP Request over in the WebServer ****//
             HttpWebRequest request = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "IsEmailInUse/" + Email + "/" + DBSID);
@@ -528,7 +528,7 @@ namespace GallaLia
         {
             //**** Ignores SSL Certificates on the client, but allows us to create using a self-signed certificate on the webserver ****//
             System.Net.ServicePointManager.ServerCertificateValidationCallback =
-                new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+                new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
 
             //**** Creates a wrapper for the HTTP Request over in the WebServer ****//
             HttpWebRequest request = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "GetAllUniqueEvacGroups");
@@ -559,7 +559,7 @@ namespace GallaLia
         {
             //**** Ignores SSL Certificates on the client, but allows us to create using a self-signed certificate on the webserver ****//
             System.Net.ServicePointManager.ServerCertificateValidationCallback =
-                new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+                new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
 
             //**** Creates a wrapper for the HTTP Request over in the WebServer ****//
             HttpWebRequest request = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "GetAllUniqueCustomFields");
@@ -590,7 +590,7 @@ namespace GallaLia
         {
             //**** Ignores SSL Certificates on the client, but allows us to create using a self-signed certificate on the webserver ****//
             System.Net.ServicePointManager.ServerCertificateValidationCallback =
-                new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+                new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
 
             //**** Creates a wrapper for the HTTP Request over in the WebServer ****//
             HttpWebRequest request = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "AddSite");
@@ -633,7 +633,7 @@ namespace GallaLia
         {
             //**** Ignores SSL Certificates on the client, but allows us to create using a self-signed certificate on the webserver ****//
             System.Net.ServicePointManager.ServerCertificateValidationCallback =
-                new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+                new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
 
             //**** Creates a wrapper for the HTTP Request over in the WebServer ****//
             HttpWebRequest request = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "DeleteSite/" + siteId);
@@ -677,7 +677,7 @@ namespace GallaLia
         public static List<SiteInfo> GetSites(NetworkInfo networkInfo)
         {
             //**** Ignores SSL Certificates on the client, but allows us to create using a self-signed certificate on the webserver ****//
-            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(AcceptAllCertifications);
+            System.Net.ServicePointManager.ServerCertificateValidationCallback = new System.Net.Security.RemoteCertificateValidationCallback(ValidateServerCertificate);
 
             //**** Creates a wrapper for the HTTP Request over in the WebServer ****//
             HttpWebRequest request = (HttpWebRequest)WebRequest.Create(networkInfo.baseUrl + "GetSites");

@@ -15,7 +15,7 @@ namespace GallaLia
 {
     public sealed partial class ClientFunctions
     {
-        private static bool AcceptAllCertifications(object sender, System.Security.Cryptography.X509Certificates.X509Certificate certification, System.Security.Cryptography.X509Certificates.X509Chain chain, System.Net.Security.SslPolicyErrors sslPolicyErrors)
+        private static bool ValidateServerCertificate(object sender, System.Security.Cryptography.X509Certificates.X509Certificate certification, System.Security.Cryptography.X509Certificates.X509Chain chain, System.Net.Security.SslPolicyErrors sslPolicyErrors)
         {
             return sslPolicyErrors == SslPolicyErrors.None;
         }
@@ -94,7 +94,7 @@ namespace GallaLia
 
         public static async Task<DateTime?> GetLatestVisitorSignInTimeByDBSIDAsync(NetworkInfo networkInfo, Guid dbsID)
         {
-            ServicePointManager.ServerCertificateValidationCallback = new RemoteCertificateValidationCallback(AcceptAllCertifications);
+            ServicePointManager.ServerCertificateValidationCallback = new RemoteCertificateValidationCallback(ValidateServerCertificate);
 
             String urlToPost = String.Format("{0}{1}/{2}", networkInfo.baseUrl, "GetLatestVisitorSignInTimeByDBSID", dbsID);
             HttpWebRequest webRequest = HttpWebRequest.CreateHttp(urlToPost);
