@@ -5,7 +5,7 @@ Imports System.Threading
 Imports GarbeRex
 Imports Xunit
 
-''' <summary>One test for each job of 008 (shared/JOBS.md), through its public calls and its controls on a form.</summary>
+''' <summary>One test for each job of 008, through its public calls and its controls on a form.</summary>
 Public Class JobTests
 
     <Fact>

@@ -16,7 +16,7 @@ Public Class KioskForm
 
     Public Sub New()
         ClientSize = New Size(1024, 600)
-        Dim Hidden = Sub(c As Control)
+        Dim AddHidden = Sub(c As Control)
                          c.Visible = False
                          Controls.Add(c)
                      End Sub
@@ -24,24 +24,24 @@ Public Class KioskForm
         For Each ControlName In {"lblEventsText", "lblSignInSignOutText", "lblcamerainstruction", "lblcountdown", "lblmessageheader",
                           "lbltimedmessage", "lblStaticMessage", "lblagreementtext", "lblPreviouslyAskedQuestions",
                           "lbllicienceinfo", "lblLanguageCaption"}
-            Hidden(New Label With {.Name = ControlName})
+            AddHidden(New Label With {.Name = ControlName})
         Next
         For Each ControlName In {"UserHealthCheckLabelControl", "lblKeyboardAnswer"}
-            Hidden(New LabelControl With {.Name = ControlName})
+            AddHidden(New LabelControl With {.Name = ControlName})
         Next
         For Each ControlName In {"PassportDashboardUserControl1", "CovidPassUserControl", "VisitorAcceptDeclineUserControl"}
-            Hidden(New UserControl With {.Name = ControlName})
+            AddHidden(New UserControl With {.Name = ControlName})
         Next
         For Each ControlName In {"TCCameraControl", "UserHealthTileControl", "VisitorAcceptDeclineTileControl", "tcLanguageSelection", "TCMaintGeneral"}
-            Hidden(New BaseCustomTileControl With {.Name = ControlName})
+            AddHidden(New BaseCustomTileControl With {.Name = ControlName})
         Next
-        Hidden(New Panel With {.Name = "pnlManualKeyboard"})
-        Hidden(New Panel With {.Name = "UserHealthCheckPanel"})
-        Hidden(New TextBox With {.Name = "txtpin"})
-        Hidden(New LabelControl With {.Name = "AgreementLabelControl", .Text = "I agree"})
-        Hidden(New MultiChoiceQuestion With {.Name = "ctrlMultiChoiceQuestion1"})
-        Hidden(New PupilGrid With {.Name = "grdPupils"})
-        Hidden(New BaseTileGridControl With {.Name = "AssetManagementGridControl"})
+        AddHidden(New Panel With {.Name = "pnlManualKeyboard"})
+        AddHidden(New Panel With {.Name = "UserHealthCheckPanel"})
+        AddHidden(New TextBox With {.Name = "txtpin"})
+        AddHidden(New LabelControl With {.Name = "AgreementLabelControl", .Text = "I agree"})
+        AddHidden(New MultiChoiceQuestion With {.Name = "ctrlMultiChoiceQuestion1"})
+        AddHidden(New PupilGrid With {.Name = "grdPupils"})
+        AddHidden(New BaseTileGridControl With {.Name = "AssetManagementGridControl"})
         Controls.Add(picLanguages)
 
         Dim SignInSignOut As New BaseCustomTileControl With {.Name = "TCSignInSignOut", .Dock = DockStyle.Right, .Width = 300}

@@ -14,7 +14,7 @@ Public Class RunningProgram
     Public Const CentralUrl As String = "https://localhost:18443/"
     Public Shared ReadOnly Root As String = FindRoot()
     Public ReadOnly RunFolder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "run-" + Guid.NewGuid().ToString("N"))).FullName
-    Friend Form As VelveVel.frmMain
+    Friend MainForm As VelveVel.frmMain
     Private ReadOnly standIns As New List(Of Process)
 
     Public Sub New()
@@ -23,8 +23,8 @@ Public Class RunningProgram
         Environment.SetEnvironmentVariable("SC_STATE_FILE", Path.Combine(RunFolder, "services.json"))
         Environment.SetEnvironmentVariable("PATH", Path.Combine(Root, "stubs", "ServiceControl") + ":" + Environment.GetEnvironmentVariable("PATH"))
         Dim datastore = StandIn("NorleTraDatastore")
-        Start(datastore, $"--url {DatastoreUrl} --user norletra --password LocalPass1 --state datastore.json --connection-file ""C:\ProgramData\NorleTra Ltd\NorleTra Core\1.0.0.0\ConnectionSettings.norleTra""", 18180)
-        Start(datastore, $"--url {CentralUrl} --user central --password CentralPass1 --state central.json", 18443)
+        Start(datastore, $"--url {DatastoreUrl} --user norletra --password LocalPass1 --state datastore.json --connection-file ""C:\ProgramData\NorleTra Ltd\NorleTra Core\1.0.0.0\ConnectionSettings.norleTra""", New Uri(DatastoreUrl).Port)
+        Start(datastore, $"--url {CentralUrl} --user central --password CentralPass1 --state central.json", New Uri(CentralUrl).Port)
         Start(StandIn("NorleTraSignIn"), "--url http://127.0.0.1:18099/ --user manager --password ManagerPass1", 18099)
         ' The machine has the Central Client service installed.
         ServiceTool("create", "NorleTraCentralClientService", "binPath=", "/opt/NorleTra/NorleTraCentralClientService.exe", "obj=", ".\NorleTra", "password=", "ServicePass1")
@@ -75,17 +75,17 @@ Public Class RunningProgram
                         auth.cmdOK.PerformClick()
                     End Sub
                 signIn.Start()
-                Form = New VelveVel.frmMain()
-                Application.Run(Form)
+                MainForm = New VelveVel.frmMain()
+                Application.Run(MainForm)
             End Sub)
         ui.SetApartmentState(ApartmentState.STA)
         ui.IsBackground = True
         ui.Start()
-        WaitFor(Function() Form IsNot Nothing AndAlso Form.IsHandleCreated AndAlso OnUi(Function() Form.CtrlCentralSettings1.HasLoaded))
+        WaitFor(Function() MainForm IsNot Nothing AndAlso MainForm.IsHandleCreated AndAlso OnUi(Function() MainForm.CtrlCentralSettings1.HasLoaded))
     End Sub
 
     Public Function OnUi(Of T)(work As Func(Of T)) As T
-        Return CType(Form.Invoke(work), T)
+        Return CType(MainForm.Invoke(work), T)
     End Function
 
     Public Function ServiceTool(ParamArray arguments As String()) As String
@@ -93,7 +93,7 @@ Public Class RunningProgram
     End Function
 
     Public Sub OnUi(work As Action)
-        Form.Invoke(work)
+        MainForm.Invoke(work)
     End Sub
 
     Public Shared Sub WaitFor(condition As Func(Of Boolean), Optional seconds As Integer = 30)
@@ -121,7 +121,7 @@ Public Class RunningProgram
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        If Form IsNot Nothing Then Form.Invoke(Sub() Application.ExitThread())
+        If MainForm IsNot Nothing Then MainForm.Invoke(Sub() Application.ExitThread())
         For Each server In standIns
             server.Kill()
         Next

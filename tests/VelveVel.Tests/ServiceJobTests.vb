@@ -12,7 +12,7 @@ Public Class ServiceJobTests
     End Sub
 
     Private Sub Click(target As Control)
-        program.OnUi(Sub() program.Form.BeginInvoke(Sub() target.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {EventArgs.Empty})))
+        program.OnUi(Sub() program.MainForm.BeginInvoke(Sub() target.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {EventArgs.Empty})))
     End Sub
 
     ''' <summary>
@@ -33,10 +33,10 @@ Public Class ServiceJobTests
 
     <Fact>
     Public Sub TheServiceIsInstalledWithTheGivenAccount()
-        Dim before = program.OnUi(Function() program.Form.ctrlServiceMonitor)
+        Dim before = program.OnUi(Function() program.MainForm.ctrlServiceMonitor)
         program.ServiceTool("delete", "NorleTraCentralClientService")
         Assert.False(VelveVel.CentralServiceInstaller.CheckServiceInstalled())
-        Click(program.Form.CtrlCentralSettings1.installButton)
+        Click(program.MainForm.CtrlCentralSettings1.installButton)
         RunningProgram.WaitFor(Function() program.OnUi(Function() Application.OpenForms.OfType(Of VelveVel.ServiceInstallerForm).Any(Function(f) f.Visible)))
         Click(program.OnUi(Function() Application.OpenForms.OfType(Of VelveVel.ServiceInstallerForm).First().installButton))
 
@@ -46,9 +46,9 @@ Public Class ServiceJobTests
 
         ' The Service Status page now shows the installed service, and its start button starts it.
         RunningProgram.WaitFor(Function() program.OnUi(Function() Not Application.OpenForms.OfType(Of VelveVel.ServiceInstallerForm).Any()))
-        Dim shown = program.OnUi(Function() program.Form.xtpService.Controls.OfType(Of VelveVel.ctrlServiceMonitor).Single())
+        Dim shown = program.OnUi(Function() program.MainForm.xtpService.Controls.OfType(Of VelveVel.ctrlServiceMonitor).Single())
         Assert.NotSame(before, shown)
-        program.OnUi(Sub() program.Form.objTabControl.SelectedTabPage = program.Form.xtpService)
+        program.OnUi(Sub() program.MainForm.objTabControl.SelectedTabPage = program.MainForm.xtpService)
         RunningProgram.WaitFor(Function() program.OnUi(Function() shown.serviceStatusLabel.Text) = "Service Status: Stopped")
         ClickUntil(shown, "Service Status: Running")
     End Sub
@@ -60,8 +60,8 @@ Public Class ServiceJobTests
         Using log As New EventLog("InV-Central Satellite Service", ".", "NorleTraCentralClientService")
             log.WriteEntry("Sync finished", EventLogEntryType.Information)
         End Using
-        Dim monitor = program.OnUi(Function() program.Form.ctrlServiceMonitor)
-        program.OnUi(Sub() program.Form.objTabControl.SelectedTabPage = program.Form.xtpService)
+        Dim monitor = program.OnUi(Function() program.MainForm.ctrlServiceMonitor)
+        program.OnUi(Sub() program.MainForm.objTabControl.SelectedTabPage = program.MainForm.xtpService)
         RunningProgram.WaitFor(Function() {"Service Status: Running", "Service Status: Stopped"}.Contains(program.OnUi(Function() monitor.serviceStatusLabel.Text)))
         If program.OnUi(Function() monitor.serviceStatusLabel.Text) = "Service Status: Running" Then ClickUntil(monitor, "Service Status: Stopped")
         ClickUntil(monitor, "Service Status: Running")

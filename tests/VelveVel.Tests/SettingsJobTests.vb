@@ -21,7 +21,7 @@ Public Class SeededProgram
         Next
         GallaLia.Central.ClientFunctions.CreateLocalSatelliteInfoAsync(Account, "North Site").Wait()
         StartProgram()
-        Dim page = Form.CtrlCentralSettings1
+        Dim page = MainForm.CtrlCentralSettings1
         Loaded = OnUi(Function() (page.swSyncStaff.IsOn, page.swSyncNonStaff.IsOn, page.tbSyncPersonnelInterval.Value,
                                   CStr(page.txtNorleTraCentralUsername.EditValue), page.txtHomeSiteName.Text, page.installButton.Enabled))
     End Sub
@@ -48,7 +48,7 @@ Public Class SettingsJobTests
 
     Public Sub New(program As SeededProgram)
         Me.program = program
-        settings = program.Form.CtrlCentralSettings1
+        settings = program.MainForm.CtrlCentralSettings1
     End Sub
 
     Private Shared Function CallPrivate(target As Object, name As String, ParamArray arguments As Object()) As Object
@@ -57,7 +57,7 @@ Public Class SettingsJobTests
 
     <Fact>
     Public Sub TheAboutPageShowsTheConnectionWithAMaskedPasswordAndTheToken()
-        Dim form = program.Form
+        Dim form = program.MainForm
         Assert.Equal(RunningProgram.DatastoreUrl, program.OnUi(Function() form.lblConnectionURL.Text))
         Assert.Equal("norletra", program.OnUi(Function() form.lblConnectionUsername.Text))
         Assert.Equal("**********", program.OnUi(Function() form.lblConnectionPassword.Text))
@@ -71,14 +71,14 @@ Public Class SettingsJobTests
 
     <Fact>
     Public Sub SigningInWithTheManagerAccountGivesThePermissionAndAWrongPasswordIsRefused()
-        Assert.True(program.Form.NorletraCentralManagerPermission)
+        Assert.True(program.MainForm.NorletraCentralManagerPermission)
         Assert.True(program.OnUi(Function() settings.swSyncDocuments.Enabled))
 
         Dim auth As VelveVel.AuthForm = program.OnUi(Function() New VelveVel.AuthForm With {.Visible = True})
         program.OnUi(Function()
                          auth.txtUsername.Text = "manager"
                          auth.txtPassword.Text = "wrong"
-                         Return program.Form.BeginInvoke(Sub() auth.cmdOK.PerformClick())
+                         Return program.MainForm.BeginInvoke(Sub() auth.cmdOK.PerformClick())
                      End Function)
         Assert.StartsWith("Unable to authenticate", program.NextMessage(""))
         Assert.NotEqual(DialogResult.OK, program.OnUi(Function() auth.DialogResult))
@@ -149,7 +149,7 @@ Public Class SettingsJobTests
                          settings.swVerboseLogging.EditValue = True
                          settings.swSyncDocuments.EditValue = True
                          settings.txtHomeSiteName.Text = "South Site"
-                         Return program.Form.BeginInvoke(Sub() CallPrivate(settings.confirmButton, "OnClick", EventArgs.Empty))
+                         Return program.MainForm.BeginInvoke(Sub() CallPrivate(settings.confirmButton, "OnClick", EventArgs.Empty))
                      End Function)
 
         Dim report = program.NextMessage("Issues whilst saving")
@@ -171,14 +171,14 @@ Public Class SettingsJobTests
     Public Sub SavingIsRefusedWithoutASiteNameAndStaffAndNonStaffCannotBothBeOff()
         program.OnUi(Function()
                          settings.txtHomeSiteName.Text = " "
-                         Return program.Form.BeginInvoke(Sub() CallPrivate(settings.confirmButton, "OnClick", EventArgs.Empty))
+                         Return program.MainForm.BeginInvoke(Sub() CallPrivate(settings.confirmButton, "OnClick", EventArgs.Empty))
                      End Function)
         Assert.Equal("You can't leave the Satellite name empty!", program.NextMessage("Invalid config"))
         program.OnUi(Sub() settings.txtHomeSiteName.Text = "North Site")
 
         program.OnUi(Function()
                          settings.swSyncStaff.EditValue = False
-                         Return program.Form.BeginInvoke(Sub() settings.swSyncNonStaff.EditValue = False)
+                         Return program.MainForm.BeginInvoke(Sub() settings.swSyncNonStaff.EditValue = False)
                      End Function)
         Assert.StartsWith("Both Sync Staff and Sync Non-Staff cannot be set to false", program.NextMessage("Invalid config"))
         RunningProgram.WaitFor(Function() program.OnUi(Function() settings.swSyncNonStaff.IsOn))
@@ -228,7 +228,7 @@ Public Class SettingsJobTests
 
     <Fact>
     Public Sub TheAccordionSwitchesBetweenThePages()
-        Dim form = program.Form
+        Dim form = program.MainForm
         Dim open = Function(element As String)
                        Return program.OnUi(Function()
                                                For Each row In CType(form.objNavBar.GetType().GetMethod("Rows", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form.objNavBar, Nothing), IEnumerable)
