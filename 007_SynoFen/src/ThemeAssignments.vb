@@ -150,7 +150,7 @@ Partial Public Class ThemeAssignments
         Dim CheckedColour As SkinElement = CurrentSkin("ToggleSwitch")
         Dim UnCheckedColour As New Color
         UnCheckedColour = Color.FromArgb(192, 0, 0)
-        ' The White scheme uses white for the unchecked colour; every other scheme uses dark red.
+        ' The high-contrast (white) scheme uses white for the unchecked colour; every other scheme uses dark red.
         If Me.CurrentTheme.CurrentColour = BelroZo.ICoreNorleTraTheme.ColourScheme.HIGH_CONTRAST Then
             UnCheckedColour = Color.White
         End If
@@ -351,7 +351,7 @@ Partial Public Class ThemeAssignments
         UserHealthCheckLabelControl.ForeColor = Color.FromArgb(Me.CurrentTheme.DefaultSecondaryFontColour)
         UserHealthCheckLabelControl.Font = New Font(Me.CurrentTheme.DefaultFont.Name, 16)
 
-        ' On the White scheme the health label text is forced to white instead of the secondary
+        ' On the high-contrast (white) scheme the health label text is forced to white instead of the secondary
         ' colour.
         If Me.CurrentTheme.CurrentColour = BelroZo.ICoreNorleTraTheme.ColourScheme.HIGH_CONTRAST Then
             UserHealthCheckLabelControl.ForeColor = Color.White
@@ -397,7 +397,7 @@ Partial Public Class ThemeAssignments
 
         Dim AgreementLabelControlColour As Color = Color.FromArgb(Me.CurrentTheme.DefaultSecondaryFontColour)
 
-        ' White-scheme overrides are applied after the shared colours above so they win. Only this
+        ' High-contrast (white) scheme overrides are applied after the shared colours above so they win. Only this
         ' scheme swaps the accept-agreement image, here to "pupil_tile_120x120pix_white.png".
         If Me.CurrentTheme.CurrentColour = BelroZo.ICoreNorleTraTheme.ColourScheme.HIGH_CONTRAST Then
             AgreementLabelControlColour = Color.White

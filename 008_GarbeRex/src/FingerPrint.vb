@@ -138,12 +138,12 @@ Public Class FingerPrint
         Return objret
     End Function
     Private Sub GetCurrentDeviceStatusBackground()
-        Dim intCurrentDeviceStatus = GetDeviceStatus()
+        Dim currentDeviceStatus = GetDeviceStatus()
         ' Failed polls leave PreviousDeviceStatus unchanged and raise nothing.
-        If intCurrentDeviceStatus.Success Then
-            If Me.PreviousDeviceStatus <> intCurrentDeviceStatus.ResultCode Then
-                PreviousDeviceStatus = intCurrentDeviceStatus.ResultCode
-                Debug.WriteLine(Date.Now & " : " & intCurrentDeviceStatus.ResultCode.ToString)
+        If currentDeviceStatus.Success Then
+            If Me.PreviousDeviceStatus <> currentDeviceStatus.ResultCode Then
+                PreviousDeviceStatus = currentDeviceStatus.ResultCode
+                Debug.WriteLine(Date.Now & " : " & currentDeviceStatus.ResultCode.ToString)
                 RaiseEvent DeviceStatusChanged()
             End If
         End If

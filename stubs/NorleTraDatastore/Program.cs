@@ -43,7 +43,7 @@ namespace NorleTraDatastore
     {
         // The day the NorleTra Central Client and Central Server licences expired: the <LICS> setting
         // lists the client licence with it, and LicenceExpiration answers it, so no licence is granted.
-        static readonly DateTime LicenceExpired = new DateTime(2024, 1, 31);
+        static readonly DateTime LicenceExpiryDate = new DateTime(2024, 1, 31);
 
         static string url, user, password, statePath;
         static State state;
@@ -94,7 +94,7 @@ namespace NorleTraDatastore
                 new XElement("CurrentLics",
                     new XElement("Lic",
                         new XElement("LicenceDescription", "NorleTra Central Client"),
-                        new XElement("ExpiryDate", LicenceExpired.ToString("yyyy-MM-ddTHH:mm:ss"))))).ToString();
+                        new XElement("ExpiryDate", LicenceExpiryDate.ToString("yyyy-MM-ddTHH:mm:ss"))))).ToString();
             SaveState();
         }
 
@@ -228,7 +228,7 @@ namespace NorleTraDatastore
                 case "GET NorleTraCentral/LicenceExpiration":
                     // As a licence server: the licence expired, so the answer is a date in the past.
                     Authorise(request);
-                    return LicenceExpired;
+                    return LicenceExpiryDate;
                 default:
                     throw new HttpError(404);
             }
