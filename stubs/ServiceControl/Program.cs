@@ -6,6 +6,7 @@ using System;
 using System.Collections.Generic;
 using System.Diagnostics;
 using System.Linq;
+using System.ServiceProcess;
 
 namespace ServiceControl
 {
@@ -90,7 +91,7 @@ namespace ServiceControl
 
         static int Start(List<ServiceRecord> services, ServiceRecord service)
         {
-            if (service.StateAt(DateTime.UtcNow) != 1) return Fail("StartService", 1056);
+            if (service.StateAt(DateTime.UtcNow) != ServiceControllerStatus.Stopped) return Fail("StartService", 1056);
             service.HeadFor("Running", DateTime.UtcNow, PendingTime);
             store.Save(services);
             WriteServiceEvent(service.Name, "Service started");
@@ -100,9 +101,9 @@ namespace ServiceControl
 
         static int Stop(List<ServiceRecord> services, ServiceRecord service)
         {
-            int state = service.StateAt(DateTime.UtcNow);
-            if (state == 1) return Fail("ControlService", 1062);
-            if (state != 4) return Fail("ControlService", 1061);
+            var state = service.StateAt(DateTime.UtcNow);
+            if (state == ServiceControllerStatus.Stopped) return Fail("ControlService", 1062);
+            if (state != ServiceControllerStatus.Running) return Fail("ControlService", 1061);
             service.HeadFor("Stopped", DateTime.UtcNow, PendingTime);
             store.Save(services);
             WriteServiceEvent(service.Name, "Service stopped");
@@ -138,17 +139,17 @@ namespace ServiceControl
 
         static void PrintStatus(ServiceRecord service)
         {
-            int state = service.StateAt(DateTime.UtcNow);
+            var state = service.StateAt(DateTime.UtcNow);
             Console.WriteLine();
             Console.WriteLine($"SERVICE_NAME: {service.Name}");
             Console.WriteLine("        TYPE               : 10  WIN32_OWN_PROCESS");
-            Console.WriteLine($"        STATE              : {state}  {StateNames[state]}");
-            Console.WriteLine(state == 4 ? "                                (STOPPABLE, NOT_PAUSABLE, ACCEPTS_SHUTDOWN)"
+            Console.WriteLine($"        STATE              : {(int)state}  {StateNames[(int)state]}");
+            Console.WriteLine(state == ServiceControllerStatus.Running ? "                                (STOPPABLE, NOT_PAUSABLE, ACCEPTS_SHUTDOWN)"
                                          : "                                (NOT_STOPPABLE, NOT_PAUSABLE, IGNORES_SHUTDOWN)");
             Console.WriteLine("        WIN32_EXIT_CODE    : 0  (0x0)");
             Console.WriteLine("        SERVICE_EXIT_CODE  : 0  (0x0)");
             Console.WriteLine("        CHECKPOINT         : 0x0");
-            Console.WriteLine($"        WAIT_HINT          : 0x{(state == 2 || state == 3 ? (int)PendingTime.TotalMilliseconds : 0):x}");
+            Console.WriteLine($"        WAIT_HINT          : 0x{(state == ServiceControllerStatus.StartPending || state == ServiceControllerStatus.StopPending ? (int)PendingTime.TotalMilliseconds : 0):x}");
             Console.WriteLine();
         }
 

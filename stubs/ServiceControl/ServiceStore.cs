@@ -7,6 +7,7 @@ using System.IO;
 using System.Linq;
 using System.Runtime.Serialization;
 using System.Runtime.Serialization.Json;
+using System.ServiceProcess;
 using System.Threading;
 
 namespace ServiceControl
@@ -23,12 +24,12 @@ namespace ServiceControl
         /// <summary>When the service reaches Target (UTC, round-trip format); before that it is pending.</summary>
         [DataMember(Order = 5)] public string ReachedAt;
 
-        /// <summary>The ServiceControllerStatus number at the given moment: 1 Stopped, 2 StartPending, 3 StopPending, 4 Running.</summary>
-        public int StateAt(DateTime utcNow)
+        /// <summary>The service's status at the given moment.</summary>
+        public ServiceControllerStatus StateAt(DateTime utcNow)
         {
             bool pending = utcNow < DateTime.Parse(ReachedAt, null, System.Globalization.DateTimeStyles.RoundtripKind);
-            if (Target == "Running") return pending ? 2 : 4;
-            return pending ? 3 : 1;
+            if (Target == "Running") return pending ? ServiceControllerStatus.StartPending : ServiceControllerStatus.Running;
+            return pending ? ServiceControllerStatus.StopPending : ServiceControllerStatus.Stopped;
         }
 
         public void HeadFor(string target, DateTime utcNow, TimeSpan pendingTime)
