@@ -471,8 +471,8 @@ Namespace SoftwareUpdaterConsoleService
         
         ''' <summary>
         ''' Unordered members are written first, alphabetically, then the ordered ones by number.
-        ''' The sequence is LastSuccessfulToken, NorleTraAnywhereID, NorleTraAnywhereName,
-        ''' LastFailedToken (3), NorleTraVersion (4). Adding an Order to any of the first three
+        ''' The sequence is NorleTraAnywhereID, NorleTraAnywhereName, LastSuccessfulToken (2),
+        ''' LastFailedToken (3), NorleTraVersion (4). Adding an Order to either of the first two
         ''' changes that sequence.
         ''' </summary>
         Private NorleTraAnywhereIDField As Integer
@@ -531,7 +531,7 @@ Namespace SoftwareUpdaterConsoleService
         ''' element rather than omitted. Removing IsRequired would not change how Nothing is
         ''' written, since EmitDefaultValue stays on.
         ''' </summary>
-        <System.Runtime.Serialization.DataMemberAttribute(IsRequired:=true)>  _
+        <System.Runtime.Serialization.DataMemberAttribute(IsRequired:=true, Order:=2)>  _
         Public Property LastSuccessfulToken() As System.Nullable(Of Date)
             Get
                 Return Me.LastSuccessfulTokenField
