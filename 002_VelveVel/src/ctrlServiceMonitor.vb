@@ -5,6 +5,8 @@ Public Class ctrlServiceMonitor
     Private centralMonitor As ServiceMonitor
     Private refreshStatusPeriodicallyTask As Task
     Private refreshEventsPeriodicallyTask As Task
+    Private loopCancellation As System.Threading.CancellationTokenSource = New System.Threading.CancellationTokenSource()
+    Private currentAppLog As EventLog
 
     Private gridState As GridControlState = New GridControlState({New GridControlState.ViewDescriptor("", "Index")})
     ''' <summary>
@@ -23,6 +25,10 @@ Public Class ctrlServiceMonitor
     Private Sub loaded(sender As Object, e As EventArgs) Handles Me.Load
         Me.Init()
     End Sub
+    Private Sub ctrlServiceMonitor_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        loopCancellation.Cancel()
+        If currentAppLog IsNot Nothing Then currentAppLog.Dispose()
+    End Sub
     Public Sub Init()
 
         ' Init expects the control to sit on a frmMain. With no parent form yet, mainForm is
@@ -35,7 +41,7 @@ Public Class ctrlServiceMonitor
         ' give the UI 0.5s to settle first, so we don't block it
         Task.Run(Async Sub()
                      Await Task.Delay(500)
-                     UpdateEventsGrid()
+                     GridControl1.Invoke(Sub() UpdateEventsGrid())
                      GridControl1.Invoke(Sub()
                                              'Update the scroll pos and index
                                              eventGridView.SortInfo.Add(New DevExpress.XtraGrid.Columns.GridColumnSortInfo(eventTimeColumn, DevExpress.Data.ColumnSortOrder.Descending))
@@ -53,12 +59,12 @@ Public Class ctrlServiceMonitor
                                          End Sub)
                      'Start periodic refresh of event grid
                      refreshEventsPeriodicallyTask = New TaskFactory().StartNew(Async Function()
-                                                                                    While (True)
+                                                                                    While Not loopCancellation.IsCancellationRequested
                                                                                         Try
                                                                                             ' Waits 15000 ms, which is 15 s. The delay comes
                                                                                             ' before the update, so the first periodic reload
                                                                                             ' happens 15 s after the initial load.
-                                                                                            Await Task.Delay(15000)
+                                                                                            Await Task.Delay(15000, loopCancellation.Token)
                                                                                             Await UpdateGridWithState()
                                                                                         Catch
                                                                                             'Ignore and try again...
@@ -86,7 +92,7 @@ Public Class ctrlServiceMonitor
             ' stored task does not track the loop, and LongRunning covers only the part before
             ' that Await.
             refreshStatusPeriodicallyTask = New TaskFactory().StartNew(Async Function()
-                                                                           While (True)
+                                                                           While Not loopCancellation.IsCancellationRequested
                                                                                Try
                                                                                    ' The label click is detached during each poll so a
                                                                                    ' click cannot start a second refresh at the same
@@ -94,13 +100,12 @@ Public Class ctrlServiceMonitor
                                                                                    RemoveHandler serviceStatusLabel.Click, AddressOf serviceStatusLabel_Click
                                                                                    RefreshServiceStatus()
                                                                                    AddHandler serviceStatusLabel.Click, AddressOf serviceStatusLabel_Click
-                                                                                   ' Waits 5000 ms, which is 5 s between polls. If
-                                                                                   ' RefreshServiceStatus throws, this delay is skipped
-                                                                                   ' and the next poll starts at once.
-                                                                                   Await Task.Delay(5000)
                                                                                Catch
                                                                                    'Ignore and try again...
                                                                                End Try
+                                                                               ' Waits 5000 ms, which is 5 s between polls, also
+                                                                               ' when RefreshServiceStatus throws.
+                                                                               Await Task.Delay(5000)
                                                                            End While
                                                                        End Function, TaskCreationOptions.LongRunning)
         End If
@@ -159,7 +164,10 @@ Public Class ctrlServiceMonitor
         appLog.Log = "InV-Central Satellite Service"
         appLog.Source = "NorleTraCentralClientService"
         ' The columns bind to the EventLogEntry properties TimeWritten, EntryType and Message.
+        Dim previousLog As EventLog = currentAppLog
         Me.GridControl1.DataSource = appLog.Entries
+        currentAppLog = appLog
+        If previousLog IsNot Nothing Then previousLog.Dispose()
 
     End Sub
     Private Sub EventGridView_FocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles eventGridView.FocusedRowChanged
@@ -167,9 +175,9 @@ Public Class ctrlServiceMonitor
     End Sub
 
     Private Sub ShowEventMessage(rowHandle As Integer)
-        ' If the handle does not map to an EventLogEntry, TryCast gives Nothing and reading
-        ' Message throws.
-        Me.MemoEdit1.Text = TryCast(Me.eventGridView.GetRow(rowHandle), EventLogEntry).Message
+        ' If the handle does not map to an EventLogEntry, TryCast gives Nothing and the
+        ' message box is cleared.
+        Me.MemoEdit1.Text = TryCast(Me.eventGridView.GetRow(rowHandle), EventLogEntry)?.Message
     End Sub
 
     Private Sub EventGridView_EndSorting(sender As Object, e As EventArgs) Handles eventGridView.EndSorting
@@ -315,7 +323,7 @@ Public Class ctrlServiceMonitor
         ' semaphore has one slot and is not reentrant.
         Using releaser = labelSemaphore.EnterAsync.GetAwaiter.GetResult
             Dim status = centralMonitor.Status
-            If status <> ServiceProcess.ServiceControllerStatus.Running OrElse Not status = ServiceProcess.ServiceControllerStatus.Stopped Then
+            If status <> ServiceProcess.ServiceControllerStatus.Running AndAlso Not status = ServiceProcess.ServiceControllerStatus.Stopped Then
                 ' This task does not take labelSemaphore, so its repaint can land after updates
                 ' made later by other code.
                 Task.Run(Async Function()
