@@ -135,8 +135,9 @@ Class frmMain
 
         If GetConnectionToServiceResult.Success = False Then
             DevExpress.XtraEditors.XtraMessageBox.Show("An error has occured: " & GetConnectionToServiceResult.Exception, "Unable to connect", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            ' Application.Exit does not end this method; execution carries on below it.
+            ' Application.Exit does not end this method, so it returns here.
             Application.Exit()
+            Return
         Else
             lblConnectionURL.Text = GetConnectionToServiceResult.NetworkDetails.baseUrl
             lblConnectionUsername.Text = GetConnectionToServiceResult.NetworkDetails.userName
@@ -148,6 +149,7 @@ Class frmMain
             Using MyLoginForm As New AuthForm
                 If MyLoginForm.ShowDialog() <> DialogResult.OK Then
                     Application.Exit()
+                    Return
                 End If
                 Me.NorletraCentralManagerPermission = MyLoginForm.NorletraCentralManagerPermission
             End Using
@@ -237,12 +239,14 @@ Class frmMain
         Catch ex As DatastoreAuthException
             XtraMessageBox.Show("Failed to authenticate with local system. The application will now close.", "Authentication Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Application.Exit()
+            Return
         Catch ex As Exception
             XtraMessageBox.Show("An error has occured:" & Environment.NewLine & Environment.NewLine & ex.ToString(), "Error loading config", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Application.Exit()
+            Return
         End Try
 
-        ' Also reached after the catch blocks, since Application.Exit does not return.
+        ' Reached only when no load task failed.
         Me.CtrlCentralSettings1.EnableToggles()
         Me.CtrlCentralSettings1.HasLoaded = True
         Me.Activate()
