@@ -46,8 +46,11 @@ Public Class ServiceConnection
         Dim encryptedConnSettings As New EncryptedConnectionSettings
         Dim serializer As New XmlSerializer(encryptedConnSettings.GetType)
 
-        encryptedConnSettings = serializer.Deserialize(reader)
-        reader.Close()
+        Try
+            encryptedConnSettings = serializer.Deserialize(reader)
+        Finally
+            reader.Close()
+        End Try
 
 
         result.NetworkDetails = New NetworkInfo
