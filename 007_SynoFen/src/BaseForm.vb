@@ -159,7 +159,13 @@ Public Class BaseForm
 				Return Nothing
 			End If
 
-			Return TileControl.Groups.Item(0).GetTileItemByName(ControlCaption)
+			For Each Item As TileItem In TileControl.Groups.Item(0).Items
+				If Item.Text = ControlCaption Then
+					Return Item
+				End If
+			Next
+
+			Return Nothing
 		End Function
 
 		Public Function GetTileByName(TileControl As TileControl, ControlName As String) As TileItem Implements IBaseForm.GetTileByName

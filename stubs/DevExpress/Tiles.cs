@@ -88,6 +88,8 @@ namespace DevExpress.XtraEditors
         public string Name { get; set; }
         public int Id { get; set; }
         public TileItemElementCollection Elements { get; }
+        /// <summary>The caption: the text of the first element.</summary>
+        public string Text => Elements.Count > 0 ? Elements[0].Text : null;
         public TileItemAppearances AppearanceItem { get; } = new TileItemAppearances();
         public TileItemSize ItemSize { get => itemSize; set { itemSize = value; Changed(); } }
         public bool Enabled { get => enabled; set { enabled = value; Changed(); } }
