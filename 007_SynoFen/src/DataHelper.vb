@@ -245,7 +245,7 @@ Public Class DataHelper
             ' 0. Parsing follows the current culture.
             Dim wkVal As Int16
 
-            Int16.TryParse(ValueToCheck, wkVal)
+            Int16.TryParse(IIf(ValueToCheck Is DBNull.Value, 0, ValueToCheck), wkVal)
             Return wkVal
 
         ElseIf DataType Is GetType(Int32) Then
@@ -258,25 +258,25 @@ Public Class DataHelper
         ElseIf DataType Is GetType(Int64) Then
             Dim wkVal As Int64
 
-            Int64.TryParse(ValueToCheck, wkVal)
+            Int64.TryParse(IIf(ValueToCheck Is DBNull.Value, 0, ValueToCheck), wkVal)
             Return wkVal
 
         ElseIf DataType Is GetType(Decimal) Then
             Dim wkVal As Decimal
 
-            Decimal.TryParse(ValueToCheck, wkVal)
+            Decimal.TryParse(IIf(ValueToCheck Is DBNull.Value, 0, ValueToCheck), wkVal)
             Return wkVal
 
         ElseIf DataType Is GetType(Single) Then
             Dim wkVal As Single
 
-            [Single].TryParse(ValueToCheck, wkVal)
+            [Single].TryParse(IIf(ValueToCheck Is DBNull.Value, 0, ValueToCheck), wkVal)
             Return wkVal
 
         ElseIf DataType Is GetType(Double) Then
             Dim wkVal As Double
 
-            [Double].TryParse(ValueToCheck, wkVal)
+            [Double].TryParse(IIf(ValueToCheck Is DBNull.Value, 0, ValueToCheck), wkVal)
             Return wkVal
 
         ElseIf DataType Is GetType(Byte()) Then
@@ -306,7 +306,7 @@ Public Class DataHelper
 
             ' Class-typed properties that are still Nothing are given new instances before any
             ' field is set.
-            If Prop.PropertyType.IsClass Then
+            If Prop.PropertyType.IsClass AndAlso Prop.PropertyType IsNot GetType(System.String) Then
                 If Prop.GetValue(wkClass) Is Nothing Then
                     ' Add a new instance of the property's class type
                     Prop.SetValue(wkClass, Activator.CreateInstance(Prop.PropertyType))
@@ -538,7 +538,7 @@ Public Class DataHelper
                         Next
                     Else
                         If wkFieldType.GetInterface(GetType(System.Collections.IList).FullName) Is Nothing Then
-                            dr(GetOverriddenFieldName(wkSubstructureField.Name, overriddenColumnNames)) = elem.GetType.GetField(wkSubstructureField.Name).GetValue(elem)
+                            dr(GetOverriddenFieldName(wkSubstructureField.Name, overriddenColumnNames)) = If(elem.GetType.GetField(wkSubstructureField.Name).GetValue(elem), DBNull.Value)
 
                             If dt.Columns(GetOverriddenFieldName(wkSubstructureField.Name, overriddenColumnNames)) Is Nothing Then
                                 dt.Columns.Add(GetOverriddenFieldName(wkSubstructureField.Name, overriddenColumnNames), wkFieldType)
