@@ -43,7 +43,9 @@ Public Class DragDropImageChildControl
         If EnableResize Then
             ' Drawn after the picture so the handle stays on top. The 32-pixel glyph sits one
             ' pixel in from the bottom-right edge, e.g. at (167, 67) on a 200x100 element.
-            e.Graphics.DrawImage(ResizeImage(My.Resources.ResizeGlyph, 32, 32, False), New Point(Me.Size.Width - 33, Me.Size.Height - 33))
+            Using glyph As Image = My.Resources.ResizeGlyph, resizedGlyph As Image = ResizeImage(glyph, 32, 32, False)
+                e.Graphics.DrawImage(resizedGlyph, New Point(Me.Size.Width - 33, Me.Size.Height - 33))
+            End Using
         End If
 
     End Sub
