@@ -170,7 +170,7 @@ Partial Public Class ThemeAssignments
             Sub(s As Object, e As ChangingEventArgs)
                 ' The colour is chosen from the value being switched to, before that value is
                 ' committed. Refresh then repaints the switch with the new skin colour.
-                If e.NewValue = False Then
+                If e.NewValue = True Then
                     Dim CheckColour As New Color
                     CheckColour = Color.FromArgb(0, 192, 0)
                     If Me.CurrentTheme.CurrentColour = BelroZo.ICoreNorleTraTheme.ColourScheme.HIGH_CONTRAST Then
@@ -589,6 +589,8 @@ Partial Public Class ThemeAssignments
         Dim BackGroundImageGraphics As Graphics = Graphics.FromImage(BackGroundImage)
         'Now draw into the bitmap at 0,0 the same background image that we have loaded into the panel
         BackGroundImageGraphics.DrawImage(ParentControlTakeImage, New Point(-ChildControl.Location.X, -ChildControl.Location.Y))
+        BackGroundImageGraphics.Dispose()
+        ParentControlTakeImage.Dispose()
         'Set the background image for the child control
         ChildControl.BackgroundImage = BackGroundImage
 
