@@ -38,11 +38,12 @@ Public Class UserThemeShared
             ' XmlSerializer writes the public read/write properties and ignores the
             ' DataContract and DataMember attributes. The StreamWriter replaces any existing
             ' file at the path.
-            Dim ObjectWriter As New StreamWriter(ActiveSkinFilePath)
-            Dim SkinSerializer As New Serialization.XmlSerializer(GetType(UserThemeTemplate))
+            Using ObjectWriter As New StreamWriter(ActiveSkinFilePath)
+                Dim SkinSerializer As New Serialization.XmlSerializer(GetType(UserThemeTemplate))
 
-            SkinSerializer.Serialize(ObjectWriter, ActiveSkin)
-            ObjectWriter.Close()
+                SkinSerializer.Serialize(ObjectWriter, ActiveSkin)
+                ObjectWriter.Close()
+            End Using
             Return True
         Catch ex As Exception
             MsgBox(ex.ToString)
