@@ -179,10 +179,16 @@ Public Class ctrlFingerPrintEnrollment
                         Dim objFinger As FingerprintDetails = FingerprintDetailsCollection.Find(Function(f) f.FingerPrintType = CurrentFinger)
                         ' The template is built in ANSI format from the captured image.
                         Dim fmdResult As DPUruNet.DataResult(Of DPUruNet.Fmd) = DPUruNet.FeatureExtraction.CreateFmdFromFid(result.Data, DPUruNet.Constants.Formats.Fmd.ANSI)
+                        If fmdResult.ResultCode <> DPUruNet.Constants.ResultCode.DP_SUCCESS Then
+                            Me.AllowFingerPrintToBeRead = True
+                            Exit Sub
+                        End If
                         objFinger.FingerPrintRegistrationList.Add(New FingerprintDetails.FingerPrintRegistrationInfo() With {.DateRegistered = DateTime.Now, .FMD = fmdResult.Data})
                         ' If the capture has several views, the last one stays in the picture box.
                         For Each objFIV As DPUruNet.Fid.Fiv In result.Data.Views
+                            Dim objOldImage As System.Drawing.Image = Me.PictureBox1.Image
                             Me.PictureBox1.Image = FingerPrint.CreateBitmap(objFIV.RawImage, objFIV.Width, objFIV.Height)
+                            If objOldImage IsNot Nothing Then objOldImage.Dispose()
                         Next
 
                         lblFingerProcessToUse.Text = "Please Lift Your Finger"
