@@ -72,6 +72,7 @@ Public Class CleanPrintQueue
           ' Pausing first keeps the printer from taking jobs while the queue is emptied; it is
           ' resumed afterwards.
           Printer.InvokeMethod("Pause", Nothing)
+          Try
           Using PrinterServer As New PrintServer
             Using PrintQueue = New PrintQueue(PrinterServer, DefaultPrinter.PrinterDetails.PrinterName, PrintSystemDesiredAccess.UsePrinter)
               For Each Job In PrintQueue.GetPrintJobInfoCollection
@@ -82,7 +83,9 @@ Public Class CleanPrintQueue
               Next
             End Using
           End Using
+          Finally
           Printer.InvokeMethod("Resume", Nothing)
+          End Try
         Next
       End Using
 
@@ -114,6 +117,7 @@ Public Class CleanPrintQueue
     If DefaultPrinterCheck Then
 
       'Collect the default printer print queue details and clear them as required.
+      Try
       Dim ManagementScope As New ManagementScope(ManagementPath.DefaultPath)
       ManagementScope.Connect()
       Dim NumberOfJobsCleared As Integer = 0
@@ -132,6 +136,7 @@ Public Class CleanPrintQueue
               Me.CleanPrintQueueData.LastPrintQueueCleanupSuccess = False
               Me.CleanPrintQueueData.LastPrintQueueFailureDateTime = DateTime.Now
             End Try
+            Try
             If PrintQueueCleanupCheck Then
               Using PrinterServer As New PrintServer
                 Dim DefaultPrinterName As String = DefaultPrinter.PrinterDetails.PrinterName.Replace("\", "\\")
@@ -153,6 +158,12 @@ Public Class CleanPrintQueue
                 End Using
               End Using
             End If
+            Catch ex As Exception
+              PrintQueueCleanupCheck = False
+              RaiseEvent CheckPrintQueueResult(Me, New CheckPrintQueueResultEventArgs With {.Success = False, .Exception = String.Format("Unable To Clear Print Queue. Exception Thrown: {0}. " & Environment.NewLine & "Computer Name: {1}" & Environment.NewLine & "Default Printer Name: {2}", ex.ToString(), My.Computer.Name, DefaultPrinter.PrinterDetails.PrinterName)})
+              Me.CleanPrintQueueData.LastPrintQueueCleanupSuccess = False
+              Me.CleanPrintQueueData.LastPrintQueueFailureDateTime = DateTime.Now
+            End Try
             Try
               Printer.InvokeMethod("Resume", Nothing)
             Catch ex As Exception
@@ -168,6 +179,11 @@ Public Class CleanPrintQueue
           Next
         End Using
       End If
+      Catch ex As Exception
+        RaiseEvent CheckPrintQueueResult(Me, New CheckPrintQueueResultEventArgs With {.Success = False, .Exception = String.Format("Unable To Check Print Queue. Exception Thrown: {0}. " & Environment.NewLine & "Computer Name: {1}" & Environment.NewLine & "Default Printer Name: {2}", ex.ToString(), My.Computer.Name, DefaultPrinter.PrinterDetails.PrinterName)})
+        Me.CleanPrintQueueData.LastPrintQueueCleanupSuccess = False
+        Me.CleanPrintQueueData.LastPrintQueueFailureDateTime = DateTime.Now
+      End Try
 
       ' Each pass starts the next, so checks repeat about every thirty seconds plus the time the
       ' cleanup takes.
