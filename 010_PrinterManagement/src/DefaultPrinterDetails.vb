@@ -52,6 +52,7 @@ Public Class DefaultPrinterDetails
 
         ' Any WMI failure is swallowed and the event below still fires. Fields set before the
         ' failure keep their new values while the rest keep the previous reading.
+        Do
         Try
 
             'Looks pretty obvious what it does, but if not:
@@ -124,10 +125,9 @@ Public Class DefaultPrinterDetails
 
         'Otherwise get the details again in 5 seconds - we constantly monitor in the background
         Await Task.Delay(5000)
-        ' This calls the parameterless overload, which passes False, so polling goes on
-        ' indefinitely. Each pass awaits the next, so the task from continuous mode does not
+        ' Polling goes on indefinitely in this loop, so the task from continuous mode does not
         ' complete while polling runs.
-        Return Await CollectPrinterDetails()
+        Loop
 
     End Function
 
