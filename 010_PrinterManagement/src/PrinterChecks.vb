@@ -96,9 +96,11 @@ New ApprovedPrinterRegistryLocations With
                 Try
                     ' A missing subkey makes OpenSubKey return Nothing, and a missing value makes
                     ' CStr give Nothing. Both then throw and are reported as False.
+                    Using paperSizeKey As RegistryKey =
+                            GetRegistryKeyFromHive(s.RegistryHiveToApplySettingsFrom) _
+                                .OpenSubKey(s.RegistryKeyToApplySettingsFrom)
                     Dim currentPaperSize As String =
-                            CStr(GetRegistryKeyFromHive(s.RegistryHiveToApplySettingsFrom) _
-                                .OpenSubKey(s.RegistryKeyToApplySettingsFrom) _
+                            CStr(paperSizeKey _
                                 .GetValue(s.PaperSizeRegistryKeyName))
 
                     ' The comparison ignores case, so a stored "62MM" matches "62mm".
@@ -108,6 +110,7 @@ New ApprovedPrinterRegistryLocations With
                         Return False
 
                     End If
+                    End Using
                 Catch ex As Exception
                     Return False
                 End Try
@@ -185,13 +188,16 @@ New ApprovedPrinterRegistryLocations With
                 ' these values is skipped.
                 If Convert.ToBoolean(PrinterObject("Local")) AndAlso Convert.ToBoolean(PrinterObject("Default")) Then
                     PrinterObject.SetPropertyValue("WorkOffline", ShouldWorkOffline)
+                    ' Put runs only for the printer whose value was changed.
+                    PrinterObject.Put()
                 End If
-                ' Put runs for every printer, so unchanged printers are written back as well.
-                PrinterObject.Put()
+                PrinterObject.Dispose()
             Next
 
             SpoolerScope = Nothing
             SpoolerQuery = Nothing
+            SpoolerCollection.Dispose()
+            SpoolerSearcher.Dispose()
             SpoolerCollection = Nothing
             SpoolerSearcher = Nothing
         Catch ex As Exception
