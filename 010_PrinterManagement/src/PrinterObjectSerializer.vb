@@ -5,9 +5,10 @@ Public Class PrinterObjectSerializer
         ' The second argument is the default XML namespace for the output, so the file path is
         ' also used as that namespace.
         Dim xmlSerializer As New XmlSerializer(GetType(T), OutputFilePath)
-        Dim myWriter As New StreamWriter(OutputFilePath)
-        xmlSerializer.Serialize(myWriter, item)
-        myWriter.Close()
+        Using myWriter As New StreamWriter(OutputFilePath)
+            xmlSerializer.Serialize(myWriter, item)
+            myWriter.Close()
+        End Using
     End Sub
 
     Public Shared Function Serialize(Of T)(ByVal item As T) As String
