@@ -70,7 +70,7 @@ Public Class PrinterSettingsProcessor
                 ' is not approved.
                 If String.IsNullOrWhiteSpace(_DefaultPrinter) = False Then
                     Dim __registrySourcePrinterSettingData As New List(Of PrinterSettingsData)
-                    ' A missing file marks the first run. Only such a pass writes the file.
+                    ' A missing file marks the first run. The file is written only when a baseline is captured.
                     If File.Exists(PathToPrinterSettingsFile) Then
                         Dim readFileText As String = File.ReadAllText(PathToPrinterSettingsFile)
 
@@ -97,12 +97,14 @@ Public Class PrinterSettingsProcessor
                         _currentPrinterSettingsData = currentPrinterSettingsData.First
                     Else
                         __registrySourcePrinterSettingData.Add(_currentPrinterSettingsData)
+                        returnValue.InitialSettingsFileCreated = True
                     End If
 
                     'Get the approved printer so that we can get a list of location registry keys
                     Dim approvedPrinter As ApprovedPrinterDetail = (From c In PrinterChecks.ApprovedPrinters Where c.CanModifySettings AndAlso _DefaultPrinter.Length > 0 AndAlso (c.PrinterName.ToLower.Contains(_DefaultPrinter.ToLower) Or _DefaultPrinter.ToLower.Contains(c.PrinterName.ToLower))).First
                     If approvedPrinter IsNot Nothing Then
-                        If Not PrinterChecks.DoesPrinterPaperSizeMatch(approvedPrinter) Then
+                        If Not preconfiguredSettingAvailable OrElse Not PrinterChecks.DoesPrinterPaperSizeMatch(approvedPrinter) Then
+                            Dim registryHiveLocated As Boolean = True
                             'Check the location keys that can be used to validate, set, get a printer
                             For Each checkLocation As ApprovedPrinterRegistryLocations In approvedPrinter.RegistryCheckLocations
                                 Dim registryKeyBaseFromHive As RegistryKey = PrinterChecks.GetRegistryKeyFromHive(checkLocation.RegistryHiveToApplySettingsFrom)
@@ -112,6 +114,8 @@ Public Class PrinterSettingsProcessor
                                 If registryKeyBaseFromHive Is Nothing Then
                                     returnValue.Success = False
                                     returnValue.Exception = "Unable To Locate Registry Key For Specified Printer"
+                                    returnValue.InitialSettingsFileCreated = False
+                                    registryHiveLocated = False
                                     Exit For
                                 End If
 
@@ -137,6 +141,9 @@ Public Class PrinterSettingsProcessor
                                 If preconfiguredSettingAvailable Then
                                     ' If the writable open fails, the key is reopened read-only so
                                     ' current values can still be read and compared.
+                                    If registryKeyToApplySettingsFrom IsNot Nothing Then
+                                        registryKeyToApplySettingsFrom.Close()
+                                    End If
                                     Try
                                         'Sequence using set methods to edit the value
                                         registryKeyToApplySettingsFrom = registryKeyBaseFromHive.OpenSubKey(checkLocation.RegistryKeyToApplySettingsFrom, True)
@@ -150,7 +157,7 @@ Public Class PrinterSettingsProcessor
 
                                     ' An empty stored list means there is nothing to restore for
                                     ' this printer.
-                                    If _currentPrinterSettingsData.PrinterSettings IsNot Nothing AndAlso _currentPrinterSettingsData.PrinterSettings.Count > 0 Then
+                                    If registryKeyToApplySettingsFrom IsNot Nothing AndAlso _currentPrinterSettingsData.PrinterSettings IsNot Nothing AndAlso _currentPrinterSettingsData.PrinterSettings.Count > 0 Then
                                         'Do not check for new changes to the settings file
                                         'Simply check if the settings have been changed externally
                                         'Each printer setting that is specified in the currentSourcePrinterSettins should be applied if the current setting does not equal the stored setting
@@ -188,8 +195,8 @@ Public Class PrinterSettingsProcessor
                                                                                 .Printer = _DefaultPrinter,
                                                                                 .DateTimeSettingValueChanged = Date.Now,
                                                                                 .RegistryKey = String.Format("{0}\{1}", registryKeyToApplySettingsFrom.Name, printersettinghere.PrinterSettingName),
-                                                                                .OldValue = SafeFieldChecks.SafeStringValue(currentRegistrySetting),
-                                                                                .NewValue = printersettinghere.PrinterSettingMultiStringValue.ToString,
+                                                                                .OldValue = If(TypeOf currentRegistrySetting Is String(), String.Join(", ", DirectCast(currentRegistrySetting, String())), SafeFieldChecks.SafeStringValue(currentRegistrySetting)),
+                                                                                .NewValue = If(printersettinghere.PrinterSettingMultiStringValue Is Nothing, String.Empty, String.Join(", ", printersettinghere.PrinterSettingMultiStringValue)),
                                                                                 .Success = appliedRegistryKeySetting.Success,
                                                                                 .Exception = appliedRegistryKeySetting.Exception
                                                                             })
@@ -274,19 +281,24 @@ Public Class PrinterSettingsProcessor
                                         returnValue.Exception = String.Format("Security Exception When Accessing Registry: Exception Thrown: {0}", registryKeyAccessException.ToString)
                                     End Try
                                 End If
+
+                                If registryKeyToApplySettingsFrom IsNot Nothing Then
+                                    registryKeyToApplySettingsFrom.Close()
+                                End If
                             Next
 
                             'Create the settings file if it has been created
                             Dim serializeSourceDataValue As String = PrinterObjectSerializer.Serialize(Of List(Of PrinterSettingsData))(__registrySourcePrinterSettingData)
 
-                            ' The file is written only on a pass that started without it. Entries
-                            ' added on later passes stay in memory.
+                            ' The file is written only on a pass that captured a new baseline.
                             If returnValue.InitialSettingsFileCreated Then
                                 File.WriteAllText(PathToPrinterSettingsFile, serializeSourceDataValue)
                             End If
 
                             ' Success means the pass ran to the end, even if nothing was changed;
                             ' ChangesMade lists what was put back.
+                            returnValue.Success = registryHiveLocated
+                        Else
                             returnValue.Success = True
                         End If
                     End If
