@@ -168,7 +168,9 @@ Public Class ctrConsoleFingerPrintEnrollment
                 For Each view As Fid.Fiv In result.Data.Views
                     ' Each view replaces the background, so only the last view of a capture stays
                     ' on screen.
+                    Dim objOldImage As System.Drawing.Image = picprint.BackgroundImage
                     picprint.BackgroundImage = FingerPrint.CreateBitmap(view.RawImage, view.Width, view.Height)
+                    If objOldImage IsNot Nothing Then objOldImage.Dispose()
                 Next
 
                 ' The page changes only when the count reaches exactly four.
