@@ -90,6 +90,21 @@ Public Class PrinterSettingsGuardTests
         Assert.Empty(Pass().ChangesMade)
     End Sub
 
+    ' The printer already has the approved 62mm paper, and the settings file holds only another printer.
+    <Fact>
+    Public Sub ABaselineIsStoredForAPrinterMissingFromTheFileAlsoWhenItsPaperAlreadyMatches()
+        SetUpThePrinter("62mm", 5, New Byte() {9})
+        File.WriteAllText(SettingsFile, PrinterObjectSerializer.Serialize(New List(Of PrinterSettingsData) From {
+            New PrinterSettingsData With {.PrinterName = "Brother_QL-800", .PrinterSettings = New List(Of PrinterSettingDetailData)}}))
+
+        Dim result = Pass()
+
+        Assert.True(result.Success, result.Exception)
+        Dim stored = PrinterObjectSerializer.Deserialize(Of List(Of PrinterSettingsData))(File.ReadAllText(SettingsFile))
+        Assert.Equal({"Brother_QL-800", Printer}, stored.Select(Function(p) p.PrinterName))
+        Assert.Equal(5, stored(1).PrinterSettings.Count)
+    End Sub
+
     <Fact>
     Public Sub TheIgnoreFileStopsThePass()
         SetUpThePrinter("29mm", 5, New Byte() {9})

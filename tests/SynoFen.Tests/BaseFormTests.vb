@@ -5,11 +5,12 @@ Imports Xunit
 Public Class BaseFormTests
 
     <Fact>
-    Public Sub AKioskFormAnnouncesItsNewScreenAndFindsItsTilesByName()
+    Public Sub AKioskFormAnnouncesItsNewScreenAndFindsItsTilesByNameAndByCaption()
         Using form As New BaseForm
             Dim tiles As New BaseCustomTileControl With {.Name = "TCSignInSignOut"}
             tiles.ConfigureSingleGroup()
             Dim signIn As New TileItem With {.Name = "TISignIn"}
+            signIn.Elements.Add(New TileItemElement With {.Text = "Sign in"})
             tiles.Groups(0).Items.Add(signIn)
             Dim feedback As New Label With {.Name = "lblDebugFeedback"}
             form.Controls.Add(tiles)
@@ -27,6 +28,8 @@ Public Class BaseFormTests
             Assert.Equal(IBaseForm.ScreenMode.VISITOR_SIGN_IN, kiosk.PreviousScreen)
             Assert.Equal("VISITOR_AGREEMENT", feedback.Text)
             Assert.Same(signIn, kiosk.GetTileByName(kiosk.GetTileControl("TCSignInSignOut"), "TISignIn"))
+            Assert.Same(signIn, kiosk.GetTileByCaption(kiosk.GetTileControl("TCSignInSignOut"), "Sign in"))
+            Assert.Null(kiosk.GetTileByCaption(kiosk.GetTileControl("TCSignInSignOut"), "TISignIn"))
         End Using
     End Sub
 

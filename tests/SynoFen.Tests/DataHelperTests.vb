@@ -46,7 +46,25 @@ Public Class DataHelperTests
         Assert.Equal(False, DataHelper.CheckDBNull(DBNull.Value, GetType(Boolean)))
         Assert.Equal(0, DataHelper.CheckDBNull(DBNull.Value, GetType(Integer)))
         Assert.Equal(DBNull.Value, DataHelper.CheckDBNull(DBNull.Value, GetType(Byte())))
+        Assert.Equal(New Object() {CShort(0), 0L, 0D, 0F, 0R},
+                     {GetType(Short), GetType(Long), GetType(Decimal), GetType(Single), GetType(Double)}.Select(Function(t) DataHelper.CheckDBNull(DBNull.Value, t)))
         Assert.Null(DataHelper.ConvertToDataTable(Of VisitorActivity)(Nothing, Nothing, "Visits"))
+    End Sub
+
+    Public Class Note
+        Public Property Title As String
+        Public Text As String
+    End Class
+
+    <Fact>
+    Public Sub ARowFillsTheFieldsOfAClassThatHasATextProperty()
+        Dim notes As New DataTable
+        notes.Columns.Add("Text", GetType(String))
+        notes.Rows.Add("Call back")
+
+        Dim note = CType(DataHelper.DataRowToClass(notes.Rows(0), GetType(Note)), Note)
+
+        Assert.Equal(("Call back", Nothing), (note.Text, note.Title))
     End Sub
 
     <Fact>

@@ -39,6 +39,7 @@ Public Class KioskForm
         AddHidden(New Panel With {.Name = "UserHealthCheckPanel"})
         AddHidden(New TextBox With {.Name = "txtpin"})
         AddHidden(New LabelControl With {.Name = "AgreementLabelControl", .Text = "I agree"})
+        AddHidden(New ToggleSwitch With {.Name = "AgreementToggleSwitch"})
         AddHidden(New MultiChoiceQuestion With {.Name = "ctrlMultiChoiceQuestion1"})
         AddHidden(New PupilGrid With {.Name = "grdPupils"})
         AddHidden(New BaseTileGridControl With {.Name = "AssetManagementGridControl"})

@@ -1,4 +1,7 @@
 Imports BelroZo
+Imports DevExpress.LookAndFeel
+Imports DevExpress.Skins
+Imports DevExpress.XtraEditors
 Imports DevExpress.XtraGrid.Views.Tile
 Imports Xunit
 
@@ -44,6 +47,25 @@ Public Class ThemeAssignmentsTests
             Assert.Equal(theme.DefaultFont.Name, kiosk.GetControl("lblMainSelectAnOption").Font.Name)
             Assert.Equal(22, kiosk.GetTileControl("TCSignInSignOut").AppearanceItem.Normal.Font.Size)
             Assert.Equal(14, asset.TileTemplate(0).Appearance.Normal.Font.Size)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheAgreementSwitchIsGreenWhenSwitchedOnAndRedWhenSwitchedOff()
+        Using kiosk As New KioskForm
+            Dim operatorOfTheme = kiosk.ThemeAssignmentOperator
+            operatorOfTheme.CurrentTheme.CurrentColour = ICoreNorleTraTheme.ColourScheme.GREEN
+            operatorOfTheme.ParentForm = kiosk
+            operatorOfTheme.UpdateToggleSwitchTheme()
+            Dim track = EditorsSkins.GetSkin(UserLookAndFeel.Default.ActiveLookAndFeel)("ToggleSwitch").Color
+            Dim agreement = CType(kiosk.GetControl("AgreementToggleSwitch"), ToggleSwitch)
+            Assert.Equal(Color.FromArgb(192, 0, 0).ToArgb, track.SolidImageCenterColor.ToArgb)
+
+            agreement.IsOn = True
+            Assert.Equal(Color.FromArgb(0, 192, 0).ToArgb, track.SolidImageCenterColor.ToArgb)
+
+            agreement.IsOn = False
+            Assert.Equal(Color.FromArgb(192, 0, 0).ToArgb, track.SolidImageCenterColor.ToArgb)
         End Using
     End Sub
 
