@@ -602,7 +602,7 @@ Partial Public Class ThemeAssignments
 
     Public Sub ScreenResolutionFixes(ByVal NetworkDetails As GallaLia.NetworkInfo)
 
-        'SD-898 Fix Text size and scrollbars on large screens. There were a lot of overlapping or mis placed items.
+        'Fix Text size and scrollbars on large screens. There were a lot of overlapping or mis placed items.
 
         If CType(ParentForm, Form).Height < 800 Then
             lblMainSelectAnOption.Top = 0
@@ -632,7 +632,7 @@ Partial Public Class ThemeAssignments
         CType(Me.ParentForm.GetControl("lblKeyboardQuestion"), LabelControl).ForeColor = Color.FromArgb(Me.CurrentTheme.DefaultFontColour)
 
 
-        'Deal with the fact we have two iphone handles and more space: SD-895
+        'Deal with the fact we have two iphone handles and more space
 
         Dim ContractorCompaniesSelfSignInButton As System.Windows.Forms.Control = Me.ParentForm.GetControl("ContractorCompaniesSelfSignInButton")
         Dim ContractorCompaniesSelfSignInLabelControl As System.Windows.Forms.Control = Me.ParentForm.GetControl("ContractorCompaniesSelfSignInLabelControl")
@@ -682,18 +682,18 @@ Partial Public Class ThemeAssignments
             ScanPictureBox.Top = 160
         Else
 
-            'SD-1008 - Text/Vertical alignment fix for when we must align text to several lines - Prod issue
+            'Text/Vertical alignment fix for when we must align text to several lines - Prod issue
             CType(Me.ParentForm.GetControl("lblSignInSignOutText"), LabelControl).Padding = New Padding(0, 30, 0, 20)
 
-            'SD-1003 - Reduce gap between label and text box area SD-1004
+            'Reduce gap between label and text box area
             CType(Me.ParentForm.GetControl("lblKeyboardQuestion"), LabelControl).Height = 96
             CType(Me.ParentForm.GetControl("lblKeyboardAnswer"), LabelControl).Height = 60
 
-            'SD-1004 - reduce gap between question and answer buttons
+            'reduce gap between question and answer buttons
             Dim ctrlMultiChoiceQuestion0 As UserControl = CType(Me.ParentForm.GetControl("CtrlMultiChoiceQuestion1"), UserControl)
             CType(CObj(ctrlMultiChoiceQuestion0).lblmultiquestion, LabelControl).Height = 80
 
-            'SD-1010 - User was unable to see agreement label as it was to large and therefore was sitting half off the page.
+            'User was unable to see agreement label as it was to large and therefore was sitting half off the page.
             'Auto align the agreement label so that the last line isn't hidden by the footer.
             Dim CurrentAgreementLayoutControl As System.Windows.Forms.Control = Me.ParentForm.GetControl("AgreementLayoutControl")
             CurrentAgreementLayoutControl.Top = Me.ParentForm.GetControl("TCCameraControl").Top - CurrentAgreementLayoutControl.Height + 30
@@ -825,13 +825,13 @@ Partial Public Class ThemeAssignments
             CType(CType(Me.ParentForm.GetControl("grdPreviouslyAskedQuestions"), DevExpress.XtraGrid.GridControl).FocusedView, DevExpress.XtraGrid.Views.Grid.GridView).Appearance.Row.BackColor = Color.Transparent
             CType(CType(Me.ParentForm.GetControl("grdPreviouslyAskedQuestions"), DevExpress.XtraGrid.GridControl).FocusedView, DevExpress.XtraGrid.Views.Grid.GridView).Appearance.Row.Font = New Font(Me.CurrentTheme.DefaultFont.Name, 17.75)
             CType(CType(Me.ParentForm.GetControl("grdPreviouslyAskedQuestions"), DevExpress.XtraGrid.GridControl).FocusedView, DevExpress.XtraGrid.Views.Grid.GridView).Appearance.Empty.BackColor = Color.Transparent
-            CType(CType(Me.ParentForm.GetControl("grdPreviouslyAskedQuestions"), DevExpress.XtraGrid.GridControl).FocusedView, DevExpress.XtraGrid.Views.Grid.GridView).Appearance.Row.ForeColor = Color.FromArgb(Me.CurrentTheme.DefaultFontColour) 'SD-732
+            CType(CType(Me.ParentForm.GetControl("grdPreviouslyAskedQuestions"), DevExpress.XtraGrid.GridControl).FocusedView, DevExpress.XtraGrid.Views.Grid.GridView).Appearance.Row.ForeColor = Color.FromArgb(Me.CurrentTheme.DefaultFontColour)
             CType(CType(Me.ParentForm.GetControl("grdPreviouslyAskedQuestions"), DevExpress.XtraGrid.GridControl).FocusedView, DevExpress.XtraGrid.Views.Grid.GridView).OptionsView.ShowIndicator = False
             CType(CType(Me.ParentForm.GetControl("grdPreviouslyAskedQuestions"), DevExpress.XtraGrid.GridControl).FocusedView, DevExpress.XtraGrid.Views.Grid.GridView).OptionsSelection.MultiSelectMode = DevExpress.XtraGrid.Views.Grid.GridMultiSelectMode.RowSelect
             CType(CType(Me.ParentForm.GetControl("grdPreviouslyAskedQuestions"), DevExpress.XtraGrid.GridControl).FocusedView, DevExpress.XtraGrid.Views.Grid.GridView).OptionsFind.AllowFindPanel = False
             CType(CType(Me.ParentForm.GetControl("grdPreviouslyAskedQuestions"), DevExpress.XtraGrid.GridControl).FocusedView, DevExpress.XtraGrid.Views.Grid.GridView).OptionsView.RowAutoHeight = True
             CType(CType(Me.ParentForm.GetControl("grdPreviouslyAskedQuestions"), DevExpress.XtraGrid.GridControl).FocusedView, DevExpress.XtraGrid.Views.Grid.GridView).BestFitColumns(True)
-            CType(CType(Me.ParentForm.GetControl("grdPreviouslyAskedQuestions"), DevExpress.XtraGrid.GridControl).FocusedView, DevExpress.XtraGrid.Views.Grid.GridView).OptionsSelection.EnableAppearanceFocusedCell = False 'this needs to be false to hide the thin blue line. SD-732
+            CType(CType(Me.ParentForm.GetControl("grdPreviouslyAskedQuestions"), DevExpress.XtraGrid.GridControl).FocusedView, DevExpress.XtraGrid.Views.Grid.GridView).OptionsSelection.EnableAppearanceFocusedCell = False 'this needs to be false to hide the thin blue line.
             CType(CType(Me.ParentForm.GetControl("grdPreviouslyAskedQuestions"), DevExpress.XtraGrid.GridControl).FocusedView, DevExpress.XtraGrid.Views.Grid.GridView).OptionsSelection.EnableAppearanceFocusedRow = False
             CType(CType(Me.ParentForm.GetControl("grdPreviouslyAskedQuestions"), DevExpress.XtraGrid.GridControl).FocusedView, DevExpress.XtraGrid.Views.Grid.GridView).OptionsSelection.EnableAppearanceHideSelection = False
             CType(CType(Me.ParentForm.GetControl("grdPreviouslyAskedQuestions"), DevExpress.XtraGrid.GridControl).FocusedView, DevExpress.XtraGrid.Views.Grid.GridView).FocusRectStyle = DevExpress.XtraGrid.Views.Grid.DrawFocusRectStyle.None
@@ -839,7 +839,7 @@ Partial Public Class ThemeAssignments
             CType(Me.ParentForm.GetControl("pnlpin"), Panel).BackgroundImage = Me.CurrentTheme.PinPanelBackground
             CType(Me.ParentForm.GetControl("pnlpin"), Panel).BackgroundImageLayout = ImageLayout.Stretch
 
-            'SD-1031 Resize the footer logo as it is sent to the MainForm to correct the size for the resolution
+            'Resize the footer logo as it is sent to the MainForm to correct the size for the resolution
             If (Me.CurrentTheme.FooterLogo IsNot Nothing) Then
                 ' The picture box takes the logo's own pixel size before it is centred vertically
                 ' in the footer.
@@ -1015,7 +1015,7 @@ Partial Public Class ThemeAssignments
                         EventsTileControl.Orientation = System.Windows.Forms.Orientation.Horizontal 'row view
                         EventsTileControl.ColumnCount = 2
                     Else
-                        'SD-1139 - The events list needs to be a column
+                        'The events list needs to be a column
                         EventsTileControl.Orientation = System.Windows.Forms.Orientation.Vertical 'column view
                         EventsTileControl.ColumnCount = 4
                     End If
