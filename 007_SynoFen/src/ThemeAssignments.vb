@@ -281,8 +281,8 @@ Partial Public Class ThemeAssignments
     Public Sub AssignTileStyles()
         Dim SignInSignOutTileControl As ITileControl = ParentForm.GetTileControl("TCSignInSignOut")
 
-        Dim tilesignin As TileItem = CType(ParentForm.GetTileByName(Me.ParentForm.GetTileControl("TCSignInSignOut"), "TISignIn"), DevExpress.XtraEditors.TileItem)
-        Dim tilesignout As TileItem = CType(ParentForm.GetTileByName(Me.ParentForm.GetTileControl("TCSignInSignOut"), "TISignOut"), DevExpress.XtraEditors.TileItem)
+        Dim tilesignin As TileItem = ParentForm.GetTileByName(Me.ParentForm.GetTileControl("TCSignInSignOut"), "TISignIn")
+        Dim tilesignout As TileItem = ParentForm.GetTileByName(Me.ParentForm.GetTileControl("TCSignInSignOut"), "TISignOut")
 
         tilesignin.BackgroundImageScaleMode = TileItemImageScaleMode.Stretch
         tilesignin.BorderVisibility = TileItemBorderVisibility.Never
@@ -784,8 +784,8 @@ Partial Public Class ThemeAssignments
             picsmiley.Image = CurrentTheme.GreyEyeIcon
             picAudio.Image = CurrentTheme.GreyVolumeIcon
 
-            Me.CentraliseControl(CType(Me.ParentForm, Control), CType(Me.ParentForm.GetControl("lblKeyboardQuestion"), Control))
-            Me.CentraliseControl(CType(Me.ParentForm, Control), CType(Me.ParentForm.GetControl("lblKeyboardAnswer"), Control))
+            Me.CentraliseControl(CType(Me.ParentForm, Control), Me.ParentForm.GetControl("lblKeyboardQuestion"))
+            Me.CentraliseControl(CType(Me.ParentForm, Control), Me.ParentForm.GetControl("lblKeyboardAnswer"))
             Me.CentraliseControl(CType(Me.ParentForm, Control), Me.ParentForm.GetControl("AgreementLayoutControl"))
             If Me.grdDBS IsNot Nothing Then
                 ' btnProcess is reached by late binding on the grid.
@@ -871,9 +871,9 @@ Partial Public Class ThemeAssignments
             Dim pnlMaintAdditional = CType(Me.ParentForm.GetControl("pnlMaintAdditional"), Panel)
 
             ' Swaps the font family to the theme's and keeps each control's existing size.
-            Me.ParentForm.GetTileControl("TCAgreement").AppearanceItem.Normal.Font = New Font(Me.CurrentTheme.DefaultFont.Name, CType(Me.ParentForm.GetTileControl("TCAgreement"), DevExpress.XtraEditors.TileControl).AppearanceItem.Normal.Font.Size)
-            Me.ParentForm.GetTileControl("TCMaintenanceSettings").AppearanceItem.Normal.Font = New Font(Me.CurrentTheme.DefaultFont.Name, CType(Me.ParentForm.GetTileControl("TCMaintenanceSettings"), DevExpress.XtraEditors.TileControl).AppearanceItem.Normal.Font.Size)
-            Me.ParentForm.GetTileControl("TCMaintGeneral").AppearanceItem.Normal.Font = New Font(Me.CurrentTheme.DefaultFont.Name, CType(Me.ParentForm.GetTileControl("TCMaintGeneral"), DevExpress.XtraEditors.TileControl).AppearanceItem.Normal.Font.Size)
+            Me.ParentForm.GetTileControl("TCAgreement").AppearanceItem.Normal.Font = New Font(Me.CurrentTheme.DefaultFont.Name, Me.ParentForm.GetTileControl("TCAgreement").AppearanceItem.Normal.Font.Size)
+            Me.ParentForm.GetTileControl("TCMaintenanceSettings").AppearanceItem.Normal.Font = New Font(Me.CurrentTheme.DefaultFont.Name, Me.ParentForm.GetTileControl("TCMaintenanceSettings").AppearanceItem.Normal.Font.Size)
+            Me.ParentForm.GetTileControl("TCMaintGeneral").AppearanceItem.Normal.Font = New Font(Me.CurrentTheme.DefaultFont.Name, Me.ParentForm.GetTileControl("TCMaintGeneral").AppearanceItem.Normal.Font.Size)
 
             'We need this theme change
             Me.ParentForm.GetTileControl("TCAgreement").AppearanceItem.Normal.ForeColor = Color.FromArgb(Me.CurrentTheme.DefaultFontColour)
@@ -1070,7 +1070,7 @@ Partial Public Class ThemeAssignments
 
 
             Dim PDFAgreement As PdfViewer = CType(Me.ParentForm.GetControl("PDFAgreement"), PdfViewer)
-            Dim TCAgreement As TileControl = CType(Me.ParentForm.GetTileControl("TCAgreement"), TileControl)
+            Dim TCAgreement As TileControl = Me.ParentForm.GetTileControl("TCAgreement")
             Dim lblFacialRecognitionAgreement As LabelControl = CType(Me.ParentForm.GetControl("lblFacialRecognitionAgreement"), LabelControl)
 
             Dim PanelInfoBar As PanelControl = CType(Me.ParentForm.GetControl("pnlinfobar"), PanelControl)
