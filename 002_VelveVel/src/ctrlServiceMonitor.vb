@@ -200,7 +200,6 @@ Public Class ctrlServiceMonitor
 
     End Sub
     Private Async Sub stopStartButton_Click(sender As Object, e As EventArgs) Handles stopStartButton.Click
-        Dim exn As Exception
         Try
             ' Detaching all three handlers stops repeated clicks from starting overlapping
             ' commands. The Finally block attaches each one again, even when the command fails.
@@ -243,9 +242,8 @@ Public Class ctrlServiceMonitor
                                End Try
                            End Function)
         Catch ex As Exception
-            exn = ex
             ' This runs on the UI thread because the Await resumes on the captured UI context.
-            DevExpress.XtraEditors.XtraMessageBox.Show("Error whilst interacting with the service: " + exn.Message, "Error!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            DevExpress.XtraEditors.XtraMessageBox.Show("Error whilst interacting with the service: " + ex.Message, "Error!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Finally
             AddHandler restartButton.Click, AddressOf restartButton_Click
             AddHandler stopStartButton.Click, AddressOf stopStartButton_Click
@@ -253,7 +251,6 @@ Public Class ctrlServiceMonitor
         End Try
     End Sub
     Private Async Sub restartButton_Click(sender As Object, e As EventArgs) Handles restartButton.Click
-        Dim exn As Exception
         Try
             RemoveHandler restartButton.Click, AddressOf restartButton_Click
             RemoveHandler stopStartButton.Click, AddressOf stopStartButton_Click
@@ -274,8 +271,7 @@ Public Class ctrlServiceMonitor
                                End Try
                            End Function)
         Catch ex As Exception
-            exn = ex
-            DevExpress.XtraEditors.XtraMessageBox.Show("Error whilst interacting with the service: " + exn.Message, "Error!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            DevExpress.XtraEditors.XtraMessageBox.Show("Error whilst interacting with the service: " + ex.Message, "Error!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Finally
             AddHandler restartButton.Click, AddressOf restartButton_Click
             AddHandler stopStartButton.Click, AddressOf stopStartButton_Click

@@ -149,7 +149,6 @@ Public Class PrinterSettingsProcessor
                                         registryKeyToApplySettingsFrom = registryKeyBaseFromHive.OpenSubKey(checkLocation.RegistryKeyToApplySettingsFrom, True)
                                     Catch ex As Exception
                                         'Critical Failure occured
-                                        Dim registryKeyAccessException As Exception = ex
 
                                         'Revert the key to the previousw state
                                         registryKeyToApplySettingsFrom = registryKeyBaseFromHive.OpenSubKey(checkLocation.RegistryKeyToApplySettingsFrom)
@@ -272,13 +271,12 @@ Public Class PrinterSettingsProcessor
                                             returnValue.Exception = "Unable to locate keys from registry. Ensure that the printer has been configured."
                                         End If
                                     Catch ex As SecurityException
-                                        Dim registryKeyAccessException As SecurityException = ex
 
                                         ' Clearing the flag keeps a failed capture from being
                                         ' written as the baseline; a later pass without the file
                                         ' captures again.
                                         returnValue.InitialSettingsFileCreated = False
-                                        returnValue.Exception = String.Format("Security Exception When Accessing Registry: Exception Thrown: {0}", registryKeyAccessException.ToString)
+                                        returnValue.Exception = String.Format("Security Exception When Accessing Registry: Exception Thrown: {0}", ex.ToString)
                                     End Try
                                 End If
 
