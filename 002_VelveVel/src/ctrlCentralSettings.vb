@@ -367,7 +367,6 @@ Public Class ctrlCentralSettings
             Dim expCheckTask As Task(Of Date) = LicenceInfo.CentralLicenceExpiration(CentralNetworkInfoFromUi())
             Dim licCheckTask As Task(Of Date) = Task.Run(Function() LicenceInfo.ClientLicenceExpiration(CType(ParentForm, frmMain).GetConnectionToServiceResult.NetworkDetails))
             Dim localExpCheckTask As Task(Of Date) = LicenceInfo.CentralLicenceExpiration(CType(ParentForm, frmMain).GetConnectionToServiceResult.NetworkDetails)
-            Dim saveErrorException As Exception = Nothing
 
             Dim saveTask As Task(Of Boolean) = SaveSettings()
             Try
@@ -375,7 +374,6 @@ Public Class ctrlCentralSettings
                 ' inspected on its own below.
                 Await Task.WhenAll(expCheckTask, licCheckTask, localExpCheckTask, saveTask)
             Catch ex As Exception
-                saveErrorException = ex
             End Try
 
             ' The service restarts only after a save that returned True. The restart is not
