@@ -42,7 +42,6 @@ Public Class UserThemeShared
                 Dim SkinSerializer As New Serialization.XmlSerializer(GetType(UserThemeTemplate))
 
                 SkinSerializer.Serialize(ObjectWriter, ActiveSkin)
-                ObjectWriter.Close()
             End Using
             Return True
         Catch ex As Exception

@@ -7,7 +7,6 @@ Public Class PrinterObjectSerializer
         Dim xmlSerializer As New XmlSerializer(GetType(T), OutputFilePath)
         Using myWriter As New StreamWriter(OutputFilePath)
             xmlSerializer.Serialize(myWriter, item)
-            myWriter.Close()
         End Using
     End Sub
 

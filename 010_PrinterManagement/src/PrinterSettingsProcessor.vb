@@ -109,8 +109,8 @@ Public Class PrinterSettingsProcessor
                             For Each checkLocation As ApprovedPrinterRegistryLocations In approvedPrinter.RegistryCheckLocations
                                 Dim registryKeyBaseFromHive As RegistryKey = PrinterChecks.GetRegistryKeyFromHive(checkLocation.RegistryHiveToApplySettingsFrom)
 
-                                ' Exit For skips the remaining locations only; the serialize step
-                                ' and the Success flag after the loop still run.
+                                ' Exit For skips the remaining locations; the pass then writes no
+                                ' file and reports failure.
                                 If registryKeyBaseFromHive Is Nothing Then
                                     returnValue.Success = False
                                     returnValue.Exception = "Unable To Locate Registry Key For Specified Printer"
@@ -293,8 +293,8 @@ Public Class PrinterSettingsProcessor
                                 File.WriteAllText(PathToPrinterSettingsFile, serializeSourceDataValue)
                             End If
 
-                            ' Success means the pass ran to the end, even if nothing was changed;
-                            ' ChangesMade lists what was put back.
+                            ' Success means every location's hive was found, even if nothing was
+                            ' changed; ChangesMade lists what was put back.
                             returnValue.Success = registryHiveLocated
                         Else
                             returnValue.Success = True
