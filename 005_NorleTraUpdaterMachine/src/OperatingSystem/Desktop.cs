@@ -73,7 +73,11 @@ namespace NorleTra.Updater.Machine.OperatingSystem
                     return false;
                 }
 
-                return true;
+                // The signer's certificate must chain to a root this machine trusts.
+                using (X509Chain chain = new X509Chain())
+                {
+                    return chain.Build(cert);
+                }
             }
             catch (Exception)
             {
