@@ -115,7 +115,7 @@ Public Class ServiceConnection
             proxy.address = GetSetting(networkInfo, "<NorletraAnywhereProxyIP>")
             ' A missing or non-numeric port leaves portNumber at 0.
             Integer.TryParse(GetSetting(networkInfo, "<NorletraAnywhereProxyPort>"), proxy.portNumber)
-            proxy.userName = GetSetting(networkInfo, "<NorletraAnywhereApiPassword>")
+            proxy.userName = GetSetting(networkInfo, "<NorletraAnywhereUsername>")
             proxy.userPassword = GetSetting(networkInfo, "<NorletraAnywhereApiPassword>")
 
         ElseIf isIECachedCredsSet?.Equals("1") Then
@@ -142,7 +142,7 @@ Public Class ServiceConnection
             address = GetSetting(networkInfo, "<NorletraAnywhereProxyIP>")
             ' A missing or non-numeric port leaves port at 0.
             Integer.TryParse((GetSetting(networkInfo, "<NorletraAnywhereProxyPort>")), port)
-            Dim proxyUser As String = GetSetting(networkInfo, "<NorletraAnywhereApiPassword>")
+            Dim proxyUser As String = GetSetting(networkInfo, "<NorletraAnywhereUsername>")
             Dim proxyPwd As String = GetSetting(networkInfo, "<NorletraAnywhereApiPassword>")
 
             Dim proxy As New WebProxy(address, port)

@@ -144,6 +144,23 @@ Public Class SettingsJobTests
     End Sub
 
     <Fact>
+    Public Sub WithACustomProxyTheConnectionTestCarriesTheProxyAccount()
+        For Each seed In {("<NorletraAnywhereProxyIP>", "127.0.0.1"), ("<NorletraAnywhereProxyPort>", "3128"), ("<NorletraAnywhereUsername>", "proxyuser"),
+                          ("<NorletraAnywhereApiPassword>", "proxypw"), ("<NorletraAnywhereUseProxy>", "1")}
+            ClientFunctions.SetSetting(program.Account, seed.Item1, seed.Item2)
+        Next
+        Try
+            Dim proxy = CType(program.OnUi(Function() CallPrivate(settings, "CentralNetworkInfoFromUi")), NetworkInfo).proxyInfo
+            Assert.Equal(("127.0.0.1", 3128, "proxyuser", "proxypw"), (proxy.address, proxy.portNumber, proxy.userName, proxy.userPassword))
+            Dim webProxy = CType(BranoLio.ServiceConnection.GetWebProxy(program.MainForm.GetConnectionToServiceResult.NetworkDetails), WebProxy)
+            Dim account = webProxy.Credentials.GetCredential(webProxy.Address, "Basic")
+            Assert.Equal(("proxyuser", "proxypw"), (account.UserName, account.Password))
+        Finally
+            ClientFunctions.SetSetting(program.Account, "<NorletraAnywhereUseProxy>", "0")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub SavingWritesTheSettingsClearsTheSyncMarkersRenamesTheSiteAndReportsTheExpiredLicences()
         program.OnUi(Function()
                          settings.swVerboseLogging.EditValue = True
