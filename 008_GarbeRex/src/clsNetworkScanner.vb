@@ -49,11 +49,17 @@ Public Class clsNetworkScanner
     Private Sub ProcessDataStore(ByVal Network As FoundNetwork, ByVal OctetToCheck As Integer)
 
 #Region " Iterate Tracking Number Of Scans "
-        For Each NetworkInfo As NetworkScanning In NetworkScanInfo
-            If (NetworkInfo.Network.NetworkID = Network.NetworkID) Then
-                NetworkInfo.NumberOfClientsScanned += 1
-            End If
-        Next
+        ' Each check runs on its own thread, and the entries are structures: the count is written
+        ' back into the list under a lock.
+        SyncLock NetworkScanInfo
+            For Index As Integer = 0 To NetworkScanInfo.Count - 1
+                Dim NetworkInfo As NetworkScanning = NetworkScanInfo(Index)
+                If (NetworkInfo.Network.NetworkID = Network.NetworkID) Then
+                    NetworkInfo.NumberOfClientsScanned += 1
+                    NetworkScanInfo(Index) = NetworkInfo
+                End If
+            Next
+        End SyncLock
 #End Region
 
         Try

@@ -63,6 +63,7 @@ Public Class JobTests
             Dim completion = Assert.Single(completions)
             Assert.Equal(loopback, completion.Item1)
             Assert.Equal(253, completion.Item2)
+            Assert.Equal(253, Assert.Single(scanner.NetworkScanInfo).NumberOfClientsScanned)
             Assert.Equal({77}, checks.Where(Function(c) c.Item2).Select(Function(c) c.Item1).ToArray())
             Assert.Equal(Enumerable.Range(2, 253), checks.Select(Function(c) c.Item1).OrderBy(Function(o) o))
         Finally
