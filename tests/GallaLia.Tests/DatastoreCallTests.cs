@@ -131,6 +131,17 @@ public class DatastoreCallTests
     }
 
     [Fact]
+    public async Task TheLessonScanRoomFiltersTravelUnderTheNamesOfWhatTheyFilter()
+    {
+        var (baseUrl, served) = Answer(200, "[]");
+        var room = Guid.NewGuid();
+
+        await GallaLia.LessonScan.Rooms.GetLessonScanRooms(Account(baseUrl), room, false);
+
+        Assert.EndsWith($"/LessonScan/Rooms?RoomId={room}&RecordEnabled=False&", (await served).RawUrl);
+    }
+
+    [Fact]
     public void QueryBuilderEncodesOnlyTheFilledPairs()
     {
         var query = Helpers.QueryBuilder(new Dictionary<string, object> { ["from"] = "a b", ["to"] = null, ["site"] = " ", ["n"] = 3 });

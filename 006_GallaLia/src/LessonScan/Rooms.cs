@@ -18,7 +18,7 @@ namespace GallaLia.LessonScan
             if (roomId.HasValue)
                 url += string.Format("RoomId={0}&", roomId);
             if (recordEnabled.HasValue)
-                url += string.Format("RoomEnabled={0}&", recordEnabled);
+                url += string.Format("RecordEnabled={0}&", recordEnabled);
 
             var request = Helpers.CreateWebRequest(networkInfo, "GET", url, true);
             var response = await Helpers.GetResultAsync<List<Room>>(request);
