@@ -33,15 +33,18 @@ Public Class PrinterSettingsGuardTests
         Registry.CurrentUser.DeleteSubKeyTree("Printers\DevModePerUser", False)
     End Sub
 
-    ' One pass of the guard: a new processor makes its first pass at once.
+    ' One pass of the guard: a new processor makes its first pass at once, on a pool thread. That pass can finish
+    ' before a caller attaches to Complete, so the handler is attached to a processor not yet constructed, and the
+    ' pass that its constructor starts is started after that.
     Private Shared Function Pass() As CheckPrinterSettingsCompletedEventArgs
         Dim finished As New ManualResetEventSlim()
         Dim result As CheckPrinterSettingsCompletedEventArgs = Nothing
-        Dim guard As New PrinterSettingsProcessor()
+        Dim guard = CType(Runtime.Serialization.FormatterServices.GetUninitializedObject(GetType(PrinterSettingsProcessor)), PrinterSettingsProcessor)
         AddHandler guard.Complete, Sub(sender, e)
                                        result = e
                                        finished.Set()
                                    End Sub
+        GetType(PrinterSettingsProcessor).GetConstructor(Type.EmptyTypes).Invoke(guard, Nothing)
         Assert.True(finished.Wait(30000), "the guard's pass did not complete")
         Return result
     End Function
